@@ -1,0 +1,345 @@
+Imports System.ComponentModel
+Imports System.Threading
+Imports System.Drawing
+Imports System.Drawing.Drawing2D
+Imports System.Drawing.Text
+Imports System.Data.SqlClient
+
+Partial Public Class frmRotationGameDay
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Expects a non-negative total. Hours are not wrapped at 24, so 125 gives "02:05" and 1500
+    ''' gives "25:00".
+    ''' </summary>
+    Private Function FormatHoursMinutes(ByVal intTotalMinutes As Integer) As String
+        Dim hours As Integer = intTotalMinutes \ 60
+        Dim minutes As Integer = intTotalMinutes Mod 60
+
+        Dim strHours As String
+
+        If (hours < 10) Then
+            strHours = "0" & hours
+        Else
+            strHours = CStr(hours)
+        End If
+
+        If (minutes < 10) Then
+            Return strHours & ":0" & minutes
+        Else
+            Return strHours & ":" & minutes
+        End If
+    End Function
+
+
+#Region "NewPlayChange"
+
+    Private Sub NewPlayChangeStart()
+        Try
+            Application.DoEvents()
+            ' RunWorkerAsync throws if a run is already in progress. The catch ignores it, so a
+            ' start requested during a flash is dropped rather than queued.
+            NewPlayChange.RunWorkerAsync()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub NewPlayChangeStop()
+        NewPlayChange.Dispose()
+    End Sub
+
+    ' This event handler is where the actual work is done.
+    Private Sub NewPlayChange_DoWork(ByVal sender As Object, e As DoWorkEventArgs) Handles NewPlayChange.DoWork
+        ' Get the Backgroundworker object from the sender
+        Dim Worker As BackgroundWorker = DirectCast(sender, BackgroundWorker)
+
+        e.Result = NewPlayChangeWait(CStr(e.Argument), Worker, e)
+    End Sub
+
+    ''' <summary>
+    ''' Runs on the UI thread. Each run toggles lblPlay and restarts the worker while
+    ''' intFlashDuration &gt;= intFlashCount. With intFlashDuration = 5 there are six runs of about
+    ''' a second each, and the loop ends with the label left visible and the count reset to 0.
+    ''' </summary>
+    Private Sub NewPlayChange_RunWorkerCompleted(ByVal sender As Object, e As RunWorkerCompletedEventArgs) Handles NewPlayChange.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+        ElseIf e.Cancelled Then
+            ' Operation cancelled.
+        Else
+            If lblPlay.Visible = True Then
+                lblPlay.Visible = False
+            Else
+                lblPlay.Visible = True
+            End If
+
+            If intFlashDuration >= intFlashCount Then
+                NewPlayChangeStart()
+            Else
+                intFlashCount = 0
+                lblPlay.Visible = True
+            End If
+        End If
+    End Sub
+
+    Private Function NewPlayChangeWait(ByVal strRFiDData As String, ByVal Worker As BackgroundWorker, ByVal e As DoWorkEventArgs) As String
+        Dim strVariables As String = ""
+
+        ' Only one run exists at a time, because a new one starts only from RunWorkerCompleted.
+        ' That keeps this increment from overlapping with the UI thread's reset.
+        intFlashCount += 1
+
+        ' This sleep sets the flash rate, one toggle per second.
+        Thread.Sleep(1000)
+
+        Return strVariables
+    End Function
+
+#End Region
+
+    Private Sub RefreshPictures()
+
+        ' Disabling the timer stops refresh ticks from arriving while the four columns reload.
+        ' Re-enabling it restarts the full interval.
+        tmrRefresh.Enabled = False
+
+        LoadImagesToTempDataBase(0)
+        LoadImagesToTempDataBase(1)
+        LoadImagesToTempDataBase(2)
+        LoadImagesToTempDataBase(3)
+
+        tmrRefresh.Enabled = True
+
+    End Sub
+
+    Private Sub tmr_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmr.Tick
+
+        ' One-shot timer. It reloads the source and target columns of a move, and loads a column
+        ' only once when both are the same.
+        tmr.Stop()
+
+        If intTo = intFrom Then
+            LoadImagesToTempDataBase(intTo)
+        Else
+            LoadImagesToTempDataBase(intFrom)
+            LoadImagesToTempDataBase(intTo)
+        End If
+
+    End Sub
+
+    Private Sub tmrClick_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrClick.Tick
+
+        ' One-shot timer. After the interval it resets the click count to 1.
+        tmrClick.Stop()
+        m_MouseCount = 1
+
+    End Sub
+
+    Private Sub PopulateLabel()
+
+        Dim dtbl As DataSet
+
+        Try
+
+            Dim params(0) As SqlParameter
+
+            params(0) = New SqlParameter("@pConfigurationDescription", "Rotation Label")
+
+            dtbl = clspConfigurations.GetDataSet(params)
+            ' At least eight rows are needed, taken in the order returned. A missing row or a null
+            ' value throws into the empty catch. Labels filled before the failure keep their new
+            ' text, and the rest keep their old text.
+            lbl1.Text = CStr(dtbl.Tables(0).Rows(0)("pConfigurtionValue"))
+            lbl2.Text = CStr(dtbl.Tables(0).Rows(1)("pConfigurtionValue"))
+            lbl3.Text = CStr(dtbl.Tables(0).Rows(2)("pConfigurtionValue"))
+            lbl4.Text = CStr(dtbl.Tables(0).Rows(3)("pConfigurtionValue"))
+            lbl5.Text = CStr(dtbl.Tables(0).Rows(4)("pConfigurtionValue"))
+            lbl6.Text = CStr(dtbl.Tables(0).Rows(5)("pConfigurtionValue"))
+            lbl7.Text = CStr(dtbl.Tables(0).Rows(6)("pConfigurtionValue"))
+            lbl8.Text = CStr(dtbl.Tables(0).Rows(7)("pConfigurtionValue"))
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Function DrawText(ByVal strText As String, intFontSize_1 As Integer, ByVal strColor As String, ByVal intBackgroundColour As Integer, ByVal intColumn As Integer) As Bitmap
+
+        Dim objGraphics As Graphics
+        Dim b As Bitmap
+
+        Select Case intBackgroundColour
+            Case 1
+            Case 2
+                ' Only background 2 touches the column note labels. Columns other than 0 to 3 get
+                ' no note.
+                If Not String.IsNullOrEmpty(strPlayerNote) Then
+
+                    Select Case intColumn
+                        Case 0
+                            lblColumn0.Text = strPlayerNote
+                        Case 1
+                            lblColumn1.Text = strPlayerNote
+                        Case 2
+                            lblColumn2.Text = strPlayerNote
+                        Case 3
+                            lblColumn3.Text = strPlayerNote
+                    End Select
+
+                Else
+
+                    Select Case intColumn
+                        Case 0
+                            lblColumn0.Text = ""
+                        Case 1
+                            lblColumn1.Text = ""
+                        Case 2
+                            lblColumn2.Text = ""
+                        Case 3
+                            lblColumn3.Text = ""
+                    End Select
+
+                End If
+
+            Case 3
+            Case Else
+                b = New Bitmap(150, 150)
+        End Select
+
+        ' This choice decides the returned tile. Any colour other than Red or Green falls back to
+        ' the blue image.
+        Select Case strColor
+            Case "Blue"
+                b = New Bitmap(gstrImageBlue, True)
+            Case "Red"
+                b = New Bitmap(gstrImageRed, True)
+            Case "Green"
+                b = New Bitmap(gstrImageGreen, True)
+            Case Else
+                b = New Bitmap(gstrImageBlue, True)
+        End Select
+
+        Dim objbrush As SolidBrush = New SolidBrush(Color.White)
+
+        Dim objFontSize As Integer = 22
+        Dim objFont As Font = New Font("Arial", objFontSize, FontStyle.Bold)
+
+        Dim m_strText As String = strText
+
+        ' strPlayerNote is read from the field, so the caller must set it for this player before
+        ' the call. A non-empty note adds the " * " marker to the tile text.
+        If Not String.IsNullOrEmpty(strPlayerNote) Then
+            m_strText = m_strText & " * "
+        End If
+
+        objGraphics = Graphics.FromImage(b)
+        Try
+            objGraphics.DrawString(m_strText, objFont, objbrush, 10, 20)
+        Finally
+            If Not (objGraphics Is Nothing) Then
+                CType(objGraphics, IDisposable).Dispose()
+            End If
+        End Try
+
+        ' The caller owns the new bitmap.
+        DrawText = b
+
+    End Function
+
+
+    Private Sub InitialisePictureImages()
+
+        Dim picControl As Control
+
+        ' Only PictureBoxes placed directly in each panel are made drop targets, including those
+        ' in Column99.
+        For Each picControl In Column99.Controls
+            If TypeOf picControl Is PictureBox Then
+                CType(picControl, PictureBox).AllowDrop = True
+            End If
+        Next
+
+        For Each picControl In Column0.Controls
+            If TypeOf picControl Is PictureBox Then
+                CType(picControl, PictureBox).AllowDrop = True
+            End If
+        Next
+
+        For Each picControl In Column1.Controls
+            If TypeOf picControl Is PictureBox Then
+                CType(picControl, PictureBox).AllowDrop = True
+            End If
+        Next
+
+        For Each picControl In Column2.Controls
+            If TypeOf picControl Is PictureBox Then
+                CType(picControl, PictureBox).AllowDrop = True
+            End If
+        Next
+
+        For Each picControl In Column3.Controls
+            If TypeOf picControl Is PictureBox Then
+                CType(picControl, PictureBox).AllowDrop = True
+            End If
+        Next
+
+    End Sub
+
+    Private Sub ClearPictureboxes(ByVal intColumn As Integer)
+
+        Dim picControl As Control
+
+        ' Only 99 and 0 to 3 clear anything. Any other value still pauses and pumps messages.
+        Select Case intColumn
+            Case 99
+                For Each picControl In Column99.Controls
+                    If TypeOf picControl Is PictureBox Then
+                        If CType(picControl, PictureBox).Image IsNot Nothing Then
+                            CType(picControl, PictureBox).Image = Nothing
+                        End If
+                    End If
+                Next
+
+            Case 0
+                For Each picControl In Column0.Controls
+                    If TypeOf picControl Is PictureBox Then
+                        If CType(picControl, PictureBox).Image IsNot Nothing Then
+                            CType(picControl, PictureBox).Image = Nothing
+                        End If
+                    End If
+                Next
+            Case 1
+                For Each picControl In Column1.Controls
+                    If TypeOf picControl Is PictureBox Then
+                        If CType(picControl, PictureBox).Image IsNot Nothing Then
+                            CType(picControl, PictureBox).Image = Nothing
+                        End If
+                    End If
+                Next
+            Case 2
+                For Each picControl In Column2.Controls
+                    If TypeOf picControl Is PictureBox Then
+                        If CType(picControl, PictureBox).Image IsNot Nothing Then
+                            CType(picControl, PictureBox).Image = Nothing
+                        End If
+                    End If
+                Next
+            Case 3
+                For Each picControl In Column3.Controls
+                    If TypeOf picControl Is PictureBox Then
+                        If CType(picControl, PictureBox).Image IsNot Nothing Then
+                            CType(picControl, PictureBox).Image = Nothing
+                        End If
+                    End If
+                Next
+        End Select
+
+        ' The pause and DoEvents let the cleared boxes repaint. DoEvents can also run queued
+        ' events such as timer ticks before this method returns.
+        Thread.Sleep(100)
+        Application.DoEvents()
+
+    End Sub
+
+End Class

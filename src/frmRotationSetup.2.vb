@@ -1,0 +1,4 @@
+Partial Public Class frmRotationSetup
+    Inherits System.Windows.Forms.Form
+
+End Class

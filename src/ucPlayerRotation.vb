@@ -1,0 +1,6 @@
+''' <summary>
+''' Combines with the Partial designer class, which builds every label.
+''' </summary>
+Public Class ucPlayerRotation
+
+End Class

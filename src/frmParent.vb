@@ -16,7 +16,7 @@ Public Class frmParent
         ' Every fixed menu item loads this file as a new Bitmap. If the file is missing, the first
         ' New Bitmap throws and the outer Catch stops the build, leaving only the groups added so
         ' far.
-        Dim strPath As String = Application.StartupPath & "\Images\" & "Harbour Hawks.bmp"
+        Dim strPath As String = Application.StartupPath & "/Images/" & "Harbour Hawks.bmp"
 
         Try
 
@@ -200,7 +200,7 @@ Public Class frmParent
 
                 If e.Item.Key = 5 Then
                     frm = New frmTimeOnGround
-                    frm.MdiParent = Me
+                    frm.TopLevel = False
                     frm.Parent = Me.SplitContainer1.Panel2
                     m_ChildFormNumber += 1
                     frm.Text = "TimeOnGround"
@@ -212,7 +212,7 @@ Public Class frmParent
                     ' The same form serves both groups. The third argument is True from Game Day
                     ' and False from Game Day Setup.
                     frm = New frmRotationSetup(Me, gintQuarter, True)
-                    frm.MdiParent = Me
+                    frm.TopLevel = False
                     frm.Parent = Me.SplitContainer1.Panel2
                     m_ChildFormNumber += 1
                     frm.Text = "Rotation Setup"
@@ -222,7 +222,7 @@ Public Class frmParent
 
                 If e.Item.Key = 0 Then
                     frm = New frmGameDaySetup
-                    frm.MdiParent = Me
+                    frm.TopLevel = False
                     frm.Parent = Me.SplitContainer1.Panel2
                     m_ChildFormNumber += 1
                     frm.Text = "Game Day Setup"
@@ -230,7 +230,7 @@ Public Class frmParent
                 Else
                     gintQuarter = e.Item.Key
                     frm = New frmRotationSetup(Me, gintQuarter, False)
-                    frm.MdiParent = Me
+                    frm.TopLevel = False
                     frm.Parent = Me.SplitContainer1.Panel2
                     m_ChildFormNumber += 1
                     frm.Text = "Rotation Setup"
@@ -241,7 +241,7 @@ Public Class frmParent
                 ' Set before the form is created.
                 gstrTeamName = e.Item.Key
                 frm = New frmClubSetup
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.Parent = Me.SplitContainer1.Panel2
                 m_ChildFormNumber += 1
                 frm.Text = "Club Setup"
@@ -250,7 +250,7 @@ Public Class frmParent
             ElseIf strItem = "Administration" Then
 
                 frm = New frmAdministration(CInt(e.Item.Key))
-                frm.MdiParent = Me
+                frm.TopLevel = False
                 frm.Parent = Me.SplitContainer1.Panel2
                 m_ChildFormNumber += 1
                 frm.Text = "Administration"

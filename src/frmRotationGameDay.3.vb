@@ -135,6 +135,79 @@ Partial Public Class frmRotationGameDay
 
     End Sub
 
+    Private Sub tmrRotation_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrRotation.Tick
+
+        Dim intSynch As Integer
+
+        ' Stopped while a reload runs: ClearPictureboxes pumps messages, which could start a
+        ' second reload inside this one.
+        tmrRotation.Enabled = False
+
+        Try
+
+            ' The setup screen writes "Synch" = 22 when it opens a quarter and the column it
+            ' reloaded (0 to 4, 99 the squad) after a change. -1, which the setup screen never
+            ' writes, goes back before the reload, so each change reloads once and a change made
+            ' during the reload is kept for the next tick.
+            intSynch = CInt(clspConfigurations.GetValue("Synch"))
+
+            Select Case intSynch
+                Case 22
+                    clspConfigurations.Update("Synch", "-1", "Synch bit")
+                    intQuarter = CInt(clspConfigurations.GetValue("Quarter"))
+                    LoadImagesToTempDataBase(99)
+                    RefreshPictures()
+                    lblQuarter.Text = "Q " & intQuarter & " Vs " & strOppoTeam
+                Case 0 To 4, 99
+                    clspConfigurations.Update("Synch", "-1", "Synch bit")
+                    LoadImagesToTempDataBase(intSynch)
+            End Select
+
+        Catch ex As Exception
+
+        End Try
+
+        ' Not restarted once the form has closed during the reload.
+        If Not Me.IsDisposed Then
+            tmrRotation.Enabled = True
+        End If
+
+    End Sub
+
+    Private Sub tmrPlayCall_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrPlayCall.Tick
+
+        Dim guidPlayCallID As Guid
+        Dim ds As DataSet
+        Dim strPlayCall As String
+
+        Try
+
+            ' The setup screen's play call combo flags the current play. Only a description other
+            ' than the one shown is put on lblPlay and flashed.
+            guidPlayCallID = clspPlayCall.GetCurrentPlayID
+            If guidPlayCallID <> Guid.Empty Then
+                ds = clspPlayCall.GetDataSet(New SqlParameter("@PlayCallID", guidPlayCallID))
+                If ds.Tables(0).Rows.Count > 0 Then
+                    strPlayCall = CStr(ds.Tables(0).Rows(0)("PlayCallDescription"))
+                    If lblPlay.Text <> strPlayCall Then
+                        lblPlay.Text = strPlayCall
+                        NewPlayChangeStart()
+                    End If
+                End If
+            End If
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub tmrRefresh_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrRefresh.Tick
+
+        RefreshPictures()
+
+    End Sub
+
     Private Sub PopulateLabel()
 
         Dim dtbl As DataSet

@@ -352,6 +352,12 @@ Partial Public Class frmRotationGameDay
         GameTimeRemainingClockStop()
         TotalTimePlayedClockStop()
 
+        ' The timers are not in the components container, so they would keep ticking after the
+        ' form is gone when it was opened from the main window (Change Screen).
+        tmrRotation.Enabled = False
+        tmrPlayCall.Enabled = False
+        tmrRefresh.Enabled = False
+
     End Sub
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -361,9 +367,9 @@ Partial Public Class frmRotationGameDay
 
         ' Image paths are built from the folder the program started in, so the Images folder must
         ' sit beside the executable.
-        gstrImageGreen = strStartUpPath & "\Images\GreenLrg.bmp"
-        gstrImageRed = strStartUpPath & "\Images\RedLrg.bmp"
-        gstrImageBlue = strStartUpPath & "\Images\BlueLrg.bmp"
+        gstrImageGreen = strStartUpPath & "/Images/GreenLrg.bmp"
+        gstrImageRed = strStartUpPath & "/Images/RedLrg.bmp"
+        gstrImageBlue = strStartUpPath & "/Images/BlueLrg.bmp"
 
         Me.Text = "Rotational Bench"
 
@@ -464,7 +470,7 @@ Partial Public Class frmRotationGameDay
 
     End Sub
 
-    Private Sub btnRefresh_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnRefresh_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
 
         RefreshPictures()
 
@@ -492,6 +498,61 @@ Partial Public Class frmRotationGameDay
             Column1.Visible = False
         End If
         clspConfigurations.Update("RotationEnableColumn1", CStr(chkEnableColumn1.Checked), "Enable column 1 rotation screen")
+    End Sub
+
+    Private Sub chkEnableColumn2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkEnableColumn2.CheckedChanged
+        If chkEnableColumn2.Checked = True Then
+            Column2.Enabled = True
+            Column2.Visible = True
+        Else
+            Column2.Enabled = False
+            Column2.Visible = False
+        End If
+        clspConfigurations.Update("RotationEnableColumn2", CStr(chkEnableColumn2.Checked), "Enable column 2 rotation screen")
+    End Sub
+
+    Private Sub chkEnableColumn3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkEnableColumn3.CheckedChanged
+        If chkEnableColumn3.Checked = True Then
+            Column3.Enabled = True
+            Column3.Visible = True
+        Else
+            Column3.Enabled = False
+            Column3.Visible = False
+        End If
+        clspConfigurations.Update("RotationEnableColumn3", CStr(chkEnableColumn3.Checked), "Enable column 3 rotation screen")
+    End Sub
+
+    Private Sub HidePlayersListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HidePlayersListToolStripMenuItem.Click
+
+        ' The caption doubles as the toggle state. Load starts the list collapsed with "Show
+        ' Players List".
+        If HidePlayersListToolStripMenuItem.Text = "Show Players List" Then
+            Me.HidePlayersListToolStripMenuItem.Text = "Hide Players List"
+            Me.SplitContainer1.Panel1Collapsed = False
+            System.Windows.Forms.Application.DoEvents()
+        Else
+            Me.HidePlayersListToolStripMenuItem.Text = "Show Players List"
+            Me.SplitContainer1.Panel1Collapsed = True
+            System.Windows.Forms.Application.DoEvents()
+        End If
+
+    End Sub
+
+    Private Sub AdminToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdminToolStripMenuItem.Click
+
+        ' The mirror of frmParent's Viewer item: the mode is saved and gblnRestart is set before
+        ' Close, so Sub Main starts the main window again.
+        Call clsAppConfigSettings.WriteSetting("Mode", "Admin")
+
+        gblnRestart = True
+        Me.Close()
+
+    End Sub
+
+    Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
+
+        Me.Close()
+
     End Sub
 
 #End Region

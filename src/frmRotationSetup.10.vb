@@ -18,10 +18,10 @@ Partial Public Class frmRotationSetup
     ''When the user presses down the mouse button on Picture Box 1,
     ''set the drag variable to true.
     ''Denotes that the mouse is down over the element
-    Private Sub picPlayer308_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picPlayer308_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer308.MouseDown
 
-        ' This handler and the others for slots 10 to 14 have no Handles clause. They run only for
-        ' events attached to them with AddHandler.
+        ' Slot 10,3 has no MouseUp handler, so unlike slots 11 to 14 a double click here does not
+        ' send the player to 2,3.
         Dim Element As Guid
         Dim Quarter As Integer
         Dim Level As Integer
@@ -72,7 +72,7 @@ Partial Public Class frmRotationSetup
     ''Checks if the left mouse button is pressed and if so,
     ''checks to see if the element exists. When the mouse is
     ''moved an element will be dragged if it exists.
-    Private Sub picPlayer308_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picPlayer308_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer308.MouseMove
         Try
 
             'IDENTIFY THE PERSON...
@@ -95,7 +95,7 @@ Partial Public Class frmRotationSetup
         End Try
     End Sub
 
-    Private Sub picPlayer308_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub picPlayer308_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer308.DragEnter
         Try
             ' Drags from these slots carry the PictureBox image, which is offered in Bitmap
             ' format. Any other data shows no drop effect.
@@ -119,7 +119,7 @@ Partial Public Class frmRotationSetup
         End Try
     End Sub
 
-    Private Sub picPlayer308_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub picPlayer308_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer308.DragDrop
         Try
             ' By the time of the drop the button is released, so KeyState 8 means Ctrl alone was
             ' held. Such a drop returns without moving anything, even though DragEnter showed it
@@ -150,7 +150,7 @@ Partial Public Class frmRotationSetup
     ''' <summary>
     ''' Same count rules as picPlayer309_MouseUp below, for slot 11,3 moving to 2,3.
     ''' </summary>
-    Private Sub picPlayer309_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picPlayer309_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer309.MouseUp
 
         ' The move runs only on the MouseUp that finds the count already at 2, and the count then
         ' drops to 1, not 0. Starting from 0, the first and second clicks raise it to 1 and 2, and
@@ -175,7 +175,7 @@ Partial Public Class frmRotationSetup
     ''When the user presses down the mouse button on Picture Box 1,
     ''set the drag variable to true.
     ''Denotes that the mouse is down over the element
-    Private Sub picPlayer309_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picPlayer309_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer309.MouseDown
 
         Dim Element As Guid
         Dim Quarter As Integer
@@ -214,7 +214,7 @@ Partial Public Class frmRotationSetup
     ''Checks if the left mouse button is pressed and if so,
     ''checks to see if the element exists. When the mouse is
     ''moved an element will be dragged if it exists.
-    Private Sub picPlayer309_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picPlayer309_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer309.MouseMove
         Try
 
             'IDENTIFY THE PERSON...
@@ -233,7 +233,7 @@ Partial Public Class frmRotationSetup
         End Try
     End Sub
 
-    Private Sub picPlayer309_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub picPlayer309_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer309.DragEnter
         Try
             If e.Data.GetDataPresent(DataFormats.Bitmap) Then
 
@@ -253,7 +253,7 @@ Partial Public Class frmRotationSetup
         End Try
     End Sub
 
-    Private Sub picPlayer309_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub picPlayer309_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer309.DragDrop
         Try
             If e.KeyState = 8 Then
                 'allow the user to cancel the drop
@@ -273,7 +273,7 @@ Partial Public Class frmRotationSetup
 #End Region
 
 #Region "NEXT 310"
-    Private Sub picPlayer310_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picPlayer310_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer310.MouseUp
 
         If m_MouseCount >= 2 Then
             ' A counted double-click moves slot 12,3 to 2,3, under the rules of
@@ -295,7 +295,7 @@ Partial Public Class frmRotationSetup
     ''When the user presses down the mouse button on Picture Box 1,
     ''set the drag variable to true.
     ''Denotes that the mouse is down over the element
-    Private Sub picPlayer310_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picPlayer310_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer310.MouseDown
 
         Dim Element As Guid
         Dim Quarter As Integer
@@ -335,7 +335,7 @@ Partial Public Class frmRotationSetup
     ''Checks if the left mouse button is pressed and if so,
     ''checks to see if the element exists. When the mouse is
     ''moved an element will be dragged if it exists.
-    Private Sub picPlayer310_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picPlayer310_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer310.MouseMove
         Try
 
             'IDENTIFY THE PERSON...
@@ -354,7 +354,7 @@ Partial Public Class frmRotationSetup
         End Try
     End Sub
 
-    Private Sub picPlayer310_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub picPlayer310_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer310.DragEnter
         Try
             If e.Data.GetDataPresent(DataFormats.Bitmap) Then
 
@@ -374,7 +374,7 @@ Partial Public Class frmRotationSetup
         End Try
     End Sub
 
-    Private Sub picPlayer310_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub picPlayer310_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer310.DragDrop
         Try
             If e.KeyState = 8 Then
                 'allow the user to cancel the drop
@@ -394,7 +394,7 @@ Partial Public Class frmRotationSetup
 #End Region
 
 #Region "NEXT 311"
-    Private Sub picPlayer311_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picPlayer311_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer311.MouseUp
 
         If m_MouseCount >= 2 Then
             ' A counted double-click moves slot 13,3 to 2,3, under the rules of
@@ -416,7 +416,7 @@ Partial Public Class frmRotationSetup
     ''When the user presses down the mouse button on Picture Box 1,
     ''set the drag variable to true.
     ''Denotes that the mouse is down over the element
-    Private Sub picPlayer311_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picPlayer311_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer311.MouseDown
 
         Dim Element As Guid
         Dim Quarter As Integer
@@ -456,7 +456,7 @@ Partial Public Class frmRotationSetup
     ''Checks if the left mouse button is pressed and if so,
     ''checks to see if the element exists. When the mouse is
     ''moved an element will be dragged if it exists.
-    Private Sub picPlayer311_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picPlayer311_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer311.MouseMove
         Try
 
             'IDENTIFY THE PERSON...
@@ -475,7 +475,7 @@ Partial Public Class frmRotationSetup
         End Try
     End Sub
 
-    Private Sub picPlayer311_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub picPlayer311_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer311.DragEnter
         Try
             If e.Data.GetDataPresent(DataFormats.Bitmap) Then
 
@@ -495,7 +495,7 @@ Partial Public Class frmRotationSetup
         End Try
     End Sub
 
-    Private Sub picPlayer311_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub picPlayer311_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer311.DragDrop
         Try
             If e.KeyState = 8 Then
                 'allow the user to cancel the drop
@@ -516,7 +516,7 @@ Partial Public Class frmRotationSetup
 
 #Region "NEXT 312"
 
-    Private Sub picPlayer312_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picPlayer312_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer312.MouseUp
 
         If m_MouseCount >= 2 Then
             ' A counted double-click moves slot 14,3 to 2,3, under the rules of
@@ -538,7 +538,7 @@ Partial Public Class frmRotationSetup
     ''When the user presses down the mouse button on Picture Box 1,
     ''set the drag variable to true.
     ''Denotes that the mouse is down over the element
-    Private Sub picPlayer312_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picPlayer312_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer312.MouseDown
 
         Dim Element As Guid
         Dim Quarter As Integer
@@ -578,7 +578,7 @@ Partial Public Class frmRotationSetup
     ''Checks if the left mouse button is pressed and if so,
     ''checks to see if the element exists. When the mouse is
     ''moved an element will be dragged if it exists.
-    Private Sub picPlayer312_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picPlayer312_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer312.MouseMove
         Try
 
             'IDENTIFY THE PERSON...
@@ -597,7 +597,7 @@ Partial Public Class frmRotationSetup
         End Try
     End Sub
 
-    Private Sub picPlayer312_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub picPlayer312_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer312.DragEnter
         Try
             If e.Data.GetDataPresent(DataFormats.Bitmap) Then
 
@@ -617,7 +617,7 @@ Partial Public Class frmRotationSetup
         End Try
     End Sub
 
-    Private Sub picPlayer312_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub picPlayer312_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer312.DragDrop
         Try
             If e.KeyState = 8 Then
                 'allow the user to cancel the drop

@@ -871,4 +871,360 @@ Partial Public Class frmRotationSetup
 
     End Sub
 
+    Private Sub picPlayer409_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer409.DragEnter
+
+        Try
+            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+                If e.KeyState = 9 Then
+                    e.Effect = DragDropEffects.Copy
+                Else
+                    e.Effect = DragDropEffects.Move
+                End If
+            Else
+                e.Effect = DragDropEffects.None
+            End If
+
+        Catch ex As Exception
+            MessageBox.Show("picPlayer409_DragEnter -" & ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub picPlayer409_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer409.DragDrop
+
+        Dim strValues() as string
+
+        Try
+            'Only if move - not copy
+            If e.KeyState = 8 Then
+                Exit Sub
+            End If
+
+            strValues = Split(strFromLocation,",")
+            UpdateLocation(strValues(0), strValues(1), 11, 4)
+
+        Catch ex As Exception
+            MessageBox.Show("picPlayer409_DragDrop -" & ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub picPlayer410_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer410.MouseUp
+
+        If m_MouseCount >= 2 Then
+            UpdateLocation(12, 4, 2, 4)
+            m_MouseIsDown = False
+            m_MouseCount = 1
+        Else
+            If m_MouseIsDown = True Then
+                m_MouseCount += 1
+                tmrMouseClick.Enabled = True
+                m_MouseIsDown = False
+            End If
+        End If
+    End Sub
+
+    Private Sub picPlayer410_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer410.MouseDown
+
+        Dim intPosition as Integer
+        Dim intRow as Integer
+        Dim varPlayerID as System.Guid
+
+        Try
+            'Bring up player note if this is the right button
+            If e.Button = Windows.Forms.MouseButtons.Right Then
+
+                'Get the rotation setups
+                intPosition = 12
+                intRow = 4
+                varPlayerID = clspRotationSetup.GetIDFromLocation(intQuarter, intPosition, intRow)
+                If varPlayerID <> Nothing Then
+                    'Bring up player note dialog box
+                    Dim frmPlayerNote As New frmPlayerNote(varPlayerID)
+                    frmPlayerNote.ShowDialog()
+                    frmPlayerNote.Dispose()
+
+                    'Put into synch bit
+                    clspConfigurations.Update("Synch", intRow, "Synch bit")
+                End If
+                Exit Sub
+            End If
+
+            If picPlayer410.Image IsNot Nothing Then
+                m_MouseIsDown = True
+                strFromLocation = "12,4"
+            End If
+
+        Catch ex As Exception
+            MessageBox.Show("picPlayer410_MouseDown -" & ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub picPlayer410_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer410.MouseMove
+
+        Try
+            If picPlayer410.Image IsNot Nothing Then
+                If m_MouseIsDown = True Then
+                    picPlayer410.DoDragDrop(picPlayer410.Image, DragDropEffects.Move Or DragDropEffects.Copy)
+                End If
+            End If
+            m_MouseIsDown = False
+
+        Catch ex As Exception
+            MessageBox.Show("picPlayer410_MouseMove -" & ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub picPlayer410_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer410.DragEnter
+
+        Try
+            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+                If e.KeyState = 9 Then
+                    e.Effect = DragDropEffects.Copy
+                Else
+                    e.Effect = DragDropEffects.Move
+                End If
+            Else
+                e.Effect = DragDropEffects.None
+            End If
+
+        Catch ex As Exception
+            MessageBox.Show("picPlayer410_DragEnter -" & ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub picPlayer410_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer410.DragDrop
+
+        Dim strValues() as string
+
+        Try
+            'Only if move - not copy
+            If e.KeyState = 8 Then
+                Exit Sub
+            End If
+
+            strValues = Split(strFromLocation,",")
+            UpdateLocation(strValues(0), strValues(1), 12, 4)
+
+        Catch ex As Exception
+            MessageBox.Show("picPlayer410_DragDrop -" & ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub picPlayer411_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer411.MouseUp
+
+        If m_MouseCount >= 2 Then
+            UpdateLocation(13, 4, 2, 4)
+            m_MouseIsDown = False
+            m_MouseCount = 1
+        Else
+            If m_MouseIsDown = True Then
+                m_MouseCount += 1
+                tmrMouseClick.Enabled = True
+                m_MouseIsDown = False
+            End If
+        End If
+    End Sub
+
+    Private Sub picPlayer411_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer411.MouseDown
+
+        Dim intPosition as Integer
+        Dim intRow as Integer
+        Dim varPlayerID as System.Guid
+
+        Try
+            'Bring up player note if this is the right button
+            If e.Button = Windows.Forms.MouseButtons.Right Then
+
+                'Get the rotation setups
+                intPosition = 13
+                intRow = 4
+                varPlayerID = clspRotationSetup.GetIDFromLocation(intQuarter, intPosition, intRow)
+                If varPlayerID <> Nothing Then
+                    'Bring up player note dialog box
+                    Dim frmPlayerNote As New frmPlayerNote(varPlayerID)
+                    frmPlayerNote.ShowDialog()
+                    frmPlayerNote.Dispose()
+
+                    'Put into synch bit
+                    clspConfigurations.Update("Synch", intRow, "Synch bit")
+                End If
+                Exit Sub
+            End If
+
+            If picPlayer411.Image IsNot Nothing Then
+                m_MouseIsDown = True
+                strFromLocation = "13,4"
+            End If
+
+        Catch ex As Exception
+            MessageBox.Show("picPlayer411_MouseDown -" & ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub picPlayer411_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer411.MouseMove
+
+        Try
+            If picPlayer411.Image IsNot Nothing Then
+                If m_MouseIsDown = True Then
+                    picPlayer411.DoDragDrop(picPlayer411.Image, DragDropEffects.Move Or DragDropEffects.Copy)
+                End If
+            End If
+            m_MouseIsDown = False
+
+        Catch ex As Exception
+            MessageBox.Show("picPlayer411_MouseMove -" & ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub picPlayer411_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer411.DragEnter
+
+        Try
+            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+                If e.KeyState = 9 Then
+                    e.Effect = DragDropEffects.Copy
+                Else
+                    e.Effect = DragDropEffects.Move
+                End If
+            Else
+                e.Effect = DragDropEffects.None
+            End If
+
+        Catch ex As Exception
+            MessageBox.Show("picPlayer411_DragEnter -" & ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub picPlayer411_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer411.DragDrop
+
+        Dim strValues() as string
+
+        Try
+            'Only if move - not copy
+            If e.KeyState = 8 Then
+                Exit Sub
+            End If
+
+            strValues = Split(strFromLocation,",")
+            UpdateLocation(strValues(0), strValues(1), 13, 4)
+
+        Catch ex As Exception
+            MessageBox.Show("picPlayer411_DragDrop -" & ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub picPlayer412_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer412.MouseUp
+
+        If m_MouseCount >= 2 Then
+            UpdateLocation(14, 4, 2, 4)
+            m_MouseIsDown = False
+            m_MouseCount = 1
+        Else
+            If m_MouseIsDown = True Then
+                m_MouseCount += 1
+                tmrMouseClick.Enabled = True
+                m_MouseIsDown = False
+            End If
+        End If
+    End Sub
+
+    Private Sub picPlayer412_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer412.MouseDown
+
+        Dim intPosition as Integer
+        Dim intRow as Integer
+        Dim varPlayerID as System.Guid
+
+        Try
+            'Bring up player note if this is the right button
+            If e.Button = Windows.Forms.MouseButtons.Right Then
+
+                'Get the rotation setups
+                intPosition = 14
+                intRow = 4
+                varPlayerID = clspRotationSetup.GetIDFromLocation(intQuarter, intPosition, intRow)
+                If varPlayerID <> Nothing Then
+                    'Bring up player note dialog box
+                    Dim frmPlayerNote As New frmPlayerNote(varPlayerID)
+                    frmPlayerNote.ShowDialog()
+                    frmPlayerNote.Dispose()
+
+                    'Put into synch bit
+                    clspConfigurations.Update("Synch", intRow, "Synch bit")
+                End If
+                Exit Sub
+            End If
+
+            If picPlayer412.Image IsNot Nothing Then
+                m_MouseIsDown = True
+                strFromLocation = "14,4"
+            End If
+
+        Catch ex As Exception
+            MessageBox.Show("picPlayer412_MouseDown -" & ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub picPlayer412_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer412.MouseMove
+
+        Try
+            If picPlayer412.Image IsNot Nothing Then
+                If m_MouseIsDown = True Then
+                    picPlayer412.DoDragDrop(picPlayer412.Image, DragDropEffects.Move Or DragDropEffects.Copy)
+                End If
+            End If
+            m_MouseIsDown = False
+
+        Catch ex As Exception
+            MessageBox.Show("picPlayer412_MouseMove -" & ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub picPlayer412_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer412.DragEnter
+
+        Try
+            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+                If e.KeyState = 9 Then
+                    e.Effect = DragDropEffects.Copy
+                Else
+                    e.Effect = DragDropEffects.Move
+                End If
+            Else
+                e.Effect = DragDropEffects.None
+            End If
+
+        Catch ex As Exception
+            MessageBox.Show("picPlayer412_DragEnter -" & ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub picPlayer412_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer412.DragDrop
+
+        Dim strValues() as string
+
+        Try
+            'Only if move - not copy
+            If e.KeyState = 8 Then
+                Exit Sub
+            End If
+
+            strValues = Split(strFromLocation,",")
+            UpdateLocation(strValues(0), strValues(1), 14, 4)
+
+        Catch ex As Exception
+            MessageBox.Show("picPlayer412_DragDrop -" & ex.Message)
+        End Try
+
+    End Sub
+
 End Class

@@ -61,9 +61,9 @@ Partial Public Class frmRotationSetup
         strAppFolder = System.Windows.Forms.Application.StartupPath
         ' Image paths are built from the startup folder, so the Images folder must sit beside the
         ' executable.
-        gstrImageGreen = strAppFolder & "\Images\Green.bmp"
-        gstrImageRed = strAppFolder & "\Images\Red.bmp"
-        gstrImageBlue = strAppFolder & "\Images\Blue.bmp"
+        gstrImageGreen = strAppFolder & "/Images/Green.bmp"
+        gstrImageRed = strAppFolder & "/Images/Red.bmp"
+        gstrImageBlue = strAppFolder & "/Images/Blue.bmp"
 
         'Populate labels
         PopulateLabel()
@@ -163,7 +163,63 @@ Partial Public Class frmRotationSetup
 
     End Sub
 
-    Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkEnableColumn0_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkEnableColumn0.CheckedChanged
+        If Me.chkEnableColumn0.Checked = True Then
+            Me.Column0.Enabled = True
+            Me.Column0.Visible = True
+        Else
+            Me.Column0.Enabled = False
+            Me.Column0.Visible = False
+        End If
+        ' CStr(Checked) stores "True" or "False", the form Load reads back with CBool.
+        clspConfigurations.Update("RotationEnableColumn0", CStr(Me.chkEnableColumn0.Checked), "Enable column 0 rotation screen")
+    End Sub
+
+    Private Sub chkEnableColumn1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkEnableColumn1.CheckedChanged
+        If Me.chkEnableColumn1.Checked = True Then
+            Me.Column1.Enabled = True
+            Me.Column1.Visible = True
+        Else
+            Me.Column1.Enabled = False
+            Me.Column1.Visible = False
+        End If
+        clspConfigurations.Update("RotationEnableColumn1", CStr(Me.chkEnableColumn1.Checked), "Enable column 1 rotation screen")
+    End Sub
+
+    Private Sub chkEnableColumn2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkEnableColumn2.CheckedChanged
+        If Me.chkEnableColumn2.Checked = True Then
+            Me.Column2.Enabled = True
+            Me.Column2.Visible = True
+        Else
+            Me.Column2.Enabled = False
+            Me.Column2.Visible = False
+        End If
+        clspConfigurations.Update("RotationEnableColumn2", CStr(Me.chkEnableColumn2.Checked), "Enable column 2 rotation screen")
+    End Sub
+
+    Private Sub chkEnableColumn3_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkEnableColumn3.CheckedChanged
+        If Me.chkEnableColumn3.Checked = True Then
+            Me.Column3.Enabled = True
+            Me.Column3.Visible = True
+        Else
+            Me.Column3.Enabled = False
+            Me.Column3.Visible = False
+        End If
+        clspConfigurations.Update("RotationEnableColumn3", CStr(Me.chkEnableColumn3.Checked), "Enable column 3 rotation screen")
+    End Sub
+
+    Private Sub chkEnableColumn4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkEnableColumn4.CheckedChanged
+        If Me.chkEnableColumn4.Checked = True Then
+            Me.Column4.Enabled = True
+            Me.Column4.Visible = True
+        Else
+            Me.Column4.Enabled = False
+            Me.Column4.Visible = False
+        End If
+        clspConfigurations.Update("RotationEnableColumn4", CStr(Me.chkEnableColumn4.Checked), "Enable column 4 rotation screen")
+    End Sub
+
+    Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
         RefreshPictures()
     End Sub
 

@@ -708,6 +708,48 @@ Partial Public Class frmRotationSetup
         End Try
     End Sub
 
+    Private Sub picPlayer105_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer105.MouseMove
+        Try
+            If picPlayer105.Image Is Nothing = False Then
+                If m_MouseIsDown Then
+                    picPlayer105.DoDragDrop(picPlayer105.Image, DragDropEffects.Copy Or DragDropEffects.Move)
+                End If
+            End If
+            m_MouseIsDown = False
+        Catch ex As Exception
+            MessageBox.Show("picPlayer105_MouseMove -" & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub picPlayer105_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer105.DragEnter
+        Try
+            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+                If e.KeyState = 9 Then
+                    e.Effect = DragDropEffects.Copy
+                Else
+                    e.Effect = DragDropEffects.Move
+                End If
+            Else
+                e.Effect = DragDropEffects.None
+            End If
+        Catch ex As Exception
+            MessageBox.Show("picPlayer105_DragEnter -" & ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub picPlayer105_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer105.DragDrop
+        Try
+            ' Check for the control button 
+            If e.KeyState <> 8 Then
+                Dim FromLocation() As String = Split(strFromLocation, ",")
+                UpdateLocation(FromLocation(0), FromLocation(1), 7, 1)
+            End If
+        Catch ex As Exception
+            MessageBox.Show("picPlayer105_DragDrop -" & ex.Message)
+        End Try
+    End Sub
+
 #End Region
 #End Region
 #End Region

@@ -1,0 +1,47 @@
+''' <summary>
+''' Rotation Setup: the squad column filled from the players, tiles moved between slots, and the
+''' play call combo.
+''' </summary>
+Public Class RotationSetupTests
+
+    Public Sub New()
+        UseTestDatabase()
+    End Sub
+
+    Private Shared Function PlayerAt(ByVal intRow As Integer, ByVal intColumn As Integer) As Object
+        Return Scalar("SELECT PlayerID FROM pRotationSetup WHERE RotationSetupQuarter = 1 AND RotationSetupRow = @Row AND RotationSetupColumn = @Column",
+                      New SqlParameter("@Row", intRow), New SqlParameter("@Column", intColumn))
+    End Function
+
+    <Fact>
+    Public Sub Load_FillsTheSquadAndUpdateLocationMovesATile()
+        Dim guidFirst As Guid = AddPlayer(gguidHomeTeamID, 3, "Three", "Red")
+        AddPlayer(gguidHomeTeamID, 5, "Five")
+        Using frm As New frmRotationSetup(Nothing, 1, False)
+            frm.Show()
+            Assert.Equal(guidFirst, PlayerAt(1, 99))
+            Assert.NotNull(frm.picTeamPlayer01.Image)
+            Assert.NotNull(frm.picTeamPlayer02.Image)
+            Assert.Null(frm.picTeamPlayer03.Image)
+            Assert.Equal("1", clspConfigurations.GetValue("Quarter"))
+
+            CallPrivate(frm, "UpdateLocation", 1, 99, 3, 1)
+            Assert.Equal(guidFirst, PlayerAt(3, 1))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PlayCall_BindingChangesNothingAndAPickSetsTheCurrentPlay()
+        clspPlayCall.Insert("Attack", True)
+        clspPlayCall.Insert("Defend", True)
+        Dim guidDefend As Guid = CType(Scalar("SELECT PlayCallID FROM pPlayCall WHERE PlayCallDescription = 'Defend'"), Guid)
+        Using frm As New frmRotationSetup(Nothing, 1, False)
+            frm.Show()
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM pJournal")))
+            frm.cmbPlayCall.Value = guidDefend
+            Assert.Equal(guidDefend, clspPlayCall.GetCurrentPlayID)
+            Assert.Equal(guidDefend, Scalar("SELECT PlayCallID FROM pJournal"))
+        End Using
+    End Sub
+
+End Class

@@ -67,3 +67,28 @@ Module TestSupport
     End Function
 
 End Module
+
+''' <summary>
+''' Closes the message boxes a screen shows while it is watched, and counts them, so that a
+''' refusal can be asserted instead of waiting for a click.
+''' </summary>
+Public Class MessageBoxWatcher
+    Implements IDisposable
+
+    Public Property Count As Integer
+    Private WithEvents tmrWatch As New Timer With {.Interval = 100, .Enabled = True}
+
+    Private Sub tmrWatch_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrWatch.Tick
+        For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If frm.GetType().Name.Contains("MessageBox") Then
+                Count += 1
+                frm.Close()
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        tmrWatch.Dispose()
+    End Sub
+
+End Class

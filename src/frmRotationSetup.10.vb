@@ -82,6 +82,7 @@ Partial Public Class frmRotationSetup
                 If m_MouseIsDown Then
                     ' DoDragDrop blocks until the drop ends, so the target's DragDrop runs before
                     ' the flag is cleared below.
+                    m_MouseIsDown = False
                     picPlayer308.DoDragDrop(picPlayer308.Image, DragDropEffects.Move Or DragDropEffects.Copy)
                 End If
 
@@ -99,7 +100,7 @@ Partial Public Class frmRotationSetup
         Try
             ' Drags from these slots carry the PictureBox image, which is offered in Bitmap
             ' format. Any other data shows no drop effect.
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
 
                 ' KeyState 9 is exactly the left button (1) plus Ctrl (8). Ctrl with Shift, or any
                 ' other mix, falls through to Move.
@@ -222,6 +223,7 @@ Partial Public Class frmRotationSetup
 
                 'DO IT!
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer309.DoDragDrop(picPlayer309.Image, DragDropEffects.Move Or DragDropEffects.Copy)
                 End If
 
@@ -235,7 +237,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer309_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer309.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
 
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
@@ -343,6 +345,7 @@ Partial Public Class frmRotationSetup
 
                 'DO IT!
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer310.DoDragDrop(picPlayer310.Image, DragDropEffects.Move Or DragDropEffects.Copy)
                 End If
 
@@ -356,7 +359,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer310_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer310.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
 
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
@@ -464,6 +467,7 @@ Partial Public Class frmRotationSetup
 
                 'DO IT!
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer311.DoDragDrop(picPlayer311.Image, DragDropEffects.Move Or DragDropEffects.Copy)
                 End If
 
@@ -477,7 +481,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer311_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer311.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
 
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
@@ -586,6 +590,7 @@ Partial Public Class frmRotationSetup
 
                 'DO IT!
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer312.DoDragDrop(picPlayer312.Image, DragDropEffects.Move Or DragDropEffects.Copy)
                 End If
 
@@ -599,7 +604,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer312_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer312.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
 
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
@@ -694,6 +699,7 @@ Partial Public Class frmRotationSetup
                 If m_MouseIsDown Then
                     ' Same drag start rules as slot 10,3. The bench slot has no MouseUp handler,
                     ' so it never takes part in a double-click move.
+                    m_MouseIsDown = False
                     picBench401.DoDragDrop(picBench401.Image, DragDropEffects.Move Or DragDropEffects.Copy)
                 End If
 
@@ -707,7 +713,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picBench401_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picBench401.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
 
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
@@ -813,6 +819,7 @@ Partial Public Class frmRotationSetup
                 'DO IT!
                 If m_MouseIsDown Then
                     ' Same drag start and flag rules as slot 10,3.
+                    m_MouseIsDown = False
                     picNext401.DoDragDrop(picNext401.Image, DragDropEffects.Move Or DragDropEffects.Copy)
                 End If
 
@@ -826,7 +833,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picNext401_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picNext401.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
 
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
@@ -931,6 +938,7 @@ Partial Public Class frmRotationSetup
                 'DO IT!
                 If m_MouseIsDown Then
                     ' Same drag start and flag rules as slot 10,3.
+                    m_MouseIsDown = False
                     picPlayer401.DoDragDrop(picPlayer401.Image, DragDropEffects.Move Or DragDropEffects.Copy)
                 End If
 
@@ -944,7 +952,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer401_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer401.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
 
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy

@@ -96,6 +96,7 @@ Partial Public Class frmRotationSetup
                     ' DoDragDrop does not return until the drop completes or is cancelled. When
                     ' the target is on this form, its DragDrop handler runs inside this call and
                     ' reads strFromLocation as MouseDown left it.
+                    m_MouseIsDown = False
                     picPlayer402.DoDragDrop(picPlayer402.Image, DragDropEffects.Move Or DragDropEffects.Copy)
                 End If
             End If
@@ -115,7 +116,7 @@ Partial Public Class frmRotationSetup
         Try
             ' Only data offered as a bitmap is accepted. Setting None shows the no-drop cursor,
             ' and this picture's DragDrop is not raised.
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 ' While dragging, KeyState 9 is the left button (1) plus Ctrl (8). Any other
                 ' combination gets Move, including a right-button drag with Ctrl (2 + 8 = 10) or
                 ' Ctrl with Shift (13). The value must stay in step with the 8 tested in DragDrop.
@@ -220,6 +221,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer403.Image IsNot Nothing Then
                 If m_MouseIsDown = True Then
+                    m_MouseIsDown = False
                     picPlayer403.DoDragDrop(picPlayer403.Image, DragDropEffects.Move Or DragDropEffects.Copy)
                 End If
             End If
@@ -234,7 +236,7 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer403_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer403.DragEnter
 
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -326,6 +328,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer404.Image IsNot Nothing Then
                 If m_MouseIsDown = True Then
+                    m_MouseIsDown = False
                     picPlayer404.DoDragDrop(picPlayer404.Image, DragDropEffects.Move Or DragDropEffects.Copy)
                 End If
             End If
@@ -340,7 +343,7 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer404_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer404.DragEnter
 
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -432,6 +435,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer405.Image IsNot Nothing Then
                 If m_MouseIsDown = True Then
+                    m_MouseIsDown = False
                     picPlayer405.DoDragDrop(picPlayer405.Image, DragDropEffects.Move Or DragDropEffects.Copy)
                 End If
             End If
@@ -446,7 +450,7 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer405_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer405.DragEnter
 
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -538,6 +542,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer406.Image IsNot Nothing Then
                 If m_MouseIsDown = True Then
+                    m_MouseIsDown = False
                     picPlayer406.DoDragDrop(picPlayer406.Image, DragDropEffects.Move Or DragDropEffects.Copy)
                 End If
             End If
@@ -552,7 +557,7 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer406_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer406.DragEnter
 
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -644,6 +649,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer407.Image IsNot Nothing Then
                 If m_MouseIsDown = True Then
+                    m_MouseIsDown = False
                     picPlayer407.DoDragDrop(picPlayer407.Image, DragDropEffects.Move Or DragDropEffects.Copy)
                 End If
             End If
@@ -658,7 +664,7 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer407_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer407.DragEnter
 
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -751,6 +757,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer408.Image IsNot Nothing Then
                 If m_MouseIsDown = True Then
+                    m_MouseIsDown = False
                     picPlayer408.DoDragDrop(picPlayer408.Image, DragDropEffects.Move Or DragDropEffects.Copy)
                 End If
             End If
@@ -765,7 +772,7 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer408_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer408.DragEnter
 
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -860,6 +867,7 @@ Partial Public Class frmRotationSetup
                 If m_MouseIsDown = True Then
                     ' After a drag from this slot, any picture that accepted it moves the player
                     ' from "11,4" to its own slot.
+                    m_MouseIsDown = False
                     picPlayer409.DoDragDrop(picPlayer409.Image, DragDropEffects.Move Or DragDropEffects.Copy)
                 End If
             End If
@@ -874,7 +882,7 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer409_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer409.DragEnter
 
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -966,6 +974,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer410.Image IsNot Nothing Then
                 If m_MouseIsDown = True Then
+                    m_MouseIsDown = False
                     picPlayer410.DoDragDrop(picPlayer410.Image, DragDropEffects.Move Or DragDropEffects.Copy)
                 End If
             End If
@@ -980,7 +989,7 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer410_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer410.DragEnter
 
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -1072,6 +1081,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer411.Image IsNot Nothing Then
                 If m_MouseIsDown = True Then
+                    m_MouseIsDown = False
                     picPlayer411.DoDragDrop(picPlayer411.Image, DragDropEffects.Move Or DragDropEffects.Copy)
                 End If
             End If
@@ -1086,7 +1096,7 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer411_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer411.DragEnter
 
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -1178,6 +1188,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer412.Image IsNot Nothing Then
                 If m_MouseIsDown = True Then
+                    m_MouseIsDown = False
                     picPlayer412.DoDragDrop(picPlayer412.Image, DragDropEffects.Move Or DragDropEffects.Copy)
                 End If
             End If
@@ -1192,7 +1203,7 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer412_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer412.DragEnter
 
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else

@@ -27,6 +27,7 @@ Partial Public Class frmRotationSetup
         Try
             If Me.picTeamPlayer013.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picTeamPlayer013.DoDragDrop(Me.picTeamPlayer013.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -62,6 +63,7 @@ Partial Public Class frmRotationSetup
         Try
             If Me.picTeamPlayer014.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picTeamPlayer014.DoDragDrop(Me.picTeamPlayer014.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -97,6 +99,7 @@ Partial Public Class frmRotationSetup
         Try
             If Me.picTeamPlayer015.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picTeamPlayer015.DoDragDrop(Me.picTeamPlayer015.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -132,6 +135,7 @@ Partial Public Class frmRotationSetup
         Try
             If Me.picTeamPlayer016.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picTeamPlayer016.DoDragDrop(Me.picTeamPlayer016.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -167,6 +171,7 @@ Partial Public Class frmRotationSetup
         Try
             If Me.picTeamPlayer017.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picTeamPlayer017.DoDragDrop(Me.picTeamPlayer017.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -202,6 +207,7 @@ Partial Public Class frmRotationSetup
         Try
             If Me.picTeamPlayer018.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picTeamPlayer018.DoDragDrop(Me.picTeamPlayer018.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -237,6 +243,7 @@ Partial Public Class frmRotationSetup
         Try
             If Me.picTeamPlayer019.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picTeamPlayer019.DoDragDrop(Me.picTeamPlayer019.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -272,6 +279,7 @@ Partial Public Class frmRotationSetup
         Try
             If Me.picTeamPlayer020.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picTeamPlayer020.DoDragDrop(Me.picTeamPlayer020.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -307,6 +315,7 @@ Partial Public Class frmRotationSetup
         Try
             If picTeamPlayer021.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picTeamPlayer021.DoDragDrop(picTeamPlayer021.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -318,7 +327,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picTeamPlayer021_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picTeamPlayer021.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -361,6 +370,7 @@ Partial Public Class frmRotationSetup
         Try
             If picTeamPlayer022.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picTeamPlayer022.DoDragDrop(picTeamPlayer022.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -372,7 +382,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picTeamPlayer022_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picTeamPlayer022.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -415,6 +425,7 @@ Partial Public Class frmRotationSetup
         Try
             If picTeamPlayer023.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picTeamPlayer023.DoDragDrop(picTeamPlayer023.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -426,7 +437,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picTeamPlayer023_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picTeamPlayer023.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -469,6 +480,7 @@ Partial Public Class frmRotationSetup
         Try
             If picTeamPlayer024.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picTeamPlayer024.DoDragDrop(picTeamPlayer024.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -480,7 +492,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picTeamPlayer024_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picTeamPlayer024.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -523,6 +535,7 @@ Partial Public Class frmRotationSetup
         Try
             If picTeamPlayer025.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picTeamPlayer025.DoDragDrop(picTeamPlayer025.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -534,7 +547,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picTeamPlayer025_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picTeamPlayer025.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -577,6 +590,7 @@ Partial Public Class frmRotationSetup
         Try
             If picTeamPlayer026.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picTeamPlayer026.DoDragDrop(picTeamPlayer026.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -588,7 +602,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picTeamPlayer026_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picTeamPlayer026.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -631,6 +645,7 @@ Partial Public Class frmRotationSetup
         Try
             If picTeamPlayer027.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picTeamPlayer027.DoDragDrop(picTeamPlayer027.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -642,7 +657,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picTeamPlayer027_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picTeamPlayer027.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -685,6 +700,7 @@ Partial Public Class frmRotationSetup
         Try
             If picTeamPlayer028.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picTeamPlayer028.DoDragDrop(picTeamPlayer028.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -696,7 +712,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picTeamPlayer028_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picTeamPlayer028.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -739,6 +755,7 @@ Partial Public Class frmRotationSetup
         Try
             If picTeamPlayer029.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picTeamPlayer029.DoDragDrop(picTeamPlayer029.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -750,7 +767,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picTeamPlayer029_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picTeamPlayer029.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -793,6 +810,7 @@ Partial Public Class frmRotationSetup
         Try
             If picTeamPlayer030.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picTeamPlayer030.DoDragDrop(picTeamPlayer030.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -804,7 +822,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picTeamPlayer030_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picTeamPlayer030.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -847,6 +865,7 @@ Partial Public Class frmRotationSetup
         Try
             If picTeamPlayer031.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picTeamPlayer031.DoDragDrop(picTeamPlayer031.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -858,7 +877,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picTeamPlayer031_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picTeamPlayer031.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -901,6 +920,7 @@ Partial Public Class frmRotationSetup
         Try
             If picTeamPlayer032.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picTeamPlayer032.DoDragDrop(picTeamPlayer032.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -912,7 +932,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picTeamPlayer032_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picTeamPlayer032.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -955,6 +975,7 @@ Partial Public Class frmRotationSetup
         Try
             If picTeamPlayer033.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picTeamPlayer033.DoDragDrop(picTeamPlayer033.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -966,7 +987,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picTeamPlayer033_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picTeamPlayer033.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -1009,6 +1030,7 @@ Partial Public Class frmRotationSetup
         Try
             If picTeamPlayer034.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picTeamPlayer034.DoDragDrop(picTeamPlayer034.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -1020,7 +1042,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picTeamPlayer034_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picTeamPlayer034.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else

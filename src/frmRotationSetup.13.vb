@@ -42,6 +42,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer106.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer106.DoDragDrop(picPlayer106.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -53,7 +54,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer106_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer106.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -121,6 +122,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer107.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer107.DoDragDrop(picPlayer107.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -132,7 +134,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer107_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer107.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -200,6 +202,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer108.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer108.DoDragDrop(picPlayer108.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -211,7 +214,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer108_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer108.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -279,6 +282,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer109.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer109.DoDragDrop(picPlayer109.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -290,7 +294,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer109_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer109.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -358,6 +362,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer110.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer110.DoDragDrop(picPlayer110.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -369,7 +374,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer110_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer110.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -437,6 +442,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer111.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer111.DoDragDrop(picPlayer111.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -448,7 +454,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer111_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer111.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -516,6 +522,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer112.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer112.DoDragDrop(picPlayer112.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -527,7 +534,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer112_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer112.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -581,6 +588,7 @@ Partial Public Class frmRotationSetup
         Try
             If picBench201.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picBench201.DoDragDrop(picBench201.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -592,7 +600,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picBench201_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picBench201.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -662,6 +670,7 @@ Partial Public Class frmRotationSetup
         Try
             If picNext201.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picNext201.DoDragDrop(picNext201.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -673,7 +682,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picNext201_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picNext201.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -741,6 +750,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer201.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer201.DoDragDrop(picPlayer201.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -752,7 +762,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer201_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer201.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -820,6 +830,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer202.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer202.DoDragDrop(picPlayer202.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -831,7 +842,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer202_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer202.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -899,6 +910,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer203.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer203.DoDragDrop(picPlayer203.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -910,7 +922,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer203_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer203.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -978,6 +990,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer204.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer204.DoDragDrop(picPlayer204.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -989,7 +1002,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer204_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer204.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -1057,6 +1070,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer205.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer205.DoDragDrop(picPlayer205.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -1068,7 +1082,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer205_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer205.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -1136,6 +1150,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer206.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer206.DoDragDrop(picPlayer206.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -1147,7 +1162,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer206_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer206.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -1215,6 +1230,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer207.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer207.DoDragDrop(picPlayer207.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -1226,7 +1242,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer207_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer207.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -1294,6 +1310,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer208.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer208.DoDragDrop(picPlayer208.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -1305,7 +1322,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer208_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer208.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -1373,6 +1390,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer209.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer209.DoDragDrop(picPlayer209.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -1384,7 +1402,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer209_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer209.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -1452,6 +1470,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer210.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer210.DoDragDrop(picPlayer210.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -1463,7 +1482,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer210_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer210.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -1531,6 +1550,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer211.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer211.DoDragDrop(picPlayer211.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -1542,7 +1562,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer211_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer211.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -1610,6 +1630,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer212.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer212.DoDragDrop(picPlayer212.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -1621,7 +1642,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer212_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer212.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -1698,6 +1719,7 @@ Partial Public Class frmRotationSetup
 
                 'DO IT!
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picBench301.DoDragDrop(picBench301.Image, DragDropEffects.Move Or DragDropEffects.Copy)
                 End If
 
@@ -1711,7 +1733,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picBench301_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picBench301.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
 
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
@@ -1812,6 +1834,7 @@ Partial Public Class frmRotationSetup
 
                 'DO IT!
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer307.DoDragDrop(picPlayer307.Image, DragDropEffects.Move Or DragDropEffects.Copy)
                 End If
 
@@ -1825,7 +1848,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer307_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer307.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
 
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy

@@ -245,7 +245,10 @@ Partial Public Class frmRotationSetup
             If Me.picTeamPlayer01.Image IsNot Nothing Then
                 If m_MouseIsDown Then
                     ' DoDragDrop blocks until the drop ends, so the target's DragDrop handler, and
-                    ' with it the database update, runs before the next line.
+                    ' with it the database update, runs before the next line. The flag is cleared
+                    ' first because Mono's drag loop passes MouseMove on to this box, which would
+                    ' otherwise start a second drag inside the first.
+                    m_MouseIsDown = False
                     Me.picTeamPlayer01.DoDragDrop(Me.picTeamPlayer01.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -291,6 +294,7 @@ Partial Public Class frmRotationSetup
         Try
             If Me.picTeamPlayer02.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picTeamPlayer02.DoDragDrop(Me.picTeamPlayer02.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -330,6 +334,7 @@ Partial Public Class frmRotationSetup
         Try
             If Me.picTeamPlayer03.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picTeamPlayer03.DoDragDrop(Me.picTeamPlayer03.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -365,6 +370,7 @@ Partial Public Class frmRotationSetup
         Try
             If Me.picTeamPlayer04.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picTeamPlayer04.DoDragDrop(Me.picTeamPlayer04.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -399,6 +405,7 @@ Partial Public Class frmRotationSetup
         Try
             If Me.picTeamPlayer05.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picTeamPlayer05.DoDragDrop(Me.picTeamPlayer05.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -433,6 +440,7 @@ Partial Public Class frmRotationSetup
         Try
             If Me.picTeamPlayer06.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picTeamPlayer06.DoDragDrop(Me.picTeamPlayer06.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -467,6 +475,7 @@ Partial Public Class frmRotationSetup
         Try
             If Me.picTeamPlayer07.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picTeamPlayer07.DoDragDrop(Me.picTeamPlayer07.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -501,6 +510,7 @@ Partial Public Class frmRotationSetup
         Try
             If Me.picTeamPlayer08.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picTeamPlayer08.DoDragDrop(Me.picTeamPlayer08.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -535,6 +545,7 @@ Partial Public Class frmRotationSetup
         Try
             If Me.picTeamPlayer09.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picTeamPlayer09.DoDragDrop(Me.picTeamPlayer09.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -569,6 +580,7 @@ Partial Public Class frmRotationSetup
         Try
             If Me.picTeamPlayer010.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picTeamPlayer010.DoDragDrop(Me.picTeamPlayer010.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -603,6 +615,7 @@ Partial Public Class frmRotationSetup
         Try
             If Me.picTeamPlayer011.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picTeamPlayer011.DoDragDrop(Me.picTeamPlayer011.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -637,6 +650,7 @@ Partial Public Class frmRotationSetup
         Try
             If Me.picTeamPlayer012.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picTeamPlayer012.DoDragDrop(Me.picTeamPlayer012.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If

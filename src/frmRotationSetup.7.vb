@@ -15,6 +15,7 @@ Partial Public Class frmRotationSetup
                 If m_MouseIsDown Then
                     ' DoDragDrop blocks until the drop ends, so the target's DragDrop handler and
                     ' UpdateLocation have already run when the flag is cleared below.
+                    m_MouseIsDown = False
                     picTeamPlayer035.DoDragDrop(picTeamPlayer035.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -31,7 +32,7 @@ Partial Public Class frmRotationSetup
         Try
             ' Only bitmap data is accepted, and drags started here carry the slot's Image. The
             ' move itself is read from strFromLocation, not from this data.
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 ' KeyState 9 is the left button bit (1) plus the Ctrl bit (8), so a Ctrl-drag
                 ' shows the copy cursor. Any other key combination shows a move.
                 If e.KeyState = 9 Then
@@ -91,6 +92,7 @@ Partial Public Class frmRotationSetup
         Try
             If picTeamPlayer036.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picTeamPlayer036.DoDragDrop(picTeamPlayer036.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -102,7 +104,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picTeamPlayer036_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picTeamPlayer036.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -145,6 +147,7 @@ Partial Public Class frmRotationSetup
         Try
             If picTeamPlayer037.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picTeamPlayer037.DoDragDrop(picTeamPlayer037.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -156,7 +159,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picTeamPlayer037_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picTeamPlayer037.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -199,6 +202,7 @@ Partial Public Class frmRotationSetup
         Try
             If picTeamPlayer038.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picTeamPlayer038.DoDragDrop(picTeamPlayer038.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -210,7 +214,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picTeamPlayer038_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picTeamPlayer038.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -283,6 +287,7 @@ Partial Public Class frmRotationSetup
         Try
             If picBench001.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picBench001.DoDragDrop(picBench001.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -294,7 +299,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picBench001_DragEnter(ByVal sender As Object, ByVal e As Windows.Forms.DragEventArgs) Handles picBench001.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -381,6 +386,7 @@ Partial Public Class frmRotationSetup
         Try
             If picNext001.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picNext001.DoDragDrop(picNext001.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -392,7 +398,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picNext001_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picNext001.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -468,6 +474,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer001.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer001.DoDragDrop(picPlayer001.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -479,7 +486,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer001_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer001.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -555,6 +562,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer002.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer002.DoDragDrop(picPlayer002.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -566,7 +574,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer002_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer002.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -643,6 +651,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer003.Image IsNot Nothing Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer003.DoDragDrop(picPlayer003.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -654,7 +663,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer003_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer003.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) = True Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) = True Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else

@@ -88,6 +88,7 @@ Partial Public Class frmRotationSetup
                     ' The dragged data is the picture's Image, and DragEnter on the targets
                     ' accepts only Bitmap data. The source slot travels separately in
                     ' strFromLocation.
+                    m_MouseIsDown = False
                     Me.picPlayer004.DoDragDrop(Me.picPlayer004.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -107,7 +108,7 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer004_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer004.DragEnter
 
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 ' KeyState is a bit set: 1 left button, 4 Shift, 8 Ctrl, 32 Alt. Exactly 9 is left
                 ' button plus Ctrl and nothing else. Adding Shift (13) or Alt (41) falls back to
                 ' Move.
@@ -201,6 +202,7 @@ Partial Public Class frmRotationSetup
         Try
             If Not Me.picPlayer005.Image Is Nothing Then
                 If Me.m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picPlayer005.DoDragDrop(Me.picPlayer005.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -214,7 +216,7 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer005_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer005.DragEnter
 
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -296,6 +298,7 @@ Partial Public Class frmRotationSetup
         Try
             If Not Me.picPlayer006.Image Is Nothing Then
                 If Me.m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picPlayer006.DoDragDrop(Me.picPlayer006.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -309,7 +312,7 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer006_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer006.DragEnter
 
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -388,6 +391,7 @@ Partial Public Class frmRotationSetup
         Try
             If Not Me.picPlayer007.Image Is Nothing Then
                 If Me.m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picPlayer007.DoDragDrop(Me.picPlayer007.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -401,7 +405,7 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer007_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer007.DragEnter
 
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -480,6 +484,7 @@ Partial Public Class frmRotationSetup
         Try
             If Not Me.picPlayer008.Image Is Nothing Then
                 If Me.m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picPlayer008.DoDragDrop(Me.picPlayer008.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -493,7 +498,7 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer008_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer008.DragEnter
 
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -572,6 +577,7 @@ Partial Public Class frmRotationSetup
         Try
             If Not Me.picPlayer009.Image Is Nothing Then
                 If Me.m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picPlayer009.DoDragDrop(Me.picPlayer009.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -585,7 +591,7 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer009_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer009.DragEnter
 
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -664,6 +670,7 @@ Partial Public Class frmRotationSetup
         Try
             If Not Me.picPlayer010.Image Is Nothing Then
                 If Me.m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picPlayer010.DoDragDrop(Me.picPlayer010.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -677,7 +684,7 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer010_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer010.DragEnter
 
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -756,6 +763,7 @@ Partial Public Class frmRotationSetup
         Try
             If Not Me.picPlayer011.Image Is Nothing Then
                 If Me.m_MouseIsDown Then
+                    m_MouseIsDown = False
                     Me.picPlayer011.DoDragDrop(Me.picPlayer011.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If

@@ -9,7 +9,7 @@ Partial Public Class frmRotationSetup
 #Region " 101.Bench "
     Private Sub picPlayer011_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer011.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 ' KeyState is a bit set where 1 is the left button and 8 is Ctrl, so 9 means a
                 ' left-button drag with only Ctrl held. Any other combination, including one with
                 ' Shift or Alt added, shows Move.
@@ -110,6 +110,7 @@ Partial Public Class frmRotationSetup
                 If m_MouseIsDown Then
                     ' DoDragDrop blocks until the drop ends, so the target's DragDrop handler, and
                     ' the UpdateLocation call with it, runs before this call returns.
+                    m_MouseIsDown = False
                     picPlayer012.DoDragDrop(picPlayer012.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -123,7 +124,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer012_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer012.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -187,6 +188,7 @@ Partial Public Class frmRotationSetup
         Try
             If picBench101.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picBench101.DoDragDrop(picBench101.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -198,7 +200,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picBench101_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picBench101.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -283,6 +285,7 @@ Partial Public Class frmRotationSetup
         Try
             If picNext101.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picNext101.DoDragDrop(picNext101.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -294,7 +297,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picNext101_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picNext101.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -370,6 +373,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer101.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer101.DoDragDrop(picPlayer101.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -381,7 +385,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer101_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer101.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -458,6 +462,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer102.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer102.DoDragDrop(picPlayer102.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -469,7 +474,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer102_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer102.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -543,6 +548,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer103.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer103.DoDragDrop(picPlayer103.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -554,7 +560,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer103_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer103.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -627,6 +633,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer104.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer104.DoDragDrop(picPlayer104.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -638,7 +645,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer104_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer104.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else
@@ -712,6 +719,7 @@ Partial Public Class frmRotationSetup
         Try
             If picPlayer105.Image Is Nothing = False Then
                 If m_MouseIsDown Then
+                    m_MouseIsDown = False
                     picPlayer105.DoDragDrop(picPlayer105.Image, DragDropEffects.Copy Or DragDropEffects.Move)
                 End If
             End If
@@ -723,7 +731,7 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer105_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer105.DragEnter
         Try
-            If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+            If e.Data.GetDataPresent(GetType(Bitmap)) Then
                 If e.KeyState = 9 Then
                     e.Effect = DragDropEffects.Copy
                 Else

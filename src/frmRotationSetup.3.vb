@@ -214,7 +214,7 @@ Partial Public Class frmRotationSetup
     End Sub
 
     ''' <summary>
-    ''' Column 99 is loaded before columns 0 to 3.
+    ''' Column 99 is loaded before columns 0 to 4.
     ''' </summary>
     Private Sub RefreshPictures()
         LoadImagesToTempDataBase(99)
@@ -222,6 +222,7 @@ Partial Public Class frmRotationSetup
         LoadImagesToTempDataBase(1)
         LoadImagesToTempDataBase(2)
         LoadImagesToTempDataBase(3)
+        LoadImagesToTempDataBase(4)
     End Sub
 
     ''' <summary>

@@ -16,10 +16,11 @@ Public Class RotationSetupTests
     <Fact>
     Public Sub Load_FillsTheSquadAndUpdateLocationMovesATile()
         Dim guidFirst As Guid = AddPlayer(gguidHomeTeamID, 3, "Three", "Red")
-        AddPlayer(gguidHomeTeamID, 5, "Five")
+        clspRotationSetup.Insert(1, AddPlayer(gguidHomeTeamID, 5, "Five"), 1, 4, "")
         Using frm As New frmRotationSetup(Nothing, 1, False)
             frm.Show()
             Assert.Equal(guidFirst, PlayerAt(1, 99))
+            Assert.NotNull(frm.picBench401.Image)
             Assert.NotNull(frm.picTeamPlayer01.Image)
             Assert.NotNull(frm.picTeamPlayer02.Image)
             Assert.Null(frm.picTeamPlayer03.Image)

@@ -9,20 +9,7 @@ Public Class clspConfigurations
     ''' Key, value and description (in that order) of the rows matching every parameter, by key.
     ''' </summary>
     Public Shared Function GetDataSet(ByVal ParamArray params() As SqlParameter) As DataSet
-        Dim strWhere As String = ""
-        Dim dsData As New DataSet
-        Using scnConn As New SqlConnection(gConnectionString)
-            Dim scdComm As New SqlCommand("", scnConn)
-            For Each p As SqlParameter In params
-                Dim strCol As String = p.ParameterName.TrimStart("@"c)
-                strWhere &= If(scdComm.Parameters.Count = 0, " WHERE ", " AND ") & strCol & " = @" & strCol
-                scdComm.Parameters.AddWithValue("@" & strCol, If(p.Value, DBNull.Value))
-            Next
-            scdComm.CommandText = "SELECT pConfiurationKey, pConfigurtionValue, pConfigurationDescription FROM pConfigurations" & strWhere & " ORDER BY pConfiurationKey"
-            Dim dadData As New SqlDataAdapter(scdComm)
-            dadData.Fill(dsData, "pConfigurations")
-        End Using
-        Return dsData
+        Return GetFiltered("SELECT pConfiurationKey, pConfigurtionValue, pConfigurationDescription FROM pConfigurations", " ORDER BY pConfiurationKey", "pConfigurations", params)
     End Function
 
     ''' <summary>
@@ -65,20 +52,7 @@ Public Class clspConfigurations
     ''' Sets only the columns the parameters name (SET col = @col, ...) on the key's row.
     ''' </summary>
     Public Shared Sub Update(ByVal strKey As String, ByVal ParamArray params() As SqlParameter)
-        If params.Length = 0 Then Exit Sub
-        Using scnConn As New SqlConnection(gConnectionString)
-            Dim scdComm As New SqlCommand("", scnConn)
-            Dim strSet As New List(Of String)
-            For Each p As SqlParameter In params
-                Dim strCol As String = p.ParameterName.TrimStart("@"c)
-                strSet.Add(strCol & " = @" & strCol)
-                scdComm.Parameters.AddWithValue("@" & strCol, If(p.Value, DBNull.Value))
-            Next
-            scdComm.CommandText = "UPDATE pConfigurations SET " & String.Join(", ", strSet) & " WHERE pConfiurationKey = @pConfiurationKey"
-            scdComm.Parameters.AddWithValue("@pConfiurationKey", strKey)
-            scnConn.Open()
-            scdComm.ExecuteNonQuery()
-        End Using
+        UpdateColumns("pConfigurations", "pConfiurationKey", strKey, params)
     End Sub
 
 End Class

@@ -56,20 +56,7 @@ Public Class clspGameDay
     ''' The game day rows matching every parameter (WHERE col = @col AND ...).
     ''' </summary>
     Public Shared Function GetRecord(ByVal ParamArray params() As SqlParameter) As DataSet
-        Dim strSQL As String = "SELECT * FROM pGameDay"
-        Dim dsData As New DataSet
-        Using scnConn As New SqlConnection(gConnectionString)
-            Dim scdComm As New SqlCommand("", scnConn)
-            For Each p As SqlParameter In params
-                Dim strCol As String = p.ParameterName.TrimStart("@"c)
-                strSQL &= If(scdComm.Parameters.Count = 0, " WHERE ", " AND ") & strCol & " = @" & strCol
-                scdComm.Parameters.AddWithValue("@" & strCol, If(p.Value, DBNull.Value))
-            Next
-            scdComm.CommandText = strSQL
-            Dim dadData As New SqlDataAdapter(scdComm)
-            dadData.Fill(dsData, "pGameDay")
-        End Using
-        Return dsData
+        Return GetFiltered("SELECT * FROM pGameDay", "", "pGameDay", params)
     End Function
 
 End Class

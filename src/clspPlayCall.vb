@@ -10,20 +10,7 @@ Public Class clspPlayCall
     ''' play calls matching every parameter, all with none.
     ''' </summary>
     Public Shared Function GetDataSet(ByVal ParamArray params() As SqlParameter) As DataSet
-        Dim strWhere As String = ""
-        Dim dsData As New DataSet
-        Using scnConn As New SqlConnection(gConnectionString)
-            Dim scdComm As New SqlCommand("", scnConn)
-            For Each p As SqlParameter In params
-                Dim strCol As String = p.ParameterName.TrimStart("@"c)
-                strWhere &= If(scdComm.Parameters.Count = 0, " WHERE ", " AND ") & strCol & " = @" & strCol
-                scdComm.Parameters.AddWithValue("@" & strCol, If(p.Value, DBNull.Value))
-            Next
-            scdComm.CommandText = "SELECT PlayCallID, PlayCallDescription, PlayCallIsActive, PlayCallIsCurrent FROM pPlayCall" & strWhere & " ORDER BY PlayCallDescription"
-            Dim dadData As New SqlDataAdapter(scdComm)
-            dadData.Fill(dsData, "pPlayCall")
-        End Using
-        Return dsData
+        Return GetFiltered("SELECT PlayCallID, PlayCallDescription, PlayCallIsActive, PlayCallIsCurrent FROM pPlayCall", " ORDER BY PlayCallDescription", "pPlayCall", params)
     End Function
 
     Public Shared Sub Insert(ByVal strDescription As String, ByVal blnActive As Boolean)

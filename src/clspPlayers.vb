@@ -64,20 +64,7 @@ Public Class clspPlayers
     ''' Sets only the columns the parameters name (SET col = @col, ...) on the player with this ID.
     ''' </summary>
     Public Shared Sub Update(ByVal guidPlayerID As Guid, ByVal ParamArray params() As SqlParameter)
-        If params.Length = 0 Then Exit Sub
-        Using scnConn As New SqlConnection(gConnectionString)
-            Dim scdComm As New SqlCommand("", scnConn)
-            Dim strSet As New List(Of String)
-            For Each p As SqlParameter In params
-                Dim strCol As String = p.ParameterName.TrimStart("@"c)
-                strSet.Add(strCol & " = @" & strCol)
-                scdComm.Parameters.AddWithValue("@" & strCol, If(p.Value, DBNull.Value))
-            Next
-            scdComm.CommandText = "UPDATE pPlayers SET " & String.Join(", ", strSet) & " WHERE PlayerID = @PlayerID"
-            scdComm.Parameters.AddWithValue("@PlayerID", guidPlayerID)
-            scnConn.Open()
-            scdComm.ExecuteNonQuery()
-        End Using
+        UpdateColumns("pPlayers", "PlayerID", guidPlayerID, params)
     End Sub
 
 End Class

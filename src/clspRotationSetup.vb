@@ -120,20 +120,7 @@ Public Class clspRotationSetup
     ''' Sets only the columns the parameters name (SET col = @col, ...).
     ''' </summary>
     Public Shared Sub Update(ByVal guidRotationSetupID As Guid, ByVal ParamArray params() As SqlParameter)
-        If params.Length = 0 Then Exit Sub
-        Using scnConn As New SqlConnection(gConnectionString)
-            Dim scdComm As New SqlCommand("", scnConn)
-            Dim strSet As New List(Of String)
-            For Each p As SqlParameter In params
-                Dim strCol As String = p.ParameterName.TrimStart("@"c)
-                strSet.Add(strCol & " = @" & strCol)
-                scdComm.Parameters.AddWithValue("@" & strCol, If(p.Value, DBNull.Value))
-            Next
-            scdComm.CommandText = "UPDATE pRotationSetup SET " & String.Join(", ", strSet) & " WHERE RotationSetupID = @RotationSetupID"
-            scdComm.Parameters.AddWithValue("@RotationSetupID", guidRotationSetupID)
-            scnConn.Open()
-            scdComm.ExecuteNonQuery()
-        End Using
+        UpdateColumns("pRotationSetup", "RotationSetupID", guidRotationSetupID, params)
     End Sub
 
     ''' <summary>

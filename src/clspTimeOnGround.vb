@@ -9,20 +9,7 @@ Public Class clspTimeOnGround
     ''' Sets only the columns the parameters name (SET col = @col, ...) on the record with this ID.
     ''' </summary>
     Public Shared Sub Update(ByVal guidTimeOnGroundID As Guid, ByVal ParamArray params() As SqlParameter)
-        If params.Length = 0 Then Exit Sub
-        Using scnConn As New SqlConnection(gConnectionString)
-            Dim scdComm As New SqlCommand("", scnConn)
-            Dim strSet As New List(Of String)
-            For Each p As SqlParameter In params
-                Dim strCol As String = p.ParameterName.TrimStart("@"c)
-                strSet.Add(strCol & " = @" & strCol)
-                scdComm.Parameters.AddWithValue("@" & strCol, If(p.Value, DBNull.Value))
-            Next
-            scdComm.CommandText = "UPDATE pTimeOnGround SET " & String.Join(", ", strSet) & " WHERE TimeOnGroundID = @TimeOnGroundID"
-            scdComm.Parameters.AddWithValue("@TimeOnGroundID", guidTimeOnGroundID)
-            scnConn.Open()
-            scdComm.ExecuteNonQuery()
-        End Using
+        UpdateColumns("pTimeOnGround", "TimeOnGroundID", guidTimeOnGroundID, params)
     End Sub
 
     ''' <summary>

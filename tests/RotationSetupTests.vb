@@ -25,10 +25,29 @@ Public Class RotationSetupTests
             Assert.NotNull(frm.picTeamPlayer02.Image)
             Assert.Null(frm.picTeamPlayer03.Image)
             Assert.Equal("1", clspConfigurations.GetValue("Quarter"))
+            Dim dsLabels As DataSet = clspConfigurations.GetDataSet(New SqlParameter("@pConfigurationDescription", "Rotation Label"))
+            Assert.Equal(dsLabels.Tables(0).Rows(13)("pConfigurtionValue"), frm.lbl14.Text)
 
             CallPrivate(frm, "UpdateLocation", 1, 99, 3, 1)
             Assert.Equal(guidFirst, PlayerAt(3, 1))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub PlayerNote_SavesAndClearsTheNoteOfTheTile()
+        clspRotationSetup.Insert(1, AddPlayer(gguidHomeTeamID, 4, "Four"), 3, 1, "")
+        Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(1, 3, 1)
+        Using frm As New frmPlayerNote(guidID)
+            frm.Show()
+            frm.txtNote.Text = "Rest after five minutes"
+            frm.SaveToolStripMenuItem.PerformClick()
+        End Using
+        Using frm As New frmPlayerNote(guidID)
+            frm.Show()
+            Assert.Equal("Rest after five minutes", frm.txtNote.Text)
+            frm.ClearNoteCloseToolStripMenuItem.PerformClick()
+        End Using
+        Assert.Equal("", clspRotationSetup.GetRecord(guidID).Tables(0).Rows(0)("RotationNote"))
     End Sub
 
     <Fact>

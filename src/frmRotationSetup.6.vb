@@ -163,6 +163,21 @@ Partial Public Class frmRotationSetup
 
     End Sub
 
+    Private Sub HidePlayersListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HidePlayersListToolStripMenuItem.Click
+
+        ' The caption doubles as the toggle state, as Load sets it for view and edit mode.
+        If HidePlayersListToolStripMenuItem.Text = "Show Players List" Then
+            Me.HidePlayersListToolStripMenuItem.Text = "Hide Players List"
+            Me.SplitContainer1.Panel1Collapsed = False
+            System.Windows.Forms.Application.DoEvents()
+        Else
+            Me.HidePlayersListToolStripMenuItem.Text = "Show Players List"
+            Me.SplitContainer1.Panel1Collapsed = True
+            System.Windows.Forms.Application.DoEvents()
+        End If
+
+    End Sub
+
     Private Sub chkEnableColumn0_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkEnableColumn0.CheckedChanged
         If Me.chkEnableColumn0.Checked = True Then
             Me.Column0.Enabled = True

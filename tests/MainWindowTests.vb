@@ -47,6 +47,8 @@ Public Class MainWindowTests
             frmSetup = CType(frm.SplitContainer1.Panel2.Controls(0), frmRotationSetup)
             Assert.Equal("Q 2 Vs ", frmSetup.lblQuarter.Text)
             Assert.True(frmSetup.SplitContainer1.Panel1Collapsed)
+            frmSetup.HidePlayersListToolStripMenuItem.PerformClick()
+            Assert.False(frmSetup.SplitContainer1.Panel1Collapsed)
             ClickMenu(frm, "Administration", "1")
             Assert.IsType(Of frmAdministration)(frm.SplitContainer1.Panel2.Controls(0))
             Assert.Single(frm.SplitContainer1.Panel2.Controls)

@@ -20,7 +20,7 @@ Public Class frmClubSetup
             m_guidClubID = ds.Tables(0).Rows(0)("ClubID")
             lblClubName.Text = gstrTeamName
             If Not ds.Tables(0).Rows(0)("ClubLogo") Is DBNull.Value Then
-                picLogo.Image = ImageFromBytes(ds.Tables(0).Rows(0)("ClubLogo"))
+                picLogo.Image = clsHelpers.ByteArrayToBitmap(ds.Tables(0).Rows(0)("ClubLogo"))
             End If
 
             PopulatePlayers()
@@ -28,16 +28,6 @@ Public Class frmClubSetup
             MessageBox.Show("Club Setup - " & ex.Message)
         End Try
     End Sub
-
-    'The image the bytes hold, or Nothing when they hold none
-    Private Function ImageFromBytes(ByVal bytImage As Byte()) As Image
-        Try
-            ' The stream stays open, as GDI+ may read it again while drawing.
-            Return Image.FromStream(New IO.MemoryStream(bytImage))
-        Catch ex As Exception
-            Return Nothing
-        End Try
-    End Function
 
     Private Sub btnLoadLogo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadLogo.Click
         Using ofd As New OpenFileDialog
@@ -47,7 +37,7 @@ Public Class frmClubSetup
 
             Dim bytLogo As Byte() = clsImages.ReadImageToByteArray(ofd.FileName)
             If bytLogo Is Nothing Then Exit Sub
-            Dim imgLogo As Image = ImageFromBytes(bytLogo)
+            Dim imgLogo As Image = clsHelpers.ByteArrayToBitmap(bytLogo)
             If imgLogo Is Nothing Then
                 MessageBox.Show("The file is not an image.", "Club Setup", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Sub

@@ -89,6 +89,8 @@ Public Class frmGameDaySetup
             Me.LoadImageLogoOppo(cmbClubs.Value)
             Me.PopulateOppoPlayers(False)
             Me.PopulateOppoSelectedPlayers(False)
+            Call Me.CountSelectedOppoPlayers()
+            Call Me.CountDeselectedOppoPlayers()
         Catch ex As Exception
 
         End Try
@@ -754,6 +756,7 @@ Public Class frmGameDaySetup
 
         ' Opposition Team
         CountSelectedOppoPlayers()
+        CountDeselectedOppoPlayers()
     End Sub
 
     Private Sub dtGameDay_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtGameDay.ValueChanged

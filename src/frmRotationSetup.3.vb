@@ -150,13 +150,14 @@ Partial Public Class frmRotationSetup
                 ' It runs only when no duplicate row was found.
                 strSQL = "SELECT PlayerID, COUNT(*) AS PlayerCount " & _
                          "FROM pRotationSetup " & _
-                         "WHERE(RotationSetupQuarter = 1) And (RotationSetupColumn = 99) " & _
+                         "WHERE(RotationSetupQuarter = @Quarter) And (RotationSetupColumn = 99) " & _
                          "GROUP BY PlayerID " & _
                          "HAVING (COUNT(*) > 1) " & _
                          "ORDER BY PlayerID"
 
                 Using SQLConnect As New SqlConnection(gConnectionString)
                     Dim command As SqlCommand = New SqlCommand(strSQL, SQLConnect)
+                    command.Parameters.AddWithValue("@Quarter", intQuarter)
                     SQLConnect.Open()
 
                     Dim theReader As SqlDataReader = Nothing
@@ -183,13 +184,14 @@ Partial Public Class frmRotationSetup
             ' This deletes every matching column-99 row, not just the duplicates. ReloadSquad
             ' loads column 99 again straight after.
             strSQL = "DELETE FROM pRotationSetup " & _
-                     "WHERE(RotationSetupQuarter = 1) And (RotationSetupColumn = 99)"
+                     "WHERE(RotationSetupQuarter = @Quarter) And (RotationSetupColumn = 99)"
 
             Using SQLConnect As New SqlConnection(gConnectionString)
 
                 SQLConnect.Open()
 
                 Using command As SqlCommand = New SqlCommand(strSQL, SQLConnect)
+                    command.Parameters.AddWithValue("@Quarter", intQuarter)
                     command.ExecuteNonQuery()
                 End Using
 

@@ -58,4 +58,28 @@ Public Class GameDaySetupTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub OppositionCount_MatchesTheSelectedRowsAtLoadAndAfterAClubChange()
+        Dim guidRivers As Guid = AddClub("Rivers")
+        AddPlayer(guidRivers, 7, "Away Seven")
+        AddPlayer(guidRivers, 9, "Away Nine")
+        Dim guidLakes As Guid = AddClub("Lakes")
+        AddPlayer(guidLakes, 3, "Lakes Three")
+        Using frm As New frmGameDaySetup
+            frm.Show()
+            Assert.Equal("Players : 0", frm.lblOppoSelected.Text)
+            frm.cmbClubs.Value = guidRivers
+            frm.btnOppoSquadSelect.PerformClick()
+            frm.btnOppoSelect.PerformClick()
+            Assert.Equal("Players : 2", frm.lblOppoSelected.Text)
+            frm.cmbClubs.Value = guidLakes
+            Assert.Equal("Players : 0", frm.lblOppoSelected.Text)
+        End Using
+        Using frm As New frmGameDaySetup
+            frm.Show()
+            Assert.Equal(guidRivers, frm.cmbClubs.Value)
+            Assert.Equal("Players : 2", frm.lblOppoSelected.Text)
+        End Using
+    End Sub
+
 End Class

@@ -1,6 +1,7 @@
 ''' <summary>
 ''' Rotation Setup's tiles under the mouse: a squad player dragged onto a column 2 tile, a column 2
-''' player double-clicked to the next-up slot, and a column 2 player dragged back to the squad.
+''' player double-clicked to the next-up slot, a column 2 player dragged back to the squad, and in Q2
+''' a player dragged out of the squad and back again and again.
 ''' The events are raised on the tiles themselves, so the handlers their Handles clauses name run.
 ''' </summary>
 Public Class RotationTileTests
@@ -9,17 +10,17 @@ Public Class RotationTileTests
         UseTestDatabase()
     End Sub
 
-    Private Shared Function PlayerAt(ByVal intRow As Integer, ByVal intColumn As Integer) As Object
-        Return Scalar("SELECT PlayerID FROM pRotationSetup WHERE RotationSetupQuarter = 1 AND RotationSetupRow = @Row AND RotationSetupColumn = @Column",
-                      New SqlParameter("@Row", intRow), New SqlParameter("@Column", intColumn))
+    Private Shared Function PlayerAt(ByVal intRow As Integer, ByVal intColumn As Integer, Optional ByVal intQuarter As Integer = 1) As Object
+        Return Scalar("SELECT PlayerID FROM pRotationSetup WHERE RotationSetupQuarter = @Quarter AND RotationSetupRow = @Row AND RotationSetupColumn = @Column",
+                      New SqlParameter("@Quarter", intQuarter), New SqlParameter("@Row", intRow), New SqlParameter("@Column", intColumn))
     End Function
 
-    ''' <summary>Adds home players numbered 1 to intSquad and puts the first intColumn2 of them in rows 1 and on of column 2.</summary>
-    Private Shared Function AddPlayers(ByVal intSquad As Integer, ByVal intColumn2 As Integer) As List(Of Guid)
+    ''' <summary>Adds home players numbered 1 to intSquad and puts the first intColumn2 of them in rows 1 and on of column 2 of the quarter.</summary>
+    Private Shared Function AddPlayers(ByVal intSquad As Integer, ByVal intColumn2 As Integer, Optional ByVal intQuarter As Integer = 1) As List(Of Guid)
         Dim lstPlayers As New List(Of Guid)
         For intNumber As Integer = 1 To intSquad
             lstPlayers.Add(AddPlayer(gguidHomeTeamID, intNumber, "P" & intNumber))
-            If intNumber <= intColumn2 Then clspRotationSetup.Insert(1, lstPlayers.Last, intNumber, 2, "")
+            If intNumber <= intColumn2 Then clspRotationSetup.Insert(intQuarter, lstPlayers.Last, intNumber, 2, "")
         Next
         Return lstPlayers
     End Function
@@ -111,6 +112,23 @@ Public Class RotationTileTests
             Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM pRotationSetup WHERE PlayerID = @ID AND RotationSetupColumn = 99", New SqlParameter("@ID", lstPlayers(4)))))
             Assert.NotNull(frm.picPlayer202.Image)
             Assert.Null(frm.picPlayer203.Image)
+            Assert.Equal(0, watcher.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Drag_InQ2ToTheSquadAndOutAgainTwice_LandsInTheFieldEachTime()
+        Dim lstPlayers As List(Of Guid) = AddPlayers(8, 4, 2)
+        Using watcher As New MessageBoxWatcher, frm As New frmRotationSetup(Nothing, 2, False)
+            frm.Show()
+            For intTime As Integer = 1 To 3
+                Drag(frm, "picTeamPlayer05", "picPlayer203")
+                WaitForReload(frm)
+                Assert.Equal(lstPlayers(4), PlayerAt(5, 2, 2))
+                Drag(frm, "picPlayer203", "picTeamPlayer030")
+                WaitForReload(frm)
+                Assert.Null(PlayerAt(5, 2, 2))
+            Next
             Assert.Equal(0, watcher.Count)
         End Using
     End Sub

@@ -145,23 +145,33 @@ Partial Public Class frmRotationGameDay
 
         Try
 
-            ' The setup screen writes "Synch" = 22 when it opens a quarter and the column it
-            ' reloaded (0 to 4, 99 the squad) after a change. -1, which the setup screen never
-            ' writes, goes back before the reload, so each change reloads once and a change made
-            ' during the reload is kept for the next tick.
-            intSynch = CInt(clspConfigurations.GetValue("Synch"))
+            ' The first tick loads the quarter the viewer was opened with, or else the one the
+            ' setup screen last opened, at once and without taking "Synch".
+            If blnRestart Then
+                blnRestart = False
+                If intQuarter = 0 Then intQuarter = CInt(clspConfigurations.GetValue("Quarter"))
+                LoadImagesToTempDataBase(99)
+                RefreshPictures()
+                lblQuarter.Text = "Q " & intQuarter & " Vs " & strOppoTeam
+            Else
+                ' The setup screen writes "Synch" = 22 when it opens a quarter and the column it
+                ' reloaded (0 to 4, 99 the squad) after a change. -1, which the setup screen never
+                ' writes, goes back before the reload, so each change reloads once and a change
+                ' made during the reload is kept for the next tick.
+                intSynch = CInt(clspConfigurations.GetValue("Synch"))
 
-            Select Case intSynch
-                Case 22
-                    clspConfigurations.Update("Synch", "-1", "Synch bit")
-                    intQuarter = CInt(clspConfigurations.GetValue("Quarter"))
-                    LoadImagesToTempDataBase(99)
-                    RefreshPictures()
-                    lblQuarter.Text = "Q " & intQuarter & " Vs " & strOppoTeam
-                Case 0 To 4, 99
-                    clspConfigurations.Update("Synch", "-1", "Synch bit")
-                    LoadImagesToTempDataBase(intSynch)
-            End Select
+                Select Case intSynch
+                    Case 22
+                        clspConfigurations.Update("Synch", "-1", "Synch bit")
+                        intQuarter = CInt(clspConfigurations.GetValue("Quarter"))
+                        LoadImagesToTempDataBase(99)
+                        RefreshPictures()
+                        lblQuarter.Text = "Q " & intQuarter & " Vs " & strOppoTeam
+                    Case 0 To 4, 99
+                        clspConfigurations.Update("Synch", "-1", "Synch bit")
+                        LoadImagesToTempDataBase(intSynch)
+                End Select
+            End If
 
         Catch ex As Exception
 

@@ -540,11 +540,12 @@ Partial Public Class frmRotationGameDay
 
     Private Sub AdminToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdminToolStripMenuItem.Click
 
-        ' The mirror of frmParent's Viewer item: the mode is saved and gblnRestart is set before
-        ' Close, so Sub Main starts the main window again.
+        ' The mirror of frmParent's Viewer item: the mode is saved and, on a viewer running by
+        ' itself, gblnRestart is set before Close, so Sub Main starts the main window again. A
+        ' viewer opened from the main window (Change Screen) only closes.
         Call clsAppConfigSettings.WriteSetting("Mode", "Admin")
 
-        gblnRestart = True
+        If FormParent Is Nothing Then gblnRestart = True
         Me.Close()
 
     End Sub

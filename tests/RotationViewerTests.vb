@@ -56,6 +56,28 @@ Public Class RotationViewerTests
     End Sub
 
     <Fact>
+    Public Sub FirstRotationTick_LoadsTheQuarterAtOnceWithoutTakingTheSynch()
+        Dim guidRivers As Guid = AddClub("Rivers")
+        Exec("INSERT INTO pGameDay (GameDayID, ClubID, PlayerID, GameDayIsActive) VALUES (@ID, @Club, @Player, 1)",
+             New SqlParameter("@ID", Guid.NewGuid()), New SqlParameter("@Club", guidRivers), New SqlParameter("@Player", Guid.NewGuid()))
+        clspRotationSetup.Insert(3, AddPlayer(gguidHomeTeamID, 3, "Three"), 1, 1, "")
+        clspConfigurations.Update("Quarter", 2, "Current Quarter")
+
+        ' Change Screen hands the quarter on.
+        Dim frmViewer As frmRotationGameDay = Open(New frmRotationGameDay(New Form, 3))
+        CallPrivate(frmViewer, "tmrRotation_Tick", Nothing, EventArgs.Empty)
+        Assert.Equal("Q 3 Vs Rivers", frmViewer.lblQuarter.Text)
+        Assert.NotNull(frmViewer.picTeamPlayer01.Image)
+        Assert.NotNull(frmViewer.picBench101.Image)
+        Assert.Equal("0", clspConfigurations.GetValue("Synch"))
+
+        ' A viewer started by itself takes the quarter the setup screen last opened.
+        Dim frmAlone As frmRotationGameDay = Open(New frmRotationGameDay())
+        CallPrivate(frmAlone, "tmrRotation_Tick", Nothing, EventArgs.Empty)
+        Assert.Equal("Q 2 Vs Rivers", frmAlone.lblQuarter.Text)
+    End Sub
+
+    <Fact>
     Public Sub PlayCallTick_ShowsAndFlashesThePlayPickedOnTheSetupScreen()
         clspPlayCall.Insert("Attack", True)
         clspPlayCall.Insert("Defend", True)
@@ -82,6 +104,15 @@ Public Class RotationViewerTests
             clsAppConfigSettings.WriteSetting("Mode", strMode)
             gblnRestart = False
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub Admin_OnAViewerOpenedFromTheMainWindow_OnlyClosesIt()
+        gblnRestart = False
+        Dim frmViewer As frmRotationGameDay = Open(New frmRotationGameDay(New Form, 1))
+        frmViewer.AdminToolStripMenuItem.PerformClick()
+        Assert.False(gblnRestart)
+        Assert.True(frmViewer.IsDisposed)
     End Sub
 
     <Fact>

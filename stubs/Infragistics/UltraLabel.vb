@@ -1,5 +1,6 @@
 ' Stands in for the Infragistics controls: UltraLabel is a Label that shows its Appearance
-' (fore/back colour, text alignment, font size) and never treats "&" as a mnemonic.
+' (fore/back colour, text alignment, font size), draws its own text clipped to its bounds and
+' never treats "&" as a mnemonic.
 Namespace Infragistics.Win.Misc
 
     Public Class UltraLabel
@@ -26,6 +27,19 @@ Namespace Infragistics.Win.Misc
         Protected Overrides Sub OnFontChanged(e As EventArgs)
             MyBase.OnFontChanged(e)
             If Not m_applying Then ApplyAppearance()
+        End Sub
+
+        ' Mono's Label draws only whole lines, so a line taller than the label would not show at
+        ' all: the text is drawn here, clipped to the client area, as the control does.
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            ' ContentAlignment flags: right &H444, centre &H222, bottom &H700, middle &H70.
+            Dim a As Integer = CInt(TextAlign)
+            Using br As New SolidBrush(ForeColor), sf As New StringFormat()
+                sf.HotkeyPrefix = Drawing.Text.HotkeyPrefix.None
+                sf.Alignment = If((a And &H444) <> 0, StringAlignment.Far, If((a And &H222) <> 0, StringAlignment.Center, StringAlignment.Near))
+                sf.LineAlignment = If((a And &H700) <> 0, StringAlignment.Far, If((a And &H70) <> 0, StringAlignment.Center, StringAlignment.Near))
+                e.Graphics.DrawString(Text, Font, br, ClientRectangle, sf)
+            End Using
         End Sub
 
         Private Sub ApplyAppearance()

@@ -1,6 +1,7 @@
 #!/usr/bin/env bash
-# Builds the program and its tests, starts Xvfb and the SQL Server stand-in on a throwaway
-# database, runs the tests under Mono, prints 'N passed, N failed' and stops what it started.
+# Builds the program, its tests and the parts example, starts Xvfb and the SQL Server stand-in on
+# a throwaway database, runs the tests under Mono, prints 'N passed, N failed' and stops what it
+# started.
 set -u
 cd "$(dirname "$0")/.."
 work=$(mktemp -d)
@@ -10,6 +11,8 @@ trap cleanup EXIT
 
 dotnet build tests -nologo -v q || exit 1
 dotnet build stubs/SqlServer -c Release -nologo -v q || exit 1
+# The example of the parts no screen opens is built too, so that it keeps compiling.
+dotnet build examples/Parts -nologo -v q || exit 1
 
 display=:${TEST_DISPLAY:-97}
 Xvfb "$display" -screen 0 1280x1024x24 -noreset >/dev/null 2>&1 & pids+=($!)

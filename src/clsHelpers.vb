@@ -16,7 +16,7 @@ Public Class clsHelpers
 
         Try
             Using msData As New MemoryStream(abytData)
-                bmpBitmap = (Bitmap.FromStream(msData))
+                bmpBitmap = New Bitmap(Bitmap.FromStream(msData))
             End Using
         Catch ex As Exception
             bmpBitmap = Nothing
@@ -63,25 +63,21 @@ Public Class clsHelpers
         Dim ResizeOffsetX As Integer = (intNewWidth - bmpInput.Width * Multiplier) / 2
         Dim ResizeOffsetY As Integer = (intNewHeight - bmpInput.Height * Multiplier) / 2
 
-        Using g As Graphics = Graphics.FromImage(bmpInput)
+        Dim Resized As New Bitmap(intNewWidth, intNewHeight, Imaging.PixelFormat.Format32bppArgb)
 
-            Dim Resized As New Bitmap(intNewWidth, intNewHeight, Imaging.PixelFormat.Format32bppArgb)
-
-            Using r As Graphics = Graphics.FromImage(Resized)
-                ' Clears to transparent so the bands left around a picture with a different
-                ' aspect ratio stay see-through in the 32bpp ARGB result.
-                r.Clear(Color.Transparent)
-                r.SmoothingMode = System.Drawing.Drawing2D.SmoothingMode.HighQuality
-                r.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighQuality
-                r.InterpolationMode = System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic
-                r.SmoothingMode = System.Drawing.Drawing2D.SmoothingMode.HighQuality
-                r.DrawImage(bmpInput, New Rectangle(ResizeOffsetX, ResizeOffsetY, bmpInput.Width * Multiplier, bmpInput.Height * Multiplier))
-            End Using
-
-            ' The caller owns the returned bitmap and must dispose it.
-            Return Resized
-
+        Using r As Graphics = Graphics.FromImage(Resized)
+            ' Clears to transparent so the bands left around a picture with a different
+            ' aspect ratio stay see-through in the 32bpp ARGB result.
+            r.Clear(Color.Transparent)
+            r.SmoothingMode = System.Drawing.Drawing2D.SmoothingMode.HighQuality
+            r.CompositingQuality = System.Drawing.Drawing2D.CompositingQuality.HighQuality
+            r.InterpolationMode = System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic
+            r.SmoothingMode = System.Drawing.Drawing2D.SmoothingMode.HighQuality
+            r.DrawImage(bmpInput, New Rectangle(ResizeOffsetX, ResizeOffsetY, bmpInput.Width * Multiplier, bmpInput.Height * Multiplier))
         End Using
+
+        ' The caller owns the returned bitmap and must dispose it.
+        Return Resized
 
     End Function
 

@@ -13,9 +13,10 @@ Public Class clsImages
 
 	Public Shared Function ConvertToByteArray(ByVal value As Bitmap) As Byte()
 		Using target As System.IO.MemoryStream = New System.IO.MemoryStream
-			' Keeps the bitmap's own encoding, unlike BitmapToByteArray, which always writes PNG.
+			' Keeps the bitmap's own encoding, unlike BitmapToByteArray, which always writes PNG. A
+			' bitmap made in memory has no encoding of its own and is written as PNG.
 			' Exceptions are not caught here.
-			value.Save(target, value.RawFormat)
+			value.Save(target, If(value.RawFormat.Equals(ImageFormat.MemoryBmp), ImageFormat.Png, value.RawFormat))
 			Return target.ToArray
 		End Using
 	End Function
@@ -33,11 +34,13 @@ Public Class clsImages
 
 		Try
 			msPlayerPhoto = New MemoryStream(bytePicture)
+			' The image reads from its stream for as long as it lives, so the stream is only closed
+			' when no image was made.
 			imPlayerPhoto = Image.FromStream(msPlayerPhoto)
 		Catch ex As Exception
 			MessageBox.Show("GetImageFromByteArray :" & ex.Message)
 		Finally
-			If msPlayerPhoto IsNot Nothing Then
+			If msPlayerPhoto IsNot Nothing AndAlso imPlayerPhoto Is Nothing Then
 				msPlayerPhoto.Close()
 				msPlayerPhoto.Dispose()
 			End If
@@ -60,7 +63,7 @@ Public Class clsImages
 		Dim lngFileSize As Long
 
 		Try
-			myFileStream = New System.IO.FileStream(strFileName, FileMode.Open)
+			myFileStream = New System.IO.FileStream(strFileName, FileMode.Open, FileAccess.Read)
 			fInfo = New FileInfo(strFileName)
 			lngFileSize = fInfo.Length
 			' Files of 2 GB or more overflow the Integer here and take the error path.

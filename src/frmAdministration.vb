@@ -117,8 +117,7 @@ Public Class frmAdministration
                     ' Comparing a Guid to Nothing tests for Guid.Empty, so this branch runs only
                     ' when no play has been double-clicked or matched yet. When the typed
                     ' description already exists, the first matching row's ID is reused. That play
-                    ' is then saved as active whatever the checkbox shows. The ID stays set, so
-                    ' later saves on this form update that play instead of inserting a new one.
+                    ' is then saved as active whatever the checkbox shows.
                     m_PlayCallID = ds.Tables(0).Rows(0)(0)
                     'Update the play call
                     clspPlayCall.Update(m_PlayCallID, txtPlayDescription.Text, True)
@@ -134,6 +133,9 @@ Public Class frmAdministration
 
             'Refresh the play call grid
             PopulatePlayCallDataGrid()
+
+            'The refreshed grid has no play selected, so the next save is a new play call entry
+            m_PlayCallID = Nothing
 
         End If
 

@@ -114,7 +114,7 @@ Public Class frmGameDaySetup
             ' Image
             If dsData.Tables(0).Rows(0).Item("ClubLogo") IsNot System.DBNull.Value Then
                 Using msTemp = New MemoryStream(CType(dsData.Tables(0).Rows(0).Item("ClubLogo"), Byte()))
-                    Dim imgLogo As Image = Image.FromStream(msTemp)
+                    Dim imgLogo As Image = New Bitmap(Image.FromStream(msTemp))
                     Me.picHomeLogo.Image = imgLogo
                     Me.picHomeLogo.SizeMode = PictureBoxSizeMode.StretchImage
                 End Using
@@ -136,7 +136,7 @@ Public Class frmGameDaySetup
             ' Image
             If dsData.Tables(0).Rows(0).Item("ClubLogo") IsNot System.DBNull.Value Then
                 Using msTemp = New MemoryStream(CType(dsData.Tables(0).Rows(0).Item("ClubLogo"), Byte()))
-                    Dim imgLogo As Image = Image.FromStream(msTemp)
+                    Dim imgLogo As Image = New Bitmap(Image.FromStream(msTemp))
 
                     Me.picOppLogo.Image = imgLogo
                     Me.picOppLogo.SizeMode = PictureBoxSizeMode.StretchImage
@@ -177,9 +177,10 @@ Public Class frmGameDaySetup
         ' query.
         Call Me.PopulateHomePlayers(False)
         Call Me.PopulateHomeSelectedPlayers(False)
-        ' Both grids are rebuilt with nothing ticked, so the Select All caption is put back to
+        ' Both grids are rebuilt with nothing ticked, so both Select All captions are put back to
         ' match.
         Me.btnSelectAll.Text = "Select All"
+        Me.btnTeamSelectAll.Text = "Select All"
 
         ' Count
         Call Me.CountSelectedPlayers()
@@ -307,6 +308,7 @@ Public Class frmGameDaySetup
         Next
 
         Me.btnTeamSelectAll.Text = "Select All"
+        Me.btnSelectAll.Text = "Select All"
         Thread.Sleep(100)
 
         Call Me.PopulateHomePlayers(False)
@@ -428,6 +430,7 @@ Public Class frmGameDaySetup
         Call Me.PopulateOppoPlayers(False)
         Call Me.PopulateOppoSelectedPlayers(False)
         Me.btnOppoSquadSelect.Text = "Select All"
+        Me.btnOppoSquadDeselect.Text = "Select All"
 
         ' Count
         Call Me.CountSelectedOppoPlayers()
@@ -539,6 +542,7 @@ Public Class frmGameDaySetup
         Call Me.PopulateOppoPlayers(False)
         Call Me.PopulateOppoSelectedPlayers(False)
         Me.btnOppoSquadDeselect.Text = "Select All"
+        Me.btnOppoSquadSelect.Text = "Select All"
 
         ' Count
         Call Me.CountSelectedOppoPlayers()
@@ -713,7 +717,8 @@ Public Class frmGameDaySetup
     End Sub
 
     ''' <summary>
-    ''' Order matters here. The date is set before the reset, the home club ID is loaded before the
+    ''' Order matters here. The reset runs before the date is set, so that the game days it clears
+    ''' are not first moved to today by UpdateDate. The home club ID is loaded before the
     ''' combo and the home grids (both read m_guidHomeTeamID), and the combo is filled before the
     ''' opposition grids. Assigning dtGameDay.Value can raise dtGameDay_ValueChanged, which runs
     ''' UpdateDate against every active row.
@@ -729,6 +734,9 @@ Public Class frmGameDaySetup
         SplitContainer2.SplitterDistance = (Me.grpHomeMain.Width - 5) / 2
         SplitContainer3.SplitterDistance = (Me.grpHomeMain.Width - 5) / 2
 
+        ' Reset Players
+        Call Me.ResetSelectedPlayer()
+
         Dim parGameDayGetActive(0) As SqlParameter
         parGameDayGetActive(0) = New SqlParameter("@GameDayIsActive", True)
         dsData = clspGameDay.GetRecord(parGameDayGetActive)
@@ -737,9 +745,6 @@ Public Class frmGameDaySetup
         Else
             Me.dtGameDay.Value = Now
         End If
-
-        ' Reset Players
-        Call Me.ResetSelectedPlayer()
 
         ' Home Logo
         Call Me.LoadImageLogoHome()

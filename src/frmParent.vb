@@ -117,7 +117,7 @@ Public Class frmParent
                         Try
                             'Get resized image
                             Using ms As New MemoryStream(CType(dv(j)("ClubLogo"), Byte()))
-                                imgLogo = Image.FromStream(ms)
+                                imgLogo = New Bitmap(Image.FromStream(ms))
                                 ms.Dispose()
                             End Using
 
@@ -298,7 +298,7 @@ Public Class frmParent
             Dim args(0) As SqlClient.SqlParameter
             args(0) = New SqlClient.SqlParameter("@ClubName", gstrHomeTeam)
             ' Rows(0) throws if no club matches gstrHomeTeam. The Catch then skips the injury
-            ' cleanup and the menu build, leaving the side menu empty.
+            ' cleanup and the menu build, leaving the side menu empty, and shows the error.
             ds = clspClubs.GetDataSet(args)
 
             gguidHomeTeamID = CType(If(ds.Tables(0).Rows(0)("ClubID"), New Guid), Guid)
@@ -309,7 +309,7 @@ Public Class frmParent
             PopulateMenuList()
 
         Catch ex As Exception
-
+            MessageBox.Show("frmParent_Load - " & ex.Message)
         End Try
 
     End Sub

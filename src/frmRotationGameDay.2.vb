@@ -55,7 +55,7 @@ Partial Public Class frmRotationGameDay
             ' pass starts.
             Application.DoEvents()
 
-            ' CancelAsync in TotalTimePlayedClockStop needs this flag. Without it, that call
+            ' CancelAsync in GameTimeRemainingClockStop needs this flag. Without it, that call
             ' throws.
             GameTimeRemaining.WorkerSupportsCancellation = True
             GameTimeRemaining.RunWorkerAsync()
@@ -67,6 +67,10 @@ Partial Public Class frmRotationGameDay
     End Sub
 
     Private Sub GameTimeRemainingClockStop()
+
+        If GameTimeRemaining.IsBusy Then
+            GameTimeRemaining.CancelAsync()
+        End If
 
         GameTimeRemaining.Dispose()
 
@@ -80,6 +84,8 @@ Partial Public Class frmRotationGameDay
         ' Runs on a pool thread, so the time text goes back through e.Result and is only put on
         ' the label in RunWorkerCompleted.
         e.Result = GameTimeRemainingWait(e.Argument, worker, e)
+        ' A stop asked for during the run ends the loop in RunWorkerCompleted.
+        e.Cancel = worker.CancellationPending
 
     End Sub
 
@@ -97,12 +103,10 @@ Partial Public Class frmRotationGameDay
 
         Else
 
-            ' This handler runs on the UI thread. Setting the label, sleeping and restarting here
-            ' keeps one refresh loop going, about every 250 ms plus the work time, while the
-            ' screen is open.
+            ' This handler runs on the UI thread. Setting the label and restarting here keeps one
+            ' refresh loop going, about every 250 ms (the pause in the worker) plus the work time,
+            ' while the screen is open.
             lblGameTimeRemaining.Text = e.Result
-            ' This blocks the UI thread for the whole pause.
-            System.Threading.Thread.Sleep(250)
 
             ' By now the worker no longer reports busy, so the same instance can be started again.
             GameTimeRemainingClockStart()
@@ -116,13 +120,16 @@ Partial Public Class frmRotationGameDay
         Dim strTime As String
         Dim lngGameTime As Long
 
+        ' The pause is taken here, on the worker's thread, so the screen stays responsive.
+        System.Threading.Thread.Sleep(250)
+
         ' Game length is 1200 seconds. For example, 90 seconds after StartTime this yields 1110.
-        ' After twenty minutes the value passed on is negative.
+        ' After twenty minutes the value passed on stays at 0.
         lngGameTime = 20 * 60
 
         lngSecondPassed = DateDiff(DateInterval.Second, StartTime, Now)
 
-        lngSecondPassed = lngGameTime - lngSecondPassed
+        lngSecondPassed = Math.Max(lngGameTime - lngSecondPassed, 0)
 
         strTime = FormatHoursMinutes(lngSecondPassed)
 
@@ -162,6 +169,7 @@ Partial Public Class frmRotationGameDay
         Dim worker As BackgroundWorker = CType(sender, BackgroundWorker)
 
         e.Result = TotalTimePlayedWait(e.Argument, worker, e)
+        e.Cancel = worker.CancellationPending
 
     End Sub
 
@@ -179,7 +187,6 @@ Partial Public Class frmRotationGameDay
             ' Same loop as the game clock, with a 333 ms pause, so the two clocks restart on
             ' different beats.
             lblTotalTimePlayed.Text = e.Result
-            System.Threading.Thread.Sleep(333)
 
             TotalTimePlayedClockStart()
 
@@ -190,6 +197,8 @@ Partial Public Class frmRotationGameDay
 
         Dim lngSecondPassed As Long
         Dim strTime As String
+
+        System.Threading.Thread.Sleep(333)
 
         ' Whole seconds from tmrTotalTimePlayed to now, with no upper limit, unlike the game
         ' clock.

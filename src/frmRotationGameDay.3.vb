@@ -323,6 +323,8 @@ Partial Public Class frmRotationGameDay
             If Not (objGraphics Is Nothing) Then
                 CType(objGraphics, IDisposable).Dispose()
             End If
+            objFont.Dispose()
+            objbrush.Dispose()
         End Try
 
         ' The caller owns the new bitmap.

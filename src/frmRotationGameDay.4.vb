@@ -38,7 +38,7 @@ Partial Public Class frmRotationGameDay
             If clspRotationSetup.CheckDataInTable(intQuarter, 99) = False Then
 
                 ' no player in rotation setup, take it from the players list.
-                ClearPictureboxes(intColumn)
+                ClearPictureboxes(99)
                 ds = clspPlayers.GetDataSet(mdlVariables.gguidHomeTeamID, True)
 
                 ' Each player takes the empty picture box whose Tag equals intImageCount. The

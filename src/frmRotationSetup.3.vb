@@ -358,6 +358,8 @@ Partial Public Class frmRotationSetup
             Graph.DrawString(theString, ImageFont, BrushWhite, 4, 10)
 
         End Using
+        ImageFont.Dispose()
+        BrushWhite.Dispose()
 
         ' The caller gets a new Bitmap on every call.
         Return bmpSource

@@ -30,7 +30,7 @@ Partial Public Class frmRotationSetup
             ' onto the bench and inserted as a new bench row, whatever column was asked for.
             If clspRotationSetup.CheckDataInTable(intQuarter, 99) = False Then
 
-                Call ClearPictureboxes(intColumn)
+                Call ClearPictureboxes(99)
 
                 ' When the bench is empty, players are placed in the order the team data set
                 ' returns them.

@@ -604,8 +604,8 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer003_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer003.MouseUp
         If m_MouseCount >= 2 Then
-            ' Source row 5 (picPlayer003) to target row 3, the picPlayer001 slot.
-            UpdateLocation(5, 0, 3, 0)
+            ' Source row 5 (picPlayer003) to target row 2, the same target picPlayer001 uses.
+            UpdateLocation(5, 0, 2, 0)
             m_MouseIsDown = False
             m_MouseCount = 1
         ElseIf m_MouseIsDown Then

@@ -83,7 +83,6 @@ Module modGraphics
 					sf.Alignment = saHAlignment
 					sf.LineAlignment = saVAlignment
 					sf.Trimming = StringTrimming.EllipsisCharacter
-					sf.LineAlignment = StringAlignment.Center
 					sf.FormatFlags = StringFormatFlags.NoWrap
 					' AddString takes the em size in pixels, not points. Points / 72 * DPI
 					' converts it, so 12 pt at 96 DPI gives 16 px.

@@ -85,7 +85,9 @@ Public Class ucColorPicker
         ' This suppresses SelectedIndexChanged, so a selection made by code neither raises Click
         ' nor opens the dialog. Both exits below must clear it again.
         Me.m_blnIgnoreEvents = True
-        If (Me.m_blnPropValueUnspecified) Then
+        If (Me.cmbColors.Items.Count = 0) Then
+            ' Load has not filled the list yet, and selects the value itself once it has.
+        ElseIf (Me.m_blnPropValueUnspecified) Then
             Me.cmbColors.SelectedIndex = 0
         Else
             ' This clears the old selection. If no known color matches, the last item,
@@ -150,12 +152,14 @@ Public Class ucColorPicker
             If (CStr(Me.cmbColors.SelectedItem) = "Custom...") Then
                 Using cd As New ColorDialog()
                     cd.Color = Me.m_cPropValue
-                    ' Cancelling leaves Value and ValueUnspecified as they were, and Click is not
-                    ' raised.
+                    ' Cancelling leaves Value and ValueUnspecified as they were, reselects their
+                    ' entry, and Click is not raised.
                     If (cd.ShowDialog() = DialogResult.OK) Then
                         Me.m_blnPropValueUnspecified = False
                         Me.m_cPropValue = cd.Color
                         RaiseEvent Click(Me, EventArgs.Empty)
+                    Else
+                        Me.SelectChosenColor()
                     End If
                 End Using
             ElseIf (CStr(Me.cmbColors.SelectedItem) = "Unspecified") Then

@@ -9,6 +9,11 @@ Partial Class ucFieldRotationPlayer
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            ' The time count started by a click ends with the control.
+            If disposing Then
+                tmrCurrent.Dispose()
+                TimeCounterClock_Stop()
+            End If
         Finally
             MyBase.Dispose(disposing)
         End Try

@@ -74,6 +74,8 @@ Public Class ucFieldRotationPlayer
 
         Try
             Application.DoEvents()
+            ' CancelAsync in TimeCounterClock_Stop needs this flag.
+            TimeCounter.WorkerSupportsCancellation = True
             TimeCounter.RunWorkerAsync()
         Catch ex As Exception
             'doesn't matter
@@ -100,11 +102,12 @@ Public Class ucFieldRotationPlayer
         ' object. This is will be available to the 
         ' RunWorkerCompleted eventhandler.
         e.Result = TotalTimePlayedWait(e.Argument, Worker, e)
+        e.Cancel = Worker.CancellationPending
     End Sub
 
     ''' <summary>
-    ''' On success the result is shown, the UI thread pauses 250 ms, and the worker is started
-    ''' again. This loop runs until a run fails or is cancelled.
+    ''' On success the result is shown and the worker is started again, so it pauses 250 ms on its
+    ''' own thread and counts again. This loop runs until a run fails or is cancelled.
     ''' </summary>
     Private Sub TimeCounter_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles TimeCounter.RunWorkerCompleted
         If e.Error IsNot Nothing Then
@@ -114,7 +117,6 @@ Public Class ucFieldRotationPlayer
         Else
             lblTimeCurrentStatus.Text = e.Result
             Application.DoEvents()
-            System.Threading.Thread.Sleep(250)
 
             TimeCounter_Start()
 
@@ -122,6 +124,8 @@ Public Class ucFieldRotationPlayer
     End Sub
 
     Private Function TotalTimePlayedWait(ByVal strRFiDData As String, ByVal Worker As System.ComponentModel.BackgroundWorker, ByVal e As System.ComponentModel.DoWorkEventArgs) As String
+
+        System.Threading.Thread.Sleep(250)
 
         ' The difference is in seconds, so FormatHoursMinutes yields minutes and seconds here; 125
         ' seconds displays as "02:05".
@@ -185,10 +189,12 @@ Public Class ucFieldRotationPlayer
 #Region " Timers "
 
     ''' <summary>
-    ''' Stopping on the first tick makes the 500 ms timer fire only once per start.
+    ''' Stopping on the first tick makes the 500 ms timer fire only once per start; that tick
+    ''' starts the count of the time since the click.
     ''' </summary>
     Private Sub Timer_Ticked()
         tmrCurrent.Stop()
+        TimeCounter_Start()
     End Sub
 
     Public Sub New()

@@ -9,6 +9,7 @@ Partial Class ucMatchUpPlayer
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            If disposing AndAlso m_dbBackBuffer IsNot Nothing Then m_dbBackBuffer.Dispose()
         Finally
             MyBase.Dispose(disposing)
         End Try

@@ -242,6 +242,12 @@ Public Class ucMatchUpPlayer
         m_blnInvalidated = True
     End Sub
 
+    Protected Overrides Sub OnFontChanged(ByVal e As System.EventArgs)
+        ' The buffer is drawn with the control's font, so it must be redrawn.
+        m_blnInvalidated = True
+        MyBase.OnFontChanged(e)
+    End Sub
+
     Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
         '*********************************************
         '*** LOCAL VARIABLES

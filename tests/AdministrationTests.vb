@@ -10,7 +10,7 @@ Public Class AdministrationTests
     End Sub
 
     <Fact>
-    Public Sub PlayCall_SaveInsertsThenEditsTheDoubleClickedOne()
+    Public Sub PlayCall_SaveInsertsThenEditsTheDoubleClickedOneThenInsertsAgain()
         Using frm As New frmAdministration(0)
             frm.Show()
             frm.txtPlayDescription.Text = "Kick Long"
@@ -27,6 +27,12 @@ Public Class AdministrationTests
             Assert.Equal(1, frm.dg.Rows.Count)
             Assert.Equal("Kick Short", frm.dg.Rows(0).Cells("PlayCallDescription").Value)
             Assert.Equal(False, frm.dg.Rows(0).Cells("PlayCallIsActive").Value)
+
+            ' After a save no play is picked, so a new description is a new play call.
+            frm.txtPlayDescription.Text = "Handball"
+            CallPrivate(frm, "btnSave_Click", frm.btnSave, EventArgs.Empty)
+            Assert.Equal(2, frm.dg.Rows.Count)
+            Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM pPlayCall WHERE PlayCallDescription = 'Kick Short'")))
         End Using
     End Sub
 

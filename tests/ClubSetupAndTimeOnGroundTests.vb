@@ -29,6 +29,17 @@ Public Class ClubSetupAndTimeOnGroundTests
             Assert.Equal("Bench", uc.PlayerStatus)
             Assert.Equal(99, OnGroundRow(guidPlayer))
 
+            ' The click starts the count of the time since it, which ends with the tile.
+            frm.tmrSynch.Enabled = False
+            uc.btnPlayer.PerformClick()
+            Dim dtEnd As Date = Now.AddSeconds(1.6)
+            Do While Now < dtEnd
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Loop
+            Assert.NotEqual("00:00", uc.lblTimeCurrentStatus.Text)
+            Dim worker As ComponentModel.BackgroundWorker = GetPrivate(uc, "_TimeCounter")
+
             For Each strStatus As String In {"On Ground", "Bench"}
                 uc.btnPlayer.PerformClick()
                 Assert.Equal(If(strStatus = "Bench", 99, 1), OnGroundRow(guidPlayer))
@@ -39,6 +50,24 @@ Public Class ClubSetupAndTimeOnGroundTests
                 Assert.Equal(strStatus, uc.PlayerStatus)
             Next
             Assert.Equal(1, CInt(Scalar("SELECT COUNT(*) FROM pTimeOnGround")))
+            dtEnd = Now.AddSeconds(0.6)
+            Do While Now < dtEnd
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Loop
+            Assert.False(worker.IsBusy)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ColorPicker_AValueSetBeforeLoadIsSelectedAtLoad()
+        Using frm As New Form, uc As New ucColorPicker
+            ' The order a designer sets them in.
+            uc.Value = Color.Red
+            uc.ValueUnspecified = False
+            frm.Controls.Add(uc)
+            frm.Show()
+            Assert.Equal(KnownColor.Red, uc.cmbColors.SelectedItem)
         End Using
     End Sub
 

@@ -59,6 +59,21 @@ Public Class GameDaySetupTests
     End Sub
 
     <Fact>
+    Public Sub Load_ClearsAnActiveGameDayOlderThanTwoDaysBeforeShowingItsDate()
+        Dim guidPlayer As Guid = AddPlayer(gguidHomeTeamID, 1, "Old One")
+        Dim guidOld As Guid = clspGameDay.Insert(gguidHomeTeamID, guidPlayer, Now.AddDays(-3), "", True)
+        clspGameDayJournal.Insert(guidOld, gguidHomeTeamID, guidPlayer, Now.AddDays(-3), "", True)
+        Using watcher As New MessageBoxWatcher, frm As New frmGameDaySetup
+            frm.Show()
+            Assert.Equal(0, CInt(Scalar("SELECT COUNT(*) FROM pGameDay")))
+            Assert.Equal(1, frm.dgHomeSquad.Rows.Count)
+            Assert.Equal(0, frm.dgHomeSelected.Rows.Count)
+            Assert.Equal(Today, frm.dtGameDay.Value.Date)
+            Assert.Equal(0, watcher.Count)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub OppositionCount_MatchesTheSelectedRowsAtLoadAndAfterAClubChange()
         Dim guidRivers As Guid = AddClub("Rivers")
         AddPlayer(guidRivers, 7, "Away Seven")

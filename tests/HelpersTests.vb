@@ -21,6 +21,12 @@ Public Class HelpersTests
                 Assert.Equal(Color.Red.ToArgb(), bmpResized.GetPixel(50, 50).ToArgb())
             End Using
         End Using
+        ' A picture with indexed colours, such as a GIF logo, is resized too.
+        Using bmpIndexed As New Bitmap(20, 10, PixelFormat.Format8bppIndexed)
+            Using bmpResized As Bitmap = clsHelpers.ResizeBitmap(bmpIndexed, 10, 10)
+                Assert.Equal(New Size(10, 10), bmpResized.Size)
+            End Using
+        End Using
     End Sub
 
     <Fact>
@@ -52,7 +58,12 @@ Public Class HelpersTests
                 bmp.Save(strFile, ImageFormat.Bmp)
             End Using
             Dim intSize As Integer
-            Dim abyt() As Byte = clsImages.ReadImageToByteArray(strFile, intSize)
+            Dim abyt() As Byte
+            ' The file is read even while another program has it open for reading.
+            Using fsOther As New FileStream(strFile, FileMode.Open, FileAccess.Read, FileShare.Read), watcher As New MessageBoxWatcher
+                abyt = clsImages.ReadImageToByteArray(strFile, intSize)
+                Assert.Equal(0, watcher.Count)
+            End Using
             Assert.Equal(CInt(New FileInfo(strFile).Length), intSize)
             Assert.Equal(intSize, abyt.Length)
             Using img As Image = clsImages.GetImageFromByteArray(abyt)

@@ -28,6 +28,12 @@ Public Class RotationSetupTests
             Dim dsLabels As DataSet = clspConfigurations.GetDataSet(New SqlParameter("@pConfigurationDescription", "Rotation Label"))
             Assert.Equal(dsLabels.Tables(0).Rows(13)("pConfigurtionValue"), frm.lbl14.Text)
 
+            ' With the squad's rows gone, loading a column fills the squad tiles and rows again.
+            Exec("DELETE FROM pRotationSetup WHERE RotationSetupColumn = 99")
+            CallPrivate(frm, "LoadImagesToTempDataBase", 4)
+            Assert.Equal(guidFirst, PlayerAt(1, 99))
+            Assert.NotNull(frm.picTeamPlayer01.Image)
+
             CallPrivate(frm, "UpdateLocation", 1, 99, 3, 1)
             Assert.Equal(guidFirst, PlayerAt(3, 1))
         End Using

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Rotation Setup's tiles under the mouse: a squad player dragged onto a column 2 tile, a column 2
-''' player double-clicked to the next-up slot, a column 2 player dragged back to the squad, and in Q2
+''' or column 0 player double-clicked to the next-up slot, a column 2 player dragged back to the squad, and in Q2
 ''' a player dragged out of the squad and back again and again.
 ''' The events are raised on the tiles themselves, so the handlers their Handles clauses name run.
 ''' </summary>
@@ -86,8 +86,11 @@ Public Class RotationTileTests
     End Sub
 
     <Fact>
-    Public Sub DoubleClick_OnAColumn2FieldTile_SendsThePlayerToNextUp()
-        Dim lstPlayers As List(Of Guid) = AddPlayers(5, 5)
+    Public Sub DoubleClick_OnAColumn2Or0FieldTile_SendsThePlayerToNextUp()
+        Dim lstPlayers As List(Of Guid) = AddPlayers(10, 5)
+        For intRow As Integer = 1 To 5
+            clspRotationSetup.Insert(1, lstPlayers(4 + intRow), intRow, 0, "")
+        Next
         Using watcher As New MessageBoxWatcher, frm As New frmRotationSetup(Nothing, 1, False)
             frm.Show()
             Click(frm, "picPlayer203", 1)
@@ -97,6 +100,11 @@ Public Class RotationTileTests
             Assert.Equal(lstPlayers(4), PlayerAt(2, 2))
             WaitForReload(frm)
             Assert.Equal(lstPlayers(4), PlayerAt(2, 2))
+
+            Click(frm, "picPlayer003", 1)
+            Click(frm, "picPlayer003", 2)
+            Assert.Equal(lstPlayers(9), PlayerAt(2, 0))
+            WaitForReload(frm)
             Assert.Equal(0, watcher.Count)
         End Using
     End Sub

@@ -31,6 +31,14 @@ Public Class MainWindowTests
             Assert.Single(frm.MainMenu.Controls.Find("item:Clubs Setup:Rivers", True))
         End Using
         Assert.False(CBool(Scalar("SELECT PlayerIsInjured FROM pPlayers WHERE PlayerID = @ID", New SqlParameter("@ID", guidPlayer))))
+
+        ' A home team that is not in the clubs leaves the menu empty, and says why.
+        gstrHomeTeam = "Nobody"
+        Using frm As New frmParent, watcher As New MessageBoxWatcher
+            frm.Show()
+            Assert.Empty(frm.MainMenu.Controls.Find("group:Game Day", True))
+            Assert.Equal(1, watcher.Count)
+        End Using
     End Sub
 
     <Fact>

@@ -1,4 +1,0 @@
-Partial Public Class frmRotationSetup
-    Inherits System.Windows.Forms.Form
-
-End Class

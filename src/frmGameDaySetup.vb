@@ -4,7 +4,7 @@ Imports System.Threading
 Imports System.Resources
 Imports System.Drawing
 Imports System.Drawing.Imaging
-Imports Infragistics.WIn
+Imports Infragistics.Win
 Imports Infragistics.Win.UltraWinGrid
 ''' <summary>
 ''' Game-day selection screen. Each side has a squad grid and a selected grid, and ticked players
@@ -326,8 +326,6 @@ Public Class frmGameDaySetup
     ''' </summary>
     Private Sub CountDeselectPlayers()
 
-        Dim lngTotal As Integer = 0
-
         lblHomeSelected.Text = "Players : " & dgHomeSelected.Rows.Count
     End Sub
 
@@ -554,8 +552,6 @@ Public Class frmGameDaySetup
     ''' Shows the total row count of dgOppoSelected, not the ticked rows.
     ''' </summary>
     Private Sub CountDeselectedOppoPlayers()
-        Dim lngTotal As Integer = 0
-
         lblOppoSelected.Text = "Players : " & dgOppoSelected.Rows.Count
     End Sub
 

@@ -8,7 +8,6 @@ Public Class frmParent
 
     Private Function PopulateMenuList() As System.Guid
 
-        Dim MainMenuItem As New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem
         Dim ds As New DataSet
         Dim instancebmp As Bitmap
         Dim imgLogo As Image = Nothing

@@ -1,11 +1,4 @@
-Imports PlayersManager.clsMain
-Imports PlayersManager.clsMySQL
-Imports PlayersManager.clsMainSession
-Imports PlayersManager.clsFormat
-Imports PlayersManager.clsUtility
 Imports System.ComponentModel
-Imports PlayersManager.clsShowTime
-Imports PlayersManager.clsRFiD
 
 Partial Public Class frmRotationGameDay
     Inherits System.Windows.Forms.Form

@@ -21,7 +21,6 @@ Partial Public Class frmRotationSetup
         Dim strNameLine1 As String
         Dim strPlayer As String
         Dim ctl As Control
-        Dim ctr As Control
         Dim bolRowTwo As Boolean = False
 
         Try

@@ -296,7 +296,6 @@ Partial Public Class frmRotationSetup
     ''' </summary>
     Private Function DrawText(ByVal strText As String, ByVal intFontSize As Integer, ByVal strColor As String, ByVal intBackgroundColour As Integer, ByVal blnShowStats As Boolean, ByVal intColumn As Integer) As System.Drawing.Bitmap
 
-        Dim ImageText As String = ""
         Dim BrushWhite As New System.Drawing.SolidBrush(System.Drawing.Color.White)
         Dim bmpSource As Bitmap
 

@@ -213,7 +213,6 @@ Module modGraphics
 	'bit 40 - Bottom
 	'bit 80 - Dot
 	Friend Sub DrawDigitalSegments(ByVal gCanvas As Graphics, ByVal pPoint As PointF, ByVal sSize As SizeF, ByVal bBrush As Brush, ByVal intSegments As Integer)
-		Dim intSegmentWidth As Integer = 2
 		Dim gpPath As New GraphicsPath
 		Try
 			' All coordinates are fractions of sSize in steps of 1/58, for example 0.0344… = 2/58,

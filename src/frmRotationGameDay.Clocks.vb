@@ -3,7 +3,7 @@ Imports System.ComponentModel
 Partial Public Class frmRotationGameDay
     Inherits System.Windows.Forms.Form
 
-    Private WithEvents tmr As New Timer
+    Private WithEvents tmrReloadImage As New Timer
     Private WithEvents tmrClick As New Timer
     Private WithEvents tmrPlayCall As New Timer
     Private WithEvents tmrRotation As New Timer

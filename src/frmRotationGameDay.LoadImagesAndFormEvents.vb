@@ -305,7 +305,7 @@ Partial Public Class frmRotationGameDay
                                 ByVal intToRow As Integer, ByVal intToColumn As Integer)
 
         ' tmrClick is stopped before the database writes begin. There is no Try in this method, so
-        ' a failing write leaves the wait cursor showing and tmr never started.
+        ' a failing write leaves the wait cursor showing and tmrReloadImage never started.
         tmrClick.Stop()
         Cursor.Current = Cursors.WaitCursor
 
@@ -323,12 +323,12 @@ Partial Public Class frmRotationGameDay
 
         Cursor.Current = Cursors.Default
 
-        ' Set before tmr starts, so its tick sees the columns of this move.
+        ' Set before tmrReloadImage starts, so its tick sees the columns of this move.
         intFrom = intFromColumn
         intTo = intToColumn
 
-        ' tmr stays disabled from load until a move starts it here.
-        tmr.Start()
+        ' tmrReloadImage stays disabled from load until a move starts it here.
+        tmrReloadImage.Start()
 
     End Sub
 
@@ -346,7 +346,7 @@ Partial Public Class frmRotationGameDay
 
 #Region "Form Events"
 
-    Private Sub frmRotationSetup_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmRotationGameDay_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' Both clocks are stopped on close so they do not keep ticking after the form is gone.
         GameTimeRemainingClockStop()
@@ -360,7 +360,7 @@ Partial Public Class frmRotationGameDay
 
     End Sub
 
-    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmRotationGameDay_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim strStartUpPath As String = Application.StartupPath
         Dim guidClub As New System.Guid
@@ -446,9 +446,9 @@ Partial Public Class frmRotationGameDay
 
         Cursor.Current = Cursors.Default
 
-        ' 50 ms ticks once a move has started tmr.
-        tmr.Interval = 50
-        tmr.Enabled = False
+        ' 50 ms ticks once a move has started tmrReloadImage.
+        tmrReloadImage.Interval = 50
+        tmrReloadImage.Enabled = False
 
         tmrClick.Interval = 500
         tmrClick.Enabled = False

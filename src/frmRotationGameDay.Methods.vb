@@ -112,11 +112,11 @@ Partial Public Class frmRotationGameDay
 
     End Sub
 
-    Private Sub tmr_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmr.Tick
+    Private Sub tmrReloadImage_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrReloadImage.Tick
 
         ' One-shot timer. It reloads the source and target columns of a move, and loads a column
         ' only once when both are the same.
-        tmr.Stop()
+        tmrReloadImage.Stop()
 
         If intTo = intFrom Then
             LoadImagesToTempDataBase(intTo)

@@ -50,11 +50,10 @@ Partial Public Class frmRotationSetup
     End Sub
 
     ''' <summary>
-    ''' The handler is named frmMain_Load, but the Handles clause ties it to this form's Load event.
     ''' The view-mode layout, column settings and quarter label are all fixed here before the first
     ''' pictures are drawn.
     ''' </summary>
-    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmRotationSetup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim strAppFolder As String
         Dim guidOppositionID As Guid
 

@@ -248,7 +248,7 @@ Partial Public Class frmRotationSetup
     ''' Once the click interval ends, the count goes back to 1, so the next click starts a new
     ''' sequence.
     ''' </summary>
-    Private Sub tmrClick_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrMouseClick.Tick
+    Private Sub tmrMouseClick_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrMouseClick.Tick
 
         tmrMouseClick.Enabled = False
         m_MouseCount = 1

@@ -5,8 +5,8 @@ Partial Public Class frmRotationSetup
 
 #Region " Rotation Boxes "
 
-#Region " Bench "
-#Region " 101.Bench "
+#Region " Column 0, rows 13 and 14 "
+#Region " picPlayer011 "
     Private Sub picPlayer011_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles picPlayer011.DragEnter
         Try
             If e.Data.GetDataPresent(GetType(Bitmap)) Then
@@ -48,7 +48,7 @@ Partial Public Class frmRotationSetup
 
 #End Region
 
-#Region " 101.StartWait "
+#Region " picPlayer012 "
     ''' <summary>
     ''' A double click here moves the player from 14,0 to 2,0.
     ''' </summary>
@@ -74,23 +74,23 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer012_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer012.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 14 'picPlayer012
-                Dim intInni As Integer = 0
+                Dim intRow As Integer = 14 'picPlayer012
+                Dim intColumn As Integer = 0
                 ' The pair 14,0 must match strFromLocation "14,0" for this box. If the two drift
                 ' apart, the notes and the drag refer to different slots.
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
                 ' Comparing a Guid with Nothing compares it with Guid.Empty. An empty location
                 ' therefore opens no notes and writes no flag.
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     ' A form shown with ShowDialog is not disposed when it closes, so it is
                     ' disposed here after the dialog returns.
                     frmPlrNote.Dispose()
                     ' The flag is written every time the notes dialog closes, whether or not
-                    ' anything was edited. The value written is intInni, which is 0 for this box
+                    ' anything was edited. The value written is intColumn, which is 0 for this box
                     ' and 1 for the others.
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 ' Empty boxes never arm a drag or count toward a double click.
@@ -157,19 +157,19 @@ Partial Public Class frmRotationSetup
 
 #End Region
 
-#Region " 1.Next "
-#Region " 101.Next "
+#Region " Column 1, row 1 "
+#Region " picBench101 "
     Private Sub picBench101_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picBench101.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 1 'picBench
-                Dim intInni As Integer = 1
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 1 'picBench
+                Dim intColumn As Integer = 1
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picBench101.Image Is Nothing = False Then
@@ -233,8 +233,8 @@ Partial Public Class frmRotationSetup
 
 #End Region
 
-#Region " 2.Player1 "
-#Region " 101.Player1 + T "
+#Region " Column 1, row 2 "
+#Region " picNext101 "
 
     Private Sub picNext101_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picNext101.MouseUp
         If m_MouseCount >= 2 Then
@@ -255,18 +255,18 @@ Partial Public Class frmRotationSetup
     Private Sub picNext101_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picNext101.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 2 'picNext
-                Dim intInni As Integer = 1
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 2 'picNext
+                Dim intColumn As Integer = 1
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
 
                     ' Only the next-up box reloads images after its notes dialog. The reload runs
                     ' after the flag is written.
-                    LoadImagesToTempDataBase(intInni)
+                    LoadImagesToTempDataBase(intColumn)
                 End If
             Else
                 If picNext101.Image Is Nothing = False Then
@@ -327,8 +327,8 @@ Partial Public Class frmRotationSetup
 #End Region
 #End Region
 
-#Region " 3.Base1 "
-#Region " 101.Base1 "
+#Region " Column 1, row 3 "
+#Region " picPlayer101 "
 
     Private Sub picPlayer101_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer101.MouseUp
         If m_MouseCount >= 2 Then
@@ -349,14 +349,14 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer101_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer101.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 3 'picPlayer101
-                Dim intInni As Integer = 1
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 3 'picPlayer101
+                Dim intColumn As Integer = 1
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picPlayer101.Image Is Nothing = False Then
@@ -414,8 +414,8 @@ Partial Public Class frmRotationSetup
 #End Region
 #End Region
 
-#Region " 4.Base2 "
-#Region " 104.Base2 "
+#Region " Column 1, row 4 "
+#Region " picPlayer102 "
 
     Private Sub picPlayer102_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer102.MouseUp
         If m_MouseCount >= 2 Then
@@ -438,14 +438,14 @@ Partial Public Class frmRotationSetup
             If e.Button = Windows.Forms.MouseButtons.Right Then
                 ' Field box location numbers run from 3 to 7 for picPlayer101 to picPlayer105.
                 ' Each must match that box's strFromLocation and its drop target.
-                Dim intQuaterNo As Integer = 4 'picPlayer102
-                Dim intInni As Integer = 1
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 4 'picPlayer102
+                Dim intColumn As Integer = 1
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picPlayer102.Image Is Nothing = False Then
@@ -503,8 +503,8 @@ Partial Public Class frmRotationSetup
 #End Region
 #End Region
 
-#Region " 5.Third "
-#Region " 204.Third "
+#Region " Column 1, row 5 "
+#Region " picPlayer103 "
 
     Private Sub picPlayer103_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer103.MouseUp
         If m_MouseCount >= 2 Then
@@ -524,14 +524,14 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer103_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer103.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 5 'picPlayer103
-                Dim intInni As Integer = 1
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 5 'picPlayer103
+                Dim intColumn As Integer = 1
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picPlayer103.Image Is Nothing = False Then
@@ -589,8 +589,8 @@ Partial Public Class frmRotationSetup
 #End Region
 #End Region
 
-#Region " 6.Forth "
-#Region " 304.Forth "
+#Region " Column 1, row 6 "
+#Region " picPlayer104 "
     Private Sub picPlayer104_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer104.MouseUp
         If m_MouseCount >= 2 Then
             ' This follows the same double-click rule, moving the player from 6,1 to 2,1.
@@ -609,14 +609,14 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer104_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer104.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 6 'picPlayer104
-                Dim intInni As Integer = 1
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 6 'picPlayer104
+                Dim intColumn As Integer = 1
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picPlayer104.Image Is Nothing = False Then
@@ -675,8 +675,8 @@ Partial Public Class frmRotationSetup
 #End Region
 #End Region
 
-#Region " 7.Short Fielder "
-#Region " 505.Short Fielder "
+#Region " Column 1, row 7 "
+#Region " picPlayer105 "
     Private Sub picPlayer105_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer105.MouseUp
         If m_MouseCount >= 2 Then
             ' This follows the same double-click rule, moving the player from 7,1 to 2,1.
@@ -695,14 +695,14 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer105_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer105.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 7 'picPlayer105
-                Dim intInni As Integer = 1
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 7 'picPlayer105
+                Dim intColumn As Integer = 1
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picPlayer105.Image Is Nothing = False Then

@@ -7,7 +7,7 @@ Imports System.Drawing.Printing
 Partial Public Class frmRotationSetup
     Inherits System.Windows.Forms.Form
 
-#Region "Properties"
+#Region "BOX 004 to 011"
 
     ''' <summary>
     ''' Counts clicks toward the double-click move to the bench. The bench is slot 2,0.
@@ -19,8 +19,8 @@ Partial Public Class frmRotationSetup
         ' any check of the image or the button, so an empty picture or a right-button release can
         ' also trigger it.
         If m_MouseCount >= 2 Then
-            ' Moves from this picture's slot 6,0 to 2,0. Here UpdateLocation takes the source x
-            ' and y first, then the target.
+            ' Moves from this picture's slot 6,0 to 2,0. Here UpdateLocation takes the source row
+            ' and column first, then the target.
             UpdateLocation(6, 0, 2, 0) 'Save double clicked to the bench
             m_MouseIsDown = False    ' Disable mouse clicks
             m_MouseCount = 1        ' Reset double click count
@@ -38,26 +38,26 @@ Partial Public Class frmRotationSetup
     ''' </summary>
     Private Sub picPlayer004_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer004.MouseDown
 
-        Dim intXPos As Integer, intYPos As Integer, intPositionID As Guid, chkNote As frmPlayerNote
+        Dim intRow As Integer, intColumn As Integer, guidID As Guid, frmNote As frmPlayerNote
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                intXPos = 6
-                intYPos = 0
+                intRow = 6
+                intColumn = 0
                 ' Passes the current quarter together with the slot, so the result depends on
                 ' intQuarter at the time of the click.
-                intPositionID = clspRotationSetup.GetIDFromLocation(intQuarter, intXPos, intYPos)
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
                 ' When the lookup returns the default Guid value, no note opens and the synch
                 ' setting is not written.
-                If intPositionID <> Nothing Then
-                    chkNote = New frmPlayerNote(intPositionID)
-                    chkNote.ShowDialog()
+                If guidID <> Nothing Then
+                    frmNote = New frmPlayerNote(guidID)
+                    frmNote.ShowDialog()
                     ' ShowDialog does not dispose the form when it closes, so it is disposed here.
                     ' ShowDialog blocks, so the synch setting below is written only after the note
                     ' is closed.
-                    chkNote.Dispose()
-                    ' The value written is CStr(intYPos), which is "0" for every picture on this
+                    frmNote.Dispose()
+                    ' The value written is CStr(intColumn), which is "0" for every picture on this
                     ' row.
-                    clspConfigurations.Update("Synch", CStr(intYPos), "Synch bit")
+                    clspConfigurations.Update("Synch", CStr(intColumn), "Synch bit")
                 End If
                 ' A right click leaves here, so it never arms a drag.
                 Exit Sub
@@ -153,7 +153,7 @@ Partial Public Class frmRotationSetup
 
     ''' <summary>
     ''' The picPlayer005 handlers repeat those of picPlayer004 for slot 7,0. The slot must agree in
-    ''' UpdateLocation, intXPos and strFromLocation.
+    ''' UpdateLocation, intRow and strFromLocation.
     ''' </summary>
     Private Sub picPlayer005_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer005.MouseUp
 
@@ -171,17 +171,17 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer005_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer005.MouseDown
 
-        Dim intXPos As Integer, intYPos As Integer, intPositionID As Guid, chkNote As frmPlayerNote
+        Dim intRow As Integer, intColumn As Integer, guidID As Guid, frmNote As frmPlayerNote
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                intXPos = 7
-                intYPos = 0
-                intPositionID = clspRotationSetup.GetIDFromLocation(intQuarter, intXPos, intYPos)
-                If intPositionID <> Nothing Then
-                    chkNote = New frmPlayerNote(intPositionID)
-                    chkNote.ShowDialog()
-                    chkNote.Dispose()
-                    clspConfigurations.Update("Synch", CStr(intYPos), "Synch bit")
+                intRow = 7
+                intColumn = 0
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    frmNote = New frmPlayerNote(guidID)
+                    frmNote.ShowDialog()
+                    frmNote.Dispose()
+                    clspConfigurations.Update("Synch", CStr(intColumn), "Synch bit")
                 End If
                 Exit Sub
             Else
@@ -249,7 +249,7 @@ Partial Public Class frmRotationSetup
 
     ''' <summary>
     ''' The picPlayer006 handlers repeat those of picPlayer004 for slot 8,0. The slot must agree in
-    ''' UpdateLocation, intXPos and strFromLocation.
+    ''' UpdateLocation, intRow and strFromLocation.
     ''' </summary>
     Private Sub picPlayer006_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer006.MouseUp
 
@@ -267,17 +267,17 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer006_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer006.MouseDown
 
-        Dim intXPos As Integer, intYPos As Integer, intPositionID As Guid, chkNote As frmPlayerNote
+        Dim intRow As Integer, intColumn As Integer, guidID As Guid, frmNote As frmPlayerNote
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                intXPos = 8
-                intYPos = 0
-                intPositionID = clspRotationSetup.GetIDFromLocation(intQuarter, intXPos, intYPos)
-                If intPositionID <> Nothing Then
-                    chkNote = New frmPlayerNote(intPositionID)
-                    chkNote.ShowDialog()
-                    chkNote.Dispose()
-                    clspConfigurations.Update("Synch", CStr(intYPos), "Synch bit")
+                intRow = 8
+                intColumn = 0
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    frmNote = New frmPlayerNote(guidID)
+                    frmNote.ShowDialog()
+                    frmNote.Dispose()
+                    clspConfigurations.Update("Synch", CStr(intColumn), "Synch bit")
                 End If
                 Exit Sub
             Else
@@ -342,7 +342,7 @@ Partial Public Class frmRotationSetup
 
     ''' <summary>
     ''' The picPlayer007 handlers repeat those of picPlayer004 for slot 9,0. The slot must agree in
-    ''' UpdateLocation, intXPos and strFromLocation.
+    ''' UpdateLocation, intRow and strFromLocation.
     ''' </summary>
     Private Sub picPlayer007_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer007.MouseUp
 
@@ -360,17 +360,17 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer007_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer007.MouseDown
 
-        Dim intXPos As Integer, intYPos As Integer, intPositionID As Guid, chkNote As frmPlayerNote
+        Dim intRow As Integer, intColumn As Integer, guidID As Guid, frmNote As frmPlayerNote
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                intXPos = 9
-                intYPos = 0
-                intPositionID = clspRotationSetup.GetIDFromLocation(intQuarter, intXPos, intYPos)
-                If intPositionID <> Nothing Then
-                    chkNote = New frmPlayerNote(intPositionID)
-                    chkNote.ShowDialog()
-                    chkNote.Dispose()
-                    clspConfigurations.Update("Synch", CStr(intYPos), "Synch bit")
+                intRow = 9
+                intColumn = 0
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    frmNote = New frmPlayerNote(guidID)
+                    frmNote.ShowDialog()
+                    frmNote.Dispose()
+                    clspConfigurations.Update("Synch", CStr(intColumn), "Synch bit")
                 End If
                 Exit Sub
             Else
@@ -435,7 +435,7 @@ Partial Public Class frmRotationSetup
 
     ''' <summary>
     ''' The picPlayer008 handlers repeat those of picPlayer004 for slot 10,0. The slot must agree in
-    ''' UpdateLocation, intXPos and strFromLocation.
+    ''' UpdateLocation, intRow and strFromLocation.
     ''' </summary>
     Private Sub picPlayer008_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer008.MouseUp
 
@@ -453,17 +453,17 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer008_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer008.MouseDown
 
-        Dim intXPos As Integer, intYPos As Integer, intPositionID As Guid, chkNote As frmPlayerNote
+        Dim intRow As Integer, intColumn As Integer, guidID As Guid, frmNote As frmPlayerNote
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                intXPos = 10
-                intYPos = 0
-                intPositionID = clspRotationSetup.GetIDFromLocation(intQuarter, intXPos, intYPos)
-                If intPositionID <> Nothing Then
-                    chkNote = New frmPlayerNote(intPositionID)
-                    chkNote.ShowDialog()
-                    chkNote.Dispose()
-                    clspConfigurations.Update("Synch", CStr(intYPos), "Synch bit")
+                intRow = 10
+                intColumn = 0
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    frmNote = New frmPlayerNote(guidID)
+                    frmNote.ShowDialog()
+                    frmNote.Dispose()
+                    clspConfigurations.Update("Synch", CStr(intColumn), "Synch bit")
                 End If
                 Exit Sub
             Else
@@ -528,7 +528,7 @@ Partial Public Class frmRotationSetup
 
     ''' <summary>
     ''' The picPlayer009 handlers repeat those of picPlayer004 for slot 11,0. The slot must agree in
-    ''' UpdateLocation, intXPos and strFromLocation.
+    ''' UpdateLocation, intRow and strFromLocation.
     ''' </summary>
     Private Sub picPlayer009_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer009.MouseUp
 
@@ -546,17 +546,17 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer009_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer009.MouseDown
 
-        Dim intXPos As Integer, intYPos As Integer, intPositionID As Guid, chkNote As frmPlayerNote
+        Dim intRow As Integer, intColumn As Integer, guidID As Guid, frmNote As frmPlayerNote
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                intXPos = 11
-                intYPos = 0
-                intPositionID = clspRotationSetup.GetIDFromLocation(intQuarter, intXPos, intYPos)
-                If intPositionID <> Nothing Then
-                    chkNote = New frmPlayerNote(intPositionID)
-                    chkNote.ShowDialog()
-                    chkNote.Dispose()
-                    clspConfigurations.Update("Synch", CStr(intYPos), "Synch bit")
+                intRow = 11
+                intColumn = 0
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    frmNote = New frmPlayerNote(guidID)
+                    frmNote.ShowDialog()
+                    frmNote.Dispose()
+                    clspConfigurations.Update("Synch", CStr(intColumn), "Synch bit")
                 End If
                 Exit Sub
             Else
@@ -621,7 +621,7 @@ Partial Public Class frmRotationSetup
 
     ''' <summary>
     ''' The picPlayer010 handlers repeat those of picPlayer004 for slot 12,0. The slot must agree in
-    ''' UpdateLocation, intXPos and strFromLocation.
+    ''' UpdateLocation, intRow and strFromLocation.
     ''' </summary>
     Private Sub picPlayer010_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer010.MouseUp
 
@@ -639,17 +639,17 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer010_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer010.MouseDown
 
-        Dim intXPos As Integer, intYPos As Integer, intPositionID As Guid, chkNote As frmPlayerNote
+        Dim intRow As Integer, intColumn As Integer, guidID As Guid, frmNote As frmPlayerNote
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                intXPos = 12
-                intYPos = 0
-                intPositionID = clspRotationSetup.GetIDFromLocation(intQuarter, intXPos, intYPos)
-                If intPositionID <> Nothing Then
-                    chkNote = New frmPlayerNote(intPositionID)
-                    chkNote.ShowDialog()
-                    chkNote.Dispose()
-                    clspConfigurations.Update("Synch", CStr(intYPos), "Synch bit")
+                intRow = 12
+                intColumn = 0
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    frmNote = New frmPlayerNote(guidID)
+                    frmNote.ShowDialog()
+                    frmNote.Dispose()
+                    clspConfigurations.Update("Synch", CStr(intColumn), "Synch bit")
                 End If
                 Exit Sub
             Else
@@ -714,7 +714,7 @@ Partial Public Class frmRotationSetup
 
     ''' <summary>
     ''' The picPlayer011 handlers repeat those of picPlayer004 for slot 13,0. The slot must agree in
-    ''' UpdateLocation, intXPos and strFromLocation.
+    ''' UpdateLocation, intRow and strFromLocation.
     ''' </summary>
     Private Sub picPlayer011_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer011.MouseUp
 
@@ -732,17 +732,17 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer011_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer011.MouseDown
 
-        Dim intXPos As Integer, intYPos As Integer, intPositionID As Guid, chkNote As frmPlayerNote
+        Dim intRow As Integer, intColumn As Integer, guidID As Guid, frmNote As frmPlayerNote
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                intXPos = 13
-                intYPos = 0
-                intPositionID = clspRotationSetup.GetIDFromLocation(intQuarter, intXPos, intYPos)
-                If intPositionID <> Nothing Then
-                    chkNote = New frmPlayerNote(intPositionID)
-                    chkNote.ShowDialog()
-                    chkNote.Dispose()
-                    clspConfigurations.Update("Synch", CStr(intYPos), "Synch bit")
+                intRow = 13
+                intColumn = 0
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    frmNote = New frmPlayerNote(guidID)
+                    frmNote.ShowDialog()
+                    frmNote.Dispose()
+                    clspConfigurations.Update("Synch", CStr(intColumn), "Synch bit")
                 End If
                 Exit Sub
             Else

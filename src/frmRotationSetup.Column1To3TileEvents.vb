@@ -18,14 +18,14 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer106_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer106.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 8 'picPlayer106
-                Dim intInni As Integer = 1
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 8 'picPlayer106
+                Dim intColumn As Integer = 1
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picPlayer106.Image Is Nothing = False Then
@@ -98,14 +98,14 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer107_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer107.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 9 'picPlayer107
-                Dim intInni As Integer = 1
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 9 'picPlayer107
+                Dim intColumn As Integer = 1
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picPlayer107.Image Is Nothing = False Then
@@ -178,14 +178,14 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer108_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer108.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 10 'picPlayer108
-                Dim intInni As Integer = 1
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 10 'picPlayer108
+                Dim intColumn As Integer = 1
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picPlayer108.Image Is Nothing = False Then
@@ -258,14 +258,14 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer109_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer109.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 11 'picPlayer109
-                Dim intInni As Integer = 1
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 11 'picPlayer109
+                Dim intColumn As Integer = 1
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picPlayer109.Image Is Nothing = False Then
@@ -338,14 +338,14 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer110_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer110.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 12 'picPlayer110
-                Dim intInni As Integer = 1
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 12 'picPlayer110
+                Dim intColumn As Integer = 1
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picPlayer110.Image Is Nothing = False Then
@@ -418,14 +418,14 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer111_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer111.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 13 'picPlayer111
-                Dim intInni As Integer = 1
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 13 'picPlayer111
+                Dim intColumn As Integer = 1
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picPlayer111.Image Is Nothing = False Then
@@ -498,14 +498,14 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer112_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer112.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 14 'picPlayer112
-                Dim intInni As Integer = 1
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 14 'picPlayer112
+                Dim intColumn As Integer = 1
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picPlayer112.Image Is Nothing = False Then
@@ -564,14 +564,14 @@ Partial Public Class frmRotationSetup
     Private Sub picBench201_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picBench201.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 1 'picBench
-                Dim intInni As Integer = 2
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 1 'picBench
+                Dim intColumn As Integer = 2
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picBench201.Image Is Nothing = False Then
@@ -644,16 +644,16 @@ Partial Public Class frmRotationSetup
     Private Sub picNext201_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picNext201.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 2 'picNext
-                Dim intInni As Integer = 2
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 2 'picNext
+                Dim intColumn As Integer = 2
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
 
-                    LoadImagesToTempDataBase(intInni)
+                    LoadImagesToTempDataBase(intColumn)
                 End If
             Else
                 If picNext201.Image Is Nothing = False Then
@@ -726,14 +726,14 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer201_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer201.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 3 'picPlayer201
-                Dim intInni As Integer = 2
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 3 'picPlayer201
+                Dim intColumn As Integer = 2
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picPlayer201.Image Is Nothing = False Then
@@ -806,14 +806,14 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer202_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer202.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 4 'picPlayer202
-                Dim intInni As Integer = 2
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 4 'picPlayer202
+                Dim intColumn As Integer = 2
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picPlayer202.Image Is Nothing = False Then
@@ -886,14 +886,14 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer203_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer203.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 5 'picPlayer203
-                Dim intInni As Integer = 2
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 5 'picPlayer203
+                Dim intColumn As Integer = 2
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picPlayer203.Image Is Nothing = False Then
@@ -966,14 +966,14 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer204_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer204.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 6 'picPlayer204
-                Dim intInni As Integer = 2
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 6 'picPlayer204
+                Dim intColumn As Integer = 2
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picPlayer204.Image Is Nothing = False Then
@@ -1046,14 +1046,14 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer205_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer205.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 7 'picPlayer205
-                Dim intInni As Integer = 2
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 7 'picPlayer205
+                Dim intColumn As Integer = 2
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picPlayer205.Image Is Nothing = False Then
@@ -1126,14 +1126,14 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer206_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer206.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 8 'picPlayer206
-                Dim intInni As Integer = 2
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 8 'picPlayer206
+                Dim intColumn As Integer = 2
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picPlayer206.Image Is Nothing = False Then
@@ -1206,14 +1206,14 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer207_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer207.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 9 'picPlayer207
-                Dim intInni As Integer = 2
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 9 'picPlayer207
+                Dim intColumn As Integer = 2
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picPlayer207.Image Is Nothing = False Then
@@ -1286,14 +1286,14 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer208_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer208.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 10 'picPlayer208
-                Dim intInni As Integer = 2
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 10 'picPlayer208
+                Dim intColumn As Integer = 2
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picPlayer208.Image Is Nothing = False Then
@@ -1366,14 +1366,14 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer209_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer209.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 11 'picPlayer209
-                Dim intInni As Integer = 2
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 11 'picPlayer209
+                Dim intColumn As Integer = 2
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picPlayer209.Image Is Nothing = False Then
@@ -1446,14 +1446,14 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer210_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer210.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 12 'picPlayer210
-                Dim intInni As Integer = 2
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 12 'picPlayer210
+                Dim intColumn As Integer = 2
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picPlayer210.Image Is Nothing = False Then
@@ -1526,14 +1526,14 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer211_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer211.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 13 'picPlayer211
-                Dim intInni As Integer = 2
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 13 'picPlayer211
+                Dim intColumn As Integer = 2
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picPlayer211.Image Is Nothing = False Then
@@ -1606,14 +1606,14 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer212_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer212.MouseDown
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
-                Dim intQuaterNo As Integer = 14 'picPlayer212
-                Dim intInni As Integer = 2
-                Dim PlayerID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intQuaterNo, intInni)
-                If PlayerID <> Nothing Then
-                    Dim frmPlrNote As New frmPlayerNote(PlayerID)
+                Dim intRow As Integer = 14 'picPlayer212
+                Dim intColumn As Integer = 2
+                Dim guidID As Guid = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Dim frmPlrNote As New frmPlayerNote(guidID)
                     frmPlrNote.ShowDialog()
                     frmPlrNote.Dispose()
-                    clspConfigurations.Update("Synch", intInni, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
             Else
                 If picPlayer212.Image Is Nothing = False Then
@@ -1674,23 +1674,23 @@ Partial Public Class frmRotationSetup
     ''Denotes that the mouse is down over the element
     Private Sub picBench301_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picBench301.MouseDown
 
-        Dim Element As Guid
-        Dim Quarter As Integer
-        Dim Level As Integer
+        Dim guidID As Guid
+        Dim intColumn As Integer
+        Dim intRow As Integer
         Dim Note As frmPlayerNote
 
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
 
-                Level = 1
-                Quarter = 3
-                Element = clspRotationSetup.GetIDFromLocation(intQuarter, Level, Quarter)
-                If Element <> Nothing Then
-                    Note = New frmPlayerNote(Element)
+                intRow = 1
+                intColumn = 3
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Note = New frmPlayerNote(guidID)
                     Note.ShowDialog()
                     Note.Dispose()
 
-                    clspConfigurations.Update("Synch", CStr(Quarter), "Synch bit")
+                    clspConfigurations.Update("Synch", CStr(intColumn), "Synch bit")
 
                 End If
 
@@ -1789,23 +1789,23 @@ Partial Public Class frmRotationSetup
     ''Denotes that the mouse is down over the element
     Private Sub picPlayer307_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer307.MouseDown
 
-        Dim Element As Guid
-        Dim Quarter As Integer
-        Dim Level As Integer
+        Dim guidID As Guid
+        Dim intColumn As Integer
+        Dim intRow As Integer
         Dim Note As frmPlayerNote
 
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
 
-                Level = 9
-                Quarter = 3
-                Element = clspRotationSetup.GetIDFromLocation(intQuarter, Level, Quarter)
-                If Element <> Nothing Then
-                    Note = New frmPlayerNote(Element)
+                intRow = 9
+                intColumn = 3
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Note = New frmPlayerNote(guidID)
                     Note.ShowDialog()
                     Note.Dispose()
 
-                    clspConfigurations.Update("Synch", CStr(Quarter), "Synch bit")
+                    clspConfigurations.Update("Synch", CStr(intColumn), "Synch bit")
 
                 End If
 

@@ -9,10 +9,6 @@ Imports Infragistics.Win.UltraWinEditors
 Partial Public Class frmRotationSetup
     Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Designer generated code "
-
-#End Region
-
 #Region "BOX 308"
 
     ''When the user presses down the mouse button on Picture Box 1,
@@ -22,9 +18,9 @@ Partial Public Class frmRotationSetup
 
         ' Slot 10,3 has no MouseUp handler, so unlike slots 11 to 14 a double click here does not
         ' send the player to 2,3.
-        Dim Element As Guid
-        Dim Quarter As Integer
-        Dim Level As Integer
+        Dim guidID As Guid
+        Dim intColumn As Integer
+        Dim intRow As Integer
         Dim Note As frmPlayerNote
 
         Try
@@ -33,15 +29,15 @@ Partial Public Class frmRotationSetup
             ' middle included, arms a drag.
             If e.Button = Windows.Forms.MouseButtons.Right Then
 
-                Level = 10
-                Quarter = 3
-                ' Level and Quarter repeat this slot's own location, the same pair that is written
+                intRow = 10
+                intColumn = 3
+                ' intRow and intColumn repeat this slot's own location, the same pair that is written
                 ' to strFromLocation below.
-                Element = clspRotationSetup.GetIDFromLocation(intQuarter, Level, Quarter)
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
                 ' Comparing a Guid with Nothing tests against Guid.Empty, so an empty slot opens
                 ' no note and writes no setting.
-                If Element <> Nothing Then
-                    Note = New frmPlayerNote(Element)
+                If guidID <> Nothing Then
+                    Note = New frmPlayerNote(guidID)
                     Note.ShowDialog()
                     ' A form shown with ShowDialog is not disposed when it closes, hence the
                     ' explicit Dispose.
@@ -49,7 +45,7 @@ Partial Public Class frmRotationSetup
 
                     ' Runs only after the note dialog has closed, and writes this slot's quarter
                     ' as text, "3" here.
-                    clspConfigurations.Update("Synch", CStr(Quarter), "Synch bit")
+                    clspConfigurations.Update("Synch", CStr(intColumn), "Synch bit")
 
                 End If
 
@@ -147,7 +143,7 @@ Partial Public Class frmRotationSetup
 
 #End Region
 
-#Region "NEXT 309"
+#Region "BOX 309"
     ''' <summary>
     ''' Same count rules as picPlayer309_MouseUp below, for slot 11,3 moving to 2,3.
     ''' </summary>
@@ -178,23 +174,23 @@ Partial Public Class frmRotationSetup
     ''Denotes that the mouse is down over the element
     Private Sub picPlayer309_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer309.MouseDown
 
-        Dim Element As Guid
-        Dim Quarter As Integer
-        Dim Level As Integer
+        Dim guidID As Guid
+        Dim intColumn As Integer
+        Dim intRow As Integer
         Dim Note As frmPlayerNote
 
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
 
-                Level = 11
-                Quarter = 3
-                Element = clspRotationSetup.GetIDFromLocation(intQuarter, Level, Quarter)
-                If Element <> Nothing Then
-                    Note = New frmPlayerNote(Element)
+                intRow = 11
+                intColumn = 3
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Note = New frmPlayerNote(guidID)
                     Note.ShowDialog()
                     Note.Dispose()
 
-                    clspConfigurations.Update("Synch", CStr(Quarter), "Synch bit")
+                    clspConfigurations.Update("Synch", CStr(intColumn), "Synch bit")
 
                 End If
 
@@ -274,7 +270,7 @@ Partial Public Class frmRotationSetup
 
 #End Region
 
-#Region "NEXT 310"
+#Region "BOX 310"
     Private Sub picPlayer310_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer310.MouseUp
 
         If m_MouseCount >= 2 Then
@@ -299,24 +295,24 @@ Partial Public Class frmRotationSetup
     ''Denotes that the mouse is down over the element
     Private Sub picPlayer310_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer310.MouseDown
 
-        Dim Element As Guid
-        Dim Quarter As Integer
-        Dim Level As Integer
+        Dim guidID As Guid
+        Dim intColumn As Integer
+        Dim intRow As Integer
         Dim Note As frmPlayerNote
 
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
 
-                Level = 12
-                Quarter = 3
+                intRow = 12
+                intColumn = 3
                 ' Right-click rules as for slot 10,3, for slot 12,3.
-                Element = clspRotationSetup.GetIDFromLocation(intQuarter, Level, Quarter)
-                If Element <> Nothing Then
-                    Note = New frmPlayerNote(Element)
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Note = New frmPlayerNote(guidID)
                     Note.ShowDialog()
                     Note.Dispose()
 
-                    clspConfigurations.Update("Synch", CStr(Quarter), "Synch bit")
+                    clspConfigurations.Update("Synch", CStr(intColumn), "Synch bit")
 
                 End If
 
@@ -396,7 +392,7 @@ Partial Public Class frmRotationSetup
 
 #End Region
 
-#Region "NEXT 311"
+#Region "BOX 311"
     Private Sub picPlayer311_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer311.MouseUp
 
         If m_MouseCount >= 2 Then
@@ -421,24 +417,24 @@ Partial Public Class frmRotationSetup
     ''Denotes that the mouse is down over the element
     Private Sub picPlayer311_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer311.MouseDown
 
-        Dim Element As Guid
-        Dim Quarter As Integer
-        Dim Level As Integer
+        Dim guidID As Guid
+        Dim intColumn As Integer
+        Dim intRow As Integer
         Dim Note As frmPlayerNote
 
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
 
-                Level = 13
-                Quarter = 3
+                intRow = 13
+                intColumn = 3
                 ' Right-click rules as for slot 10,3, for slot 13,3.
-                Element = clspRotationSetup.GetIDFromLocation(intQuarter, Level, Quarter)
-                If Element <> Nothing Then
-                    Note = New frmPlayerNote(Element)
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Note = New frmPlayerNote(guidID)
                     Note.ShowDialog()
                     Note.Dispose()
 
-                    clspConfigurations.Update("Synch", CStr(Quarter), "Synch bit")
+                    clspConfigurations.Update("Synch", CStr(intColumn), "Synch bit")
 
                 End If
 
@@ -518,7 +514,7 @@ Partial Public Class frmRotationSetup
 
 #End Region
 
-#Region "NEXT 312"
+#Region "BOX 312"
 
     Private Sub picPlayer312_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer312.MouseUp
 
@@ -544,24 +540,24 @@ Partial Public Class frmRotationSetup
     ''Denotes that the mouse is down over the element
     Private Sub picPlayer312_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer312.MouseDown
 
-        Dim Element As Guid
-        Dim Quarter As Integer
-        Dim Level As Integer
+        Dim guidID As Guid
+        Dim intColumn As Integer
+        Dim intRow As Integer
         Dim Note As frmPlayerNote
 
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
 
-                Level = 14
-                Quarter = 3
+                intRow = 14
+                intColumn = 3
                 ' Right-click rules as for slot 10,3, for slot 14,3.
-                Element = clspRotationSetup.GetIDFromLocation(intQuarter, Level, Quarter)
-                If Element <> Nothing Then
-                    Note = New frmPlayerNote(Element)
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Note = New frmPlayerNote(guidID)
                     Note.ShowDialog()
                     Note.Dispose()
 
-                    clspConfigurations.Update("Synch", CStr(Quarter), "Synch bit")
+                    clspConfigurations.Update("Synch", CStr(intColumn), "Synch bit")
 
                 End If
 
@@ -641,7 +637,7 @@ Partial Public Class frmRotationSetup
 
 #End Region
 
-#Region "401 Quarter"
+#Region "BENCH 401, NEXT 401 AND BOX 401"
 
 
     ''When the user presses down the mouse button on Picture Box 1,
@@ -649,9 +645,9 @@ Partial Public Class frmRotationSetup
     ''Denotes that the mouse is down over the element
     Private Sub picBench401_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picBench401.MouseDown
 
-        Dim Element As Guid
-        Dim Quarter As Integer
-        Dim Level As Integer
+        Dim guidID As Guid
+        Dim intColumn As Integer
+        Dim intRow As Integer
         Dim Note As frmPlayerNote
 
         Try
@@ -659,15 +655,15 @@ Partial Public Class frmRotationSetup
 
                 ' In quarter 4 the bench slot is level 1, the next slot level 2 and the player
                 ' slot level 3.
-                Level = 1
-                Quarter = 4
-                Element = clspRotationSetup.GetIDFromLocation(intQuarter, Level, Quarter)
-                If Element <> Nothing Then
-                    Note = New frmPlayerNote(Element)
+                intRow = 1
+                intColumn = 4
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Note = New frmPlayerNote(guidID)
                     Note.ShowDialog()
                     Note.Dispose()
 
-                    clspConfigurations.Update("Synch", CStr(Quarter), "Synch bit")
+                    clspConfigurations.Update("Synch", CStr(intColumn), "Synch bit")
 
                 End If
 
@@ -772,24 +768,24 @@ Partial Public Class frmRotationSetup
     ''Denotes that the mouse is down over the element
     Private Sub picNext401_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picNext401.MouseDown
 
-        Dim Element As Guid
-        Dim Quarter As Integer
-        Dim Level As Integer
+        Dim guidID As Guid
+        Dim intColumn As Integer
+        Dim intRow As Integer
         Dim Note As frmPlayerNote
 
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
 
-                Level = 2
-                Quarter = 4
+                intRow = 2
+                intColumn = 4
                 ' Right-click rules as for slot 10,3, for slot 2,4.
-                Element = clspRotationSetup.GetIDFromLocation(intQuarter, Level, Quarter)
-                If Element <> Nothing Then
-                    Note = New frmPlayerNote(Element)
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Note = New frmPlayerNote(guidID)
                     Note.ShowDialog()
                     Note.Dispose()
 
-                    clspConfigurations.Update("Synch", CStr(Quarter), "Synch bit")
+                    clspConfigurations.Update("Synch", CStr(intColumn), "Synch bit")
 
                 End If
 
@@ -891,24 +887,24 @@ Partial Public Class frmRotationSetup
     ''Denotes that the mouse is down over the element
     Private Sub picPlayer401_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer401.MouseDown
 
-        Dim Element As Guid
-        Dim Quarter As Integer
-        Dim Level As Integer
+        Dim guidID As Guid
+        Dim intColumn As Integer
+        Dim intRow As Integer
         Dim Note As frmPlayerNote
 
         Try
             If e.Button = Windows.Forms.MouseButtons.Right Then
 
-                Level = 3
-                Quarter = 4
+                intRow = 3
+                intColumn = 4
                 ' Right-click rules as for slot 10,3, for slot 3,4.
-                Element = clspRotationSetup.GetIDFromLocation(intQuarter, Level, Quarter)
-                If Element <> Nothing Then
-                    Note = New frmPlayerNote(Element)
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
+                    Note = New frmPlayerNote(guidID)
                     Note.ShowDialog()
                     Note.Dispose()
 
-                    clspConfigurations.Update("Synch", CStr(Quarter), "Synch bit")
+                    clspConfigurations.Update("Synch", CStr(intColumn), "Synch bit")
 
                 End If
 

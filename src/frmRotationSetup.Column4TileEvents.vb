@@ -14,7 +14,7 @@ Partial Public Class frmRotationSetup
     ''' </summary>
     Private Sub picPlayer402_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer402.MouseUp
 
-        ' The send to position 2, row 4 fires on a release once m_MouseCount has already reached
+        ' The send to row 2, column 4 fires on a release once m_MouseCount has already reached
         ' 2. Below that, a release only counts if m_MouseIsDown survived from the press, which
         ' needs no MouseMove in between. Starting from 0, the third counted release moves the
         ' player. The count is shared by every picture, so releases on different slots add up
@@ -36,35 +36,35 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer402_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer402.MouseDown
 
-        Dim intPosition as Integer
         Dim intRow as Integer
-        Dim varPlayerID as System.Guid
+        Dim intColumn as Integer
+        Dim guidID as System.Guid
 
         Try
             'Bring up player note if this is the right button
             If e.Button = Windows.Forms.MouseButtons.Right Then
 
                 'Get the rotation setups
-                intPosition = 4
-                ' Position and row here must match the "4,4" stored below and the pair used in
+                intRow = 4
+                ' Row and column here must match the "4,4" stored below and the pair used in
                 ' DragDrop and MouseUp. Otherwise the note opened would belong to a different slot
                 ' than the one dragged.
-                intRow = 4
-                varPlayerID = clspRotationSetup.GetIDFromLocation(intQuarter, intPosition, intRow)
+                intColumn = 4
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
                 ' For a Guid, Nothing is the default value, so comparing against it skips both the
                 ' dialog and the synch update when the lookup yields the default.
-                If varPlayerID <> Nothing Then
+                If guidID <> Nothing Then
                     'Bring up player note dialog box
-                    Dim frmPlayerNote As New frmPlayerNote(varPlayerID)
+                    Dim frmPlayerNote As New frmPlayerNote(guidID)
                     frmPlayerNote.ShowDialog()
                     ' A form shown with ShowDialog is hidden rather than disposed when it closes,
                     ' so it is released here. The synch update below runs after the dialog closes,
-                    ' whatever the dialog returned, and passes intRow (4 here) as its second
+                    ' whatever the dialog returned, and passes intColumn (4 here) as its second
                     ' argument.
                     frmPlayerNote.Dispose()
 
                     'Put into synch bit
-                    clspConfigurations.Update("Synch", intRow, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
                 ' A right-click never arms a drag or changes strFromLocation. m_MouseIsDown keeps
                 ' whatever value it had before.
@@ -75,8 +75,8 @@ Partial Public Class frmRotationSetup
             ' leaves m_MouseIsDown unchanged, so no drag starts from it.
             If picPlayer402.Image IsNot Nothing Then
                 m_MouseIsDown = True
-                ' The source is stored as "position,row". picPlayer402 is position 4, row 4. Each
-                ' later picture is one position higher, up to picPlayer409 at 11.
+                ' The source is stored as "row,column". picPlayer402 is row 4, column 4. Each
+                ' later picture is one row higher, up to picPlayer409 at 11.
                 strFromLocation = "4,4"
             End If
 
@@ -150,7 +150,7 @@ Partial Public Class frmRotationSetup
             End If
 
             ' For example, "10,4" from picPlayer408 splits into "10" and "4", so two-digit
-            ' positions work. UpdateLocation takes the source pair first and this slot second. If
+            ' rows work. UpdateLocation takes the source pair first and this slot second. If
             ' strFromLocation was never set, Split returns a single element, strValues(1) throws,
             ' and the Catch below reports it.
             strValues = Split(strFromLocation,",")
@@ -165,8 +165,8 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer403_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer403.MouseUp
 
         If m_MouseCount >= 2 Then
-            ' picPlayer403 is position 5, row 4. A double-send moves that slot's player to
-            ' position 2, row 4, like the other slots.
+            ' picPlayer403 is row 5, column 4. A double-send moves that slot's player to
+            ' row 2, column 4, like the other slots.
             UpdateLocation(5, 4, 2, 4)
             m_MouseIsDown = False
             m_MouseCount = 1
@@ -181,26 +181,26 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer403_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer403.MouseDown
 
-        Dim intPosition as Integer
         Dim intRow as Integer
-        Dim varPlayerID as System.Guid
+        Dim intColumn as Integer
+        Dim guidID as System.Guid
 
         Try
             'Bring up player note if this is the right button
             If e.Button = Windows.Forms.MouseButtons.Right Then
 
                 'Get the rotation setups
-                intPosition = 5
-                intRow = 4
-                varPlayerID = clspRotationSetup.GetIDFromLocation(intQuarter, intPosition, intRow)
-                If varPlayerID <> Nothing Then
+                intRow = 5
+                intColumn = 4
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
                     'Bring up player note dialog box
-                    Dim frmPlayerNote As New frmPlayerNote(varPlayerID)
+                    Dim frmPlayerNote As New frmPlayerNote(guidID)
                     frmPlayerNote.ShowDialog()
                     frmPlayerNote.Dispose()
 
                     'Put into synch bit
-                    clspConfigurations.Update("Synch", intRow, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
                 Exit Sub
             End If
@@ -288,26 +288,26 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer404_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer404.MouseDown
 
-        Dim intPosition as Integer
         Dim intRow as Integer
-        Dim varPlayerID as System.Guid
+        Dim intColumn as Integer
+        Dim guidID as System.Guid
 
         Try
             'Bring up player note if this is the right button
             If e.Button = Windows.Forms.MouseButtons.Right Then
 
                 'Get the rotation setups
-                intPosition = 6
-                intRow = 4
-                varPlayerID = clspRotationSetup.GetIDFromLocation(intQuarter, intPosition, intRow)
-                If varPlayerID <> Nothing Then
+                intRow = 6
+                intColumn = 4
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
                     'Bring up player note dialog box
-                    Dim frmPlayerNote As New frmPlayerNote(varPlayerID)
+                    Dim frmPlayerNote As New frmPlayerNote(guidID)
                     frmPlayerNote.ShowDialog()
                     frmPlayerNote.Dispose()
 
                     'Put into synch bit
-                    clspConfigurations.Update("Synch", intRow, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
                 Exit Sub
             End If
@@ -395,26 +395,26 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer405_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer405.MouseDown
 
-        Dim intPosition as Integer
         Dim intRow as Integer
-        Dim varPlayerID as System.Guid
+        Dim intColumn as Integer
+        Dim guidID as System.Guid
 
         Try
             'Bring up player note if this is the right button
             If e.Button = Windows.Forms.MouseButtons.Right Then
 
                 'Get the rotation setups
-                intPosition = 7
-                intRow = 4
-                varPlayerID = clspRotationSetup.GetIDFromLocation(intQuarter, intPosition, intRow)
-                If varPlayerID <> Nothing Then
+                intRow = 7
+                intColumn = 4
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
                     'Bring up player note dialog box
-                    Dim frmPlayerNote As New frmPlayerNote(varPlayerID)
+                    Dim frmPlayerNote As New frmPlayerNote(guidID)
                     frmPlayerNote.ShowDialog()
                     frmPlayerNote.Dispose()
 
                     'Put into synch bit
-                    clspConfigurations.Update("Synch", intRow, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
                 Exit Sub
             End If
@@ -502,26 +502,26 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer406_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer406.MouseDown
 
-        Dim intPosition as Integer
         Dim intRow as Integer
-        Dim varPlayerID as System.Guid
+        Dim intColumn as Integer
+        Dim guidID as System.Guid
 
         Try
             'Bring up player note if this is the right button
             If e.Button = Windows.Forms.MouseButtons.Right Then
 
                 'Get the rotation setups
-                intPosition = 8
-                intRow = 4
-                varPlayerID = clspRotationSetup.GetIDFromLocation(intQuarter, intPosition, intRow)
-                If varPlayerID <> Nothing Then
+                intRow = 8
+                intColumn = 4
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
                     'Bring up player note dialog box
-                    Dim frmPlayerNote As New frmPlayerNote(varPlayerID)
+                    Dim frmPlayerNote As New frmPlayerNote(guidID)
                     frmPlayerNote.ShowDialog()
                     frmPlayerNote.Dispose()
 
                     'Put into synch bit
-                    clspConfigurations.Update("Synch", intRow, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
                 Exit Sub
             End If
@@ -609,26 +609,26 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer407_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer407.MouseDown
 
-        Dim intPosition as Integer
         Dim intRow as Integer
-        Dim varPlayerID as System.Guid
+        Dim intColumn as Integer
+        Dim guidID as System.Guid
 
         Try
             'Bring up player note if this is the right button
             If e.Button = Windows.Forms.MouseButtons.Right Then
 
                 'Get the rotation setups
-                intPosition = 9
-                intRow = 4
-                varPlayerID = clspRotationSetup.GetIDFromLocation(intQuarter, intPosition, intRow)
-                If varPlayerID <> Nothing Then
+                intRow = 9
+                intColumn = 4
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
                     'Bring up player note dialog box
-                    Dim frmPlayerNote As New frmPlayerNote(varPlayerID)
+                    Dim frmPlayerNote As New frmPlayerNote(guidID)
                     frmPlayerNote.ShowDialog()
                     frmPlayerNote.Dispose()
 
                     'Put into synch bit
-                    clspConfigurations.Update("Synch", intRow, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
                 Exit Sub
             End If
@@ -716,33 +716,33 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer408_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer408.MouseDown
 
-        Dim intPosition as Integer
         Dim intRow as Integer
-        Dim varPlayerID as System.Guid
+        Dim intColumn as Integer
+        Dim guidID as System.Guid
 
         Try
             'Bring up player note if this is the right button
             If e.Button = Windows.Forms.MouseButtons.Right Then
 
                 'Get the rotation setups
-                intPosition = 10
-                intRow = 4
-                varPlayerID = clspRotationSetup.GetIDFromLocation(intQuarter, intPosition, intRow)
-                If varPlayerID <> Nothing Then
+                intRow = 10
+                intColumn = 4
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
                     'Bring up player note dialog box
-                    Dim frmPlayerNote As New frmPlayerNote(varPlayerID)
+                    Dim frmPlayerNote As New frmPlayerNote(guidID)
                     frmPlayerNote.ShowDialog()
                     frmPlayerNote.Dispose()
 
                     'Put into synch bit
-                    clspConfigurations.Update("Synch", intRow, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
                 Exit Sub
             End If
 
             If picPlayer408.Image IsNot Nothing Then
                 m_MouseIsDown = True
-                ' "10,4" splits into two fields the same way single-digit positions do.
+                ' "10,4" splits into two fields the same way single-digit rows do.
                 strFromLocation = "10,4"
             End If
 
@@ -810,7 +810,7 @@ Partial Public Class frmRotationSetup
     Private Sub picPlayer409_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer409.MouseUp
 
         If m_MouseCount >= 2 Then
-            ' picPlayer409 is position 11, row 4, the highest position sent to position 2.
+            ' picPlayer409 is row 11, column 4, the highest row sent to row 2.
             UpdateLocation(11, 4, 2, 4)
             m_MouseIsDown = False
             m_MouseCount = 1
@@ -825,26 +825,26 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer409_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer409.MouseDown
 
-        Dim intPosition as Integer
         Dim intRow as Integer
-        Dim varPlayerID as System.Guid
+        Dim intColumn as Integer
+        Dim guidID as System.Guid
 
         Try
             'Bring up player note if this is the right button
             If e.Button = Windows.Forms.MouseButtons.Right Then
 
                 'Get the rotation setups
-                intPosition = 11
-                intRow = 4
-                varPlayerID = clspRotationSetup.GetIDFromLocation(intQuarter, intPosition, intRow)
-                If varPlayerID <> Nothing Then
+                intRow = 11
+                intColumn = 4
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
                     'Bring up player note dialog box
-                    Dim frmPlayerNote As New frmPlayerNote(varPlayerID)
+                    Dim frmPlayerNote As New frmPlayerNote(guidID)
                     frmPlayerNote.ShowDialog()
                     frmPlayerNote.Dispose()
 
                     'Put into synch bit
-                    clspConfigurations.Update("Synch", intRow, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
                 Exit Sub
             End If
@@ -934,26 +934,26 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer410_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer410.MouseDown
 
-        Dim intPosition as Integer
         Dim intRow as Integer
-        Dim varPlayerID as System.Guid
+        Dim intColumn as Integer
+        Dim guidID as System.Guid
 
         Try
             'Bring up player note if this is the right button
             If e.Button = Windows.Forms.MouseButtons.Right Then
 
                 'Get the rotation setups
-                intPosition = 12
-                intRow = 4
-                varPlayerID = clspRotationSetup.GetIDFromLocation(intQuarter, intPosition, intRow)
-                If varPlayerID <> Nothing Then
+                intRow = 12
+                intColumn = 4
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
                     'Bring up player note dialog box
-                    Dim frmPlayerNote As New frmPlayerNote(varPlayerID)
+                    Dim frmPlayerNote As New frmPlayerNote(guidID)
                     frmPlayerNote.ShowDialog()
                     frmPlayerNote.Dispose()
 
                     'Put into synch bit
-                    clspConfigurations.Update("Synch", intRow, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
                 Exit Sub
             End If
@@ -1041,26 +1041,26 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer411_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer411.MouseDown
 
-        Dim intPosition as Integer
         Dim intRow as Integer
-        Dim varPlayerID as System.Guid
+        Dim intColumn as Integer
+        Dim guidID as System.Guid
 
         Try
             'Bring up player note if this is the right button
             If e.Button = Windows.Forms.MouseButtons.Right Then
 
                 'Get the rotation setups
-                intPosition = 13
-                intRow = 4
-                varPlayerID = clspRotationSetup.GetIDFromLocation(intQuarter, intPosition, intRow)
-                If varPlayerID <> Nothing Then
+                intRow = 13
+                intColumn = 4
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
                     'Bring up player note dialog box
-                    Dim frmPlayerNote As New frmPlayerNote(varPlayerID)
+                    Dim frmPlayerNote As New frmPlayerNote(guidID)
                     frmPlayerNote.ShowDialog()
                     frmPlayerNote.Dispose()
 
                     'Put into synch bit
-                    clspConfigurations.Update("Synch", intRow, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
                 Exit Sub
             End If
@@ -1148,26 +1148,26 @@ Partial Public Class frmRotationSetup
 
     Private Sub picPlayer412_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picPlayer412.MouseDown
 
-        Dim intPosition as Integer
         Dim intRow as Integer
-        Dim varPlayerID as System.Guid
+        Dim intColumn as Integer
+        Dim guidID as System.Guid
 
         Try
             'Bring up player note if this is the right button
             If e.Button = Windows.Forms.MouseButtons.Right Then
 
                 'Get the rotation setups
-                intPosition = 14
-                intRow = 4
-                varPlayerID = clspRotationSetup.GetIDFromLocation(intQuarter, intPosition, intRow)
-                If varPlayerID <> Nothing Then
+                intRow = 14
+                intColumn = 4
+                guidID = clspRotationSetup.GetIDFromLocation(intQuarter, intRow, intColumn)
+                If guidID <> Nothing Then
                     'Bring up player note dialog box
-                    Dim frmPlayerNote As New frmPlayerNote(varPlayerID)
+                    Dim frmPlayerNote As New frmPlayerNote(guidID)
                     frmPlayerNote.ShowDialog()
                     frmPlayerNote.Dispose()
 
                     'Put into synch bit
-                    clspConfigurations.Update("Synch", intRow, "Synch bit")
+                    clspConfigurations.Update("Synch", intColumn, "Synch bit")
                 End If
                 Exit Sub
             End If

@@ -25,10 +25,10 @@ Public Class clsDoubleBuffer
     ' Arguments   : Width, Height of the surface
     ' Returns     : None
     '
-    Public Sub New(ByVal intHeight As Integer, ByVal intWidth As Integer)
+    Public Sub New(ByVal intWidth As Integer, ByVal intHeight As Integer)
         ' Create graphic objects on memory (equivalent to create 
         ' dimentionless device context API)
-        m_bmpBackBuffer = New System.Drawing.Bitmap(intHeight, intWidth)
+        m_bmpBackBuffer = New System.Drawing.Bitmap(intWidth, intHeight)
         ' Load on a Graphics class
         m_gCanvas = Graphics.FromImage(m_bmpBackBuffer)
         ' Clear surface
@@ -39,14 +39,14 @@ Public Class clsDoubleBuffer
     ' Arguments   : Width, Height of the surface
     ' Returns     : None
     '
-    Public Sub Resize(ByVal intHeight As Integer, ByVal intWidth As Integer)
+    Public Sub Resize(ByVal intWidth As Integer, ByVal intHeight As Integer)
         ' Dispose the Graphics before the Bitmap it draws on. Any Canvas reference taken earlier
         ' is invalid after this, so callers must read Canvas again.
         m_gCanvas.Dispose()
         m_bmpBackBuffer.Dispose()
         ' The old picture is not carried over, and unlike New this surface is not cleared to
         ' black.
-        m_bmpBackBuffer = New System.Drawing.Bitmap(intHeight, intWidth)
+        m_bmpBackBuffer = New System.Drawing.Bitmap(intWidth, intHeight)
         m_gCanvas = Graphics.FromImage(m_bmpBackBuffer)
     End Sub
     '

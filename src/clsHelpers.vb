@@ -88,28 +88,28 @@ Public Class clsHelpers
     Public Shared Function BuildGuernsey(bmpGuernsey As Bitmap, strPlayerNum As String, strPlayerName As String) As Bitmap
 
         Dim bmpReturnValue As Bitmap = Nothing
-        Dim intSurnameSize, intFirstNameSize As Integer
+        Dim intNumberSize, intNameSize As Integer
 
         If Not bmpGuernsey Is Nothing Then
             bmpReturnValue = New Bitmap(bmpGuernsey)
             ' Sizes are in pixels, taken from the image height and rounded to Integer. For a
             ' 400 px image the number font is 120 px and the name font is 24 px.
-            intSurnameSize = (bmpGuernsey.Height * 0.3)
-            intFirstNameSize = (bmpGuernsey.Height * 0.06)
+            intNumberSize = (bmpGuernsey.Height * 0.3)
+            intNameSize = (bmpGuernsey.Height * 0.06)
 
             Using g As Graphics = Graphics.FromImage(bmpReturnValue)
 
                 ' The number starts at 0.7 of its font size from the top and the name at 1.7,
                 ' which for 120 gives 84 and 204. This puts the name just below the number.
-                Dim rText As New Rectangle(0, intSurnameSize * 0.7, bmpReturnValue.Width, bmpReturnValue.Height - (intSurnameSize * 0.7))
-                Using fBigFont As Font = New Font(FontFamily.GenericSansSerif, intSurnameSize, GraphicsUnit.Pixel)
+                Dim rText As New Rectangle(0, intNumberSize * 0.7, bmpReturnValue.Width, bmpReturnValue.Height - (intNumberSize * 0.7))
+                Using fBigFont As Font = New Font(FontFamily.GenericSansSerif, intNumberSize, GraphicsUnit.Pixel)
                     ' Outline width is font size / 20, rounded to Integer, so 120 gives 6 and
                     ' 24 gives 1.
-                    DrawOutlinedText(g, rText, strPlayerNum, StringAlignment.Center, StringAlignment.Near, fBigFont, Color.White, Color.Black, intSurnameSize / 20)
+                    DrawOutlinedText(g, rText, strPlayerNum, StringAlignment.Center, StringAlignment.Near, fBigFont, Color.White, Color.Black, intNumberSize / 20)
                 End Using
-                rText = New Rectangle(0, intSurnameSize * 1.7, bmpReturnValue.Width, bmpReturnValue.Height - (intSurnameSize * 1.7))
-                Using fBigFont As Font = New Font(FontFamily.GenericSansSerif, intFirstNameSize, GraphicsUnit.Pixel)
-                    DrawOutlinedText(g, rText, strPlayerName, StringAlignment.Center, StringAlignment.Near, fBigFont, Color.White, Color.Black, intFirstNameSize / 20)
+                rText = New Rectangle(0, intNumberSize * 1.7, bmpReturnValue.Width, bmpReturnValue.Height - (intNumberSize * 1.7))
+                Using fNameFont As Font = New Font(FontFamily.GenericSansSerif, intNameSize, GraphicsUnit.Pixel)
+                    DrawOutlinedText(g, rText, strPlayerName, StringAlignment.Center, StringAlignment.Near, fNameFont, Color.White, Color.Black, intNameSize / 20)
                 End Using
 
             End Using

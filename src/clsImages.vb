@@ -58,7 +58,7 @@ Public Class clsImages
 	''' </summary>
 	Public Shared Function ReadImageToByteArray(ByVal strFileName As String, Optional ByRef intSize As Integer = 0) As Byte()
 		Dim myFileStream As System.IO.FileStream = Nothing
-		Dim bytDummy() As Byte
+		Dim bytData() As Byte
 		Dim fInfo As FileInfo
 		Dim lngFileSize As Long
 
@@ -69,14 +69,14 @@ Public Class clsImages
 			' Files of 2 GB or more overflow the Integer here and take the error path.
 			intSize = lngFileSize
 			Dim nBytes As Long = Convert.ToInt32(lngFileSize)
-			ReDim bytDummy(nBytes - 1)
-			myFileStream.Read(bytDummy, 0, nBytes)
+			ReDim bytData(nBytes - 1)
+			myFileStream.Read(bytData, 0, nBytes)
 		Catch ex As Exception
 			MessageBox.Show("Error reading image to array :" & ex.Message)
 		Finally
 			If myFileStream IsNot Nothing Then myFileStream.Close()
 		End Try
-		Return bytDummy
+		Return bytData
 	End Function
 
 	#End Region

@@ -157,7 +157,7 @@ Public Class frmGameDaySetup
     ''' new GameDayID so that btnDeselect_Click can delete both by the same ID.
     ''' </summary>
     Private Sub btnSelect_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSelect.Click
-        Dim guidNewGameDday As Guid
+        Dim guidNewGameDayID As Guid
 
         ' Loop through selected rows
         For i As Integer = 0 To dgHomeSquad.Rows.Count - 1
@@ -165,9 +165,9 @@ Public Class frmGameDaySetup
                 m_guidPlayerID = dgHomeSquad.Rows(i).Cells("PlayerID").Value
 
                 ' Insert Player
-                guidNewGameDday = clspGameDay.Insert(m_guidHomeTeamID, m_guidPlayerID, dtGameDay.Value, "", True)
+                guidNewGameDayID = clspGameDay.Insert(m_guidHomeTeamID, m_guidPlayerID, dtGameDay.Value, "", True)
                 ' Insert GameDayJournal Player
-                clspGameDayJournal.Insert(guidNewGameDday, m_guidHomeTeamID, m_guidPlayerID, dtGameDay.Value, "", True)
+                clspGameDayJournal.Insert(guidNewGameDayID, m_guidHomeTeamID, m_guidPlayerID, dtGameDay.Value, "", True)
             End If
         Next
 
@@ -192,14 +192,14 @@ Public Class frmGameDaySetup
     ''' Counts only ticked squad rows, shown as "Selected : n".
     ''' </summary>
     Private Sub CountSelectedPlayers()
-        Dim lngTotal As Integer = 0
+        Dim intTotal As Integer = 0
 
         For i As Integer = 0 To dgHomeSquad.Rows.Count - 1
             If dgHomeSquad.Rows(i).Cells("Selected").Value Then
-                lngTotal += 1
+                intTotal += 1
             End If
         Next
-        lblHomeSquad.Text = "Selected : " & lngTotal
+        lblHomeSquad.Text = "Selected : " & intTotal
     End Sub
 
     ''' <summary>
@@ -409,7 +409,7 @@ Public Class frmGameDaySetup
     ''' This mirrors btnSelect_Click, filed under m_guidOppoTeamID.
     ''' </summary>
     Private Sub btnOppoSelect_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOppoSelect.Click
-        Dim guidNewGameDday As Guid
+        Dim guidNewGameDayID As Guid
 
         ' Loop through selected rows
         For i As Integer = 0 To dgOppoSquad.Rows.Count - 1
@@ -417,9 +417,9 @@ Public Class frmGameDaySetup
                 m_guidPlayerID = dgOppoSquad.Rows(i).Cells("PlayerID").Value
 
                 ' Insert Player
-                guidNewGameDday = clspGameDay.Insert(m_guidOppoTeamID, m_guidPlayerID, dtGameDay.Value, "", True)
+                guidNewGameDayID = clspGameDay.Insert(m_guidOppoTeamID, m_guidPlayerID, dtGameDay.Value, "", True)
                 ' Insert GameDayJournal Player
-                clspGameDayJournal.Insert(guidNewGameDday, m_guidOppoTeamID, m_guidPlayerID, dtGameDay.Value, "", True)
+                clspGameDayJournal.Insert(guidNewGameDayID, m_guidOppoTeamID, m_guidPlayerID, dtGameDay.Value, "", True)
             End If
         Next
 
@@ -437,14 +437,14 @@ Public Class frmGameDaySetup
     End Sub
 
     Private Sub CountSelectedOppoPlayers()
-        Dim lngTotal As Integer = 0
+        Dim intTotal As Integer = 0
 
         For i As Integer = 0 To dgOppoSquad.Rows.Count - 1
             If dgOppoSquad.Rows(i).Cells("Selected").Value Then
-                lngTotal += 1
+                intTotal += 1
             End If
         Next
-        lblOppoSquad.Text = "Selected : " & lngTotal
+        lblOppoSquad.Text = "Selected : " & intTotal
     End Sub
 
     ''' <summary>

@@ -23,9 +23,9 @@ Public Class frmParent
             Dim sgdGroup As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarGroup
             Dim adminGroup As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarGroup
             Dim btnGD As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem
-            Dim btnHTeam As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem
+            Dim btnAdmin As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem
             Dim btnSetup As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem
-            Dim btnSetup2008 As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem
+            Dim btnClub As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem
             Dim btnRTG As Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem
 
             Dim i As Integer
@@ -127,19 +127,19 @@ Public Class frmParent
                         imgLogo = Nothing
                     End If
 
-                    btnSetup2008 = New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem
+                    btnClub = New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem
                     ' The club name is the key and is copied to gstrTeamName when the item is
                     ' clicked.
-                    btnSetup2008.Key = dv(j)("ClubName").ToString
-                    btnSetup2008.Text = dv(j)("ClubName")
+                    btnClub.Key = dv(j)("ClubName").ToString
+                    btnClub.Text = dv(j)("ClubName")
 
                     ' imgLogo is reassigned on every branch above, so one club's logo never
                     ' carries over to the next.
                     If imgLogo Is Nothing = False Then
-                        btnSetup2008.Settings.AppearancesSmall.Appearance.Image = imgLogo
-                        btnSetup2008.Settings.AppearancesLarge.Appearance.Image = imgLogo
+                        btnClub.Settings.AppearancesSmall.Appearance.Image = imgLogo
+                        btnClub.Settings.AppearancesLarge.Appearance.Image = imgLogo
                     End If
-                    Me.MainMenu.Groups.Item("Clubs Setup").Items.Add(btnSetup2008)
+                    Me.MainMenu.Groups.Item("Clubs Setup").Items.Add(btnClub)
                 Next
 
             End If
@@ -150,23 +150,23 @@ Public Class frmParent
             adminGroup.Key = "Administration"
             Me.MainMenu.Groups.Add(adminGroup)
 
-            btnHTeam = New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem
+            btnAdmin = New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem
             ' Administration keys are passed as integers to frmAdministration, so they must stay
             ' numeric.
-            btnHTeam.Key = CStr(0)
-            btnHTeam.Text = "Play Call"
+            btnAdmin.Key = CStr(0)
+            btnAdmin.Text = "Play Call"
             instancebmp = New Bitmap(strPath, True)
-            btnHTeam.Settings.AppearancesSmall.Appearance.Image = instancebmp
-            btnHTeam.Settings.AppearancesLarge.Appearance.Image = instancebmp
-            Me.MainMenu.Groups.Item("Administration").Items.Add(btnHTeam)
+            btnAdmin.Settings.AppearancesSmall.Appearance.Image = instancebmp
+            btnAdmin.Settings.AppearancesLarge.Appearance.Image = instancebmp
+            Me.MainMenu.Groups.Item("Administration").Items.Add(btnAdmin)
 
-            btnHTeam = New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem
-            btnHTeam.Key = CStr(1)
-            btnHTeam.Text = "Rotation - Label Name "
+            btnAdmin = New Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarItem
+            btnAdmin.Key = CStr(1)
+            btnAdmin.Text = "Rotation - Label Name "
             instancebmp = New Bitmap(strPath, True)
-            btnHTeam.Settings.AppearancesSmall.Appearance.Image = instancebmp
-            btnHTeam.Settings.AppearancesLarge.Appearance.Image = instancebmp
-            Me.MainMenu.Groups.Item("Administration").Items.Add(btnHTeam)
+            btnAdmin.Settings.AppearancesSmall.Appearance.Image = instancebmp
+            btnAdmin.Settings.AppearancesLarge.Appearance.Image = instancebmp
+            Me.MainMenu.Groups.Item("Administration").Items.Add(btnAdmin)
 
             Me.MainMenu.Refresh()
         Catch ex As Exception

@@ -12,20 +12,20 @@ Public Class frmPlayerNote
     End Sub
  
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
-        Dim sqlPramsLoc(0) As SqlParameter
-        sqlPramsLoc(0) = New SqlParameter("@RotationNote", txtNote.Text)
+        Dim sqlParams(0) As SqlParameter
+        sqlParams(0) = New SqlParameter("@RotationNote", txtNote.Text)
 
-        clspRotationSetup.Update(guidLocation, sqlPramsLoc)
+        clspRotationSetup.Update(guidLocation, sqlParams)
         ' Close runs only after Update returns, so a failed save leaves the form open.
         Me.Close()
     End Sub
 
     Private Sub ClearNoteCloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearNoteCloseToolStripMenuItem.Click
-        Dim sqlPramsLoc(0) As SqlParameter
+        Dim sqlParams(0) As SqlParameter
         ' Clearing stores an empty string, not a database null.
-        sqlPramsLoc(0) = New SqlParameter("@RotationNote", "")
+        sqlParams(0) = New SqlParameter("@RotationNote", "")
 
-        clspRotationSetup.Update(guidLocation, sqlPramsLoc)
+        clspRotationSetup.Update(guidLocation, sqlParams)
         Me.Close()
     End Sub
 

@@ -107,7 +107,7 @@ Partial Public Class frmRotationGameDay
         End If
     End Sub
 
-    Private Function GameTimeRemainingWait(ByVal strRFiDData As String, ByVal Worker As BackgroundWorker, ByVal e As System.ComponentModel.DoWorkEventArgs) As String
+    Private Function GameTimeRemainingWait(ByVal strArgument As String, ByVal Worker As BackgroundWorker, ByVal e As System.ComponentModel.DoWorkEventArgs) As String
 
         Dim lngSecondPassed As Long
         Dim strTime As String
@@ -124,7 +124,7 @@ Partial Public Class frmRotationGameDay
 
         lngSecondPassed = Math.Max(lngGameTime - lngSecondPassed, 0)
 
-        strTime = FormatHoursMinutes(lngSecondPassed)
+        strTime = FormatMinutesSeconds(lngSecondPassed)
 
         Return strTime
 
@@ -186,18 +186,18 @@ Partial Public Class frmRotationGameDay
         End If
     End Sub
 
-    Private Function TotalTimePlayedWait(ByVal strRFiDData As String, ByVal Worker As BackgroundWorker, ByVal e As System.ComponentModel.DoWorkEventArgs) As String
+    Private Function TotalTimePlayedWait(ByVal strArgument As String, ByVal Worker As BackgroundWorker, ByVal e As System.ComponentModel.DoWorkEventArgs) As String
 
         Dim lngSecondPassed As Long
         Dim strTime As String
 
         System.Threading.Thread.Sleep(333)
 
-        ' Whole seconds from tmrTotalTimePlayed to now, with no upper limit, unlike the game
+        ' Whole seconds from TotalTimePlayedStart to now, with no upper limit, unlike the game
         ' clock.
-        lngSecondPassed = DateDiff(DateInterval.Second, tmrTotalTimePlayed, Now)
+        lngSecondPassed = DateDiff(DateInterval.Second, TotalTimePlayedStart, Now)
 
-        strTime = FormatHoursMinutes(lngSecondPassed)
+        strTime = FormatMinutesSeconds(lngSecondPassed)
 
         Return strTime
 

@@ -27,9 +27,9 @@ Partial Public Class frmRotationGameDay
         Dim lp As Integer
         Dim ds As DataSet
         Dim intImageCount As Integer = 1
-        Dim strRowColumn As String
+        Dim strNameLine0 As String
         Dim strColour As String
-        Dim strThumpCount As String
+        Dim strTag As String
 
         Try
 
@@ -46,14 +46,14 @@ Partial Public Class frmRotationGameDay
                 ' on in dataset order. A player with no box for the next number gets no tile and,
                 ' in this branch, no row.
                 For lp = 0 To ds.Tables(0).Rows.Count - 1
-                    strRowColumn = ds.Tables(0).Rows(lp)("PlayerGuernseyNum") & " " & ds.Tables(0).Rows(lp)("PlayerAbbrName")
+                    strNameLine0 = ds.Tables(0).Rows(lp)("PlayerGuernseyNum") & " " & ds.Tables(0).Rows(lp)("PlayerAbbrName")
                     For Each ctrl As Control In Column99.Controls
                         If TypeOf ctrl Is PictureBox Then
                             If CType(ctrl, PictureBox).Image Is Nothing Then
-                                strThumpCount = CType(ctrl, PictureBox).Tag
+                                strTag = CType(ctrl, PictureBox).Tag
                                 ' Tag must hold a whole number; any other value makes CInt throw,
                                 ' and the Catch below ends the whole load.
-                                If CInt(strThumpCount) = intImageCount Then
+                                If CInt(strTag) = intImageCount Then
                                     intImageCount += 1
                                     ' Players with no colour stored are drawn in black.
                                     If ds.Tables(0).Rows(lp)("PlayerColour") Is System.DBNull.Value Then
@@ -61,9 +61,9 @@ Partial Public Class frmRotationGameDay
                                     Else
                                         strColour = ds.Tables(0).Rows(lp)("PlayerColour")
                                     End If
-                                    CType(ctrl, PictureBox).Image = DrawText(strRowColumn, 14, strColour, 3, intColumn)
+                                    CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 3, intColumn)
                                     ' No need to check whether in the table or not, just insert the details.
-                                    clspRotationSetup.Insert(intQuarter, ds.Tables(0).Rows(lp)("PlayerID"), CInt(strThumpCount), 99, "")
+                                    clspRotationSetup.Insert(intQuarter, ds.Tables(0).Rows(lp)("PlayerID"), CInt(strTag), 99, "")
                                     ' Stops after one box, so each player fills exactly one slot.
                                     Exit For
                                 End If
@@ -82,25 +82,25 @@ Partial Public Class frmRotationGameDay
                         ClearPictureboxes(intColumn)
                         ds = clspPlayers.GetDataSet(mdlVariables.gguidHomeTeamID, True)
                         For lp = 0 To ds.Tables(0).Rows.Count - 1
-                            strRowColumn = ds.Tables(0).Rows(lp)("PlayerGuernseyNum") & " " & ds.Tables(0).Rows(lp)("PlayerAbbrName")
+                            strNameLine0 = ds.Tables(0).Rows(lp)("PlayerGuernseyNum") & " " & ds.Tables(0).Rows(lp)("PlayerAbbrName")
                             For Each ctrl As Control In Column99.Controls
                                 If TypeOf ctrl Is PictureBox Then
                                     If CType(ctrl, PictureBox).Image Is Nothing Then
-                                        strThumpCount = CType(ctrl, PictureBox).Tag
-                                        If CInt(strThumpCount) = intImageCount Then
+                                        strTag = CType(ctrl, PictureBox).Tag
+                                        If CInt(strTag) = intImageCount Then
                                             intImageCount += 1
                                             If ds.Tables(0).Rows(lp)("PlayerColour") Is System.DBNull.Value Then
                                                 strColour = "Black"
                                             Else
                                                 strColour = ds.Tables(0).Rows(lp)("PlayerColour")
                                             End If
-                                            CType(ctrl, PictureBox).Image = DrawText(strRowColumn, 14, strColour, 3, intColumn)
+                                            CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 3, intColumn)
                                             ' Only the insert is guarded. Reloading the bench
                                             ' redraws every player but adds a column 99 row only
                                             ' for players not already there, so repeated loads do
                                             ' not duplicate rows.
                                             If clspRotationSetup.CheckPlayerOnTeam(intQuarter, 99, ds.Tables(0).Rows(lp)("PlayerID")) = False Then
-                                                clspRotationSetup.Insert(intQuarter, ds.Tables(0).Rows(lp)("PlayerID"), CInt(strThumpCount), 99, "")
+                                                clspRotationSetup.Insert(intQuarter, ds.Tables(0).Rows(lp)("PlayerID"), CInt(strTag), 99, "")
                                             End If
                                             Exit For
                                         End If
@@ -119,7 +119,7 @@ Partial Public Class frmRotationGameDay
                         ' 3.
                         ds = clspRotationSetup.GetDataSet(intQuarter, intColumn)
                         For lp = 0 To ds.Tables(0).Rows.Count - 1
-                            strRowColumn = ds.Tables(0).Rows(lp)("PlayerGuernseyNum") & " " & ds.Tables(0).Rows(lp)("PlayerAbbrName")
+                            strNameLine0 = ds.Tables(0).Rows(lp)("PlayerGuernseyNum") & " " & ds.Tables(0).Rows(lp)("PlayerAbbrName")
                             If ds.Tables(0).Rows(lp)("RotationNote") Is System.DBNull.Value Then
                                 ' strPlayerNote is a form field. It is overwritten for every row
                                 ' and is left holding the last row's note.
@@ -130,8 +130,8 @@ Partial Public Class frmRotationGameDay
                             For Each ctrl As Control In Column0.Controls
                                 If TypeOf ctrl Is PictureBox Then
                                     If CType(ctrl, PictureBox).Image Is Nothing Then
-                                        strThumpCount = CType(ctrl, PictureBox).Tag
-                                        If CInt(strThumpCount) = intImageCount Then
+                                        strTag = CType(ctrl, PictureBox).Tag
+                                        If CInt(strTag) = intImageCount Then
                                             intImageCount += 1
                                             If ds.Tables(0).Rows(lp)("PlayerColour") Is System.DBNull.Value Then
                                                 strColour = "Black"
@@ -141,18 +141,18 @@ Partial Public Class frmRotationGameDay
                                             ' The fourth DrawText argument is 1 for slot 1, 2 for
                                             ' slot 2 and 3 for every later slot. Bench tiles
                                             ' always use 3.
-                                            If CInt(strThumpCount) = 1 Then
-                                                CType(ctrl, PictureBox).Image = DrawText(strRowColumn, 14, strColour, 1, intColumn)
-                                            ElseIf CInt(strThumpCount) = 2 Then
-                                                CType(ctrl, PictureBox).Image = DrawText(strRowColumn, 14, strColour, 2, intColumn)
+                                            If CInt(strTag) = 1 Then
+                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 1, intColumn)
+                                            ElseIf CInt(strTag) = 2 Then
+                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 2, intColumn)
                                             Else
-                                                CType(ctrl, PictureBox).Image = DrawText(strRowColumn, 14, strColour, 3, intColumn)
+                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 3, intColumn)
                                             End If
                                             ' No need to check whether in the table or not, just update the details.
                                             If ds.Tables(0).Rows(lp)("RotationNote") Is System.DBNull.Value Then
-                                                clspRotationSetup.Update(CType(ds.Tables(0).Rows(lp)("RotationSetupID"), Guid), intQuarter, CType(ds.Tables(0).Rows(lp)("PlayerID"), Guid), CInt(strThumpCount), intColumn, "")
+                                                clspRotationSetup.Update(CType(ds.Tables(0).Rows(lp)("RotationSetupID"), Guid), intQuarter, CType(ds.Tables(0).Rows(lp)("PlayerID"), Guid), CInt(strTag), intColumn, "")
                                             Else
-                                                clspRotationSetup.Update(CType(ds.Tables(0).Rows(lp)("RotationSetupID"), Guid), intQuarter, CType(ds.Tables(0).Rows(lp)("PlayerID"), Guid), CInt(strThumpCount), intColumn, ds.Tables(0).Rows(lp)("RotationNote"))
+                                                clspRotationSetup.Update(CType(ds.Tables(0).Rows(lp)("RotationSetupID"), Guid), intQuarter, CType(ds.Tables(0).Rows(lp)("PlayerID"), Guid), CInt(strTag), intColumn, ds.Tables(0).Rows(lp)("RotationNote"))
                                             End If
                                             Exit For
                                         End If
@@ -166,7 +166,7 @@ Partial Public Class frmRotationGameDay
                         intImageCount = 1
                         ds = clspRotationSetup.GetDataSet(intQuarter, intColumn)
                         For lp = 0 To ds.Tables(0).Rows.Count - 1
-                            strRowColumn = ds.Tables(0).Rows(lp)("PlayerGuernseyNum") & " " & ds.Tables(0).Rows(lp)("PlayerAbbrName")
+                            strNameLine0 = ds.Tables(0).Rows(lp)("PlayerGuernseyNum") & " " & ds.Tables(0).Rows(lp)("PlayerAbbrName")
                             If ds.Tables(0).Rows(lp)("RotationNote") Is System.DBNull.Value Then
                                 strPlayerNote = ""
                             Else
@@ -175,26 +175,26 @@ Partial Public Class frmRotationGameDay
                             For Each ctrl As Control In Column1.Controls
                                 If TypeOf ctrl Is PictureBox Then
                                     If CType(ctrl, PictureBox).Image Is Nothing Then
-                                        strThumpCount = CType(ctrl, PictureBox).Tag
-                                        If CInt(strThumpCount) = intImageCount Then
+                                        strTag = CType(ctrl, PictureBox).Tag
+                                        If CInt(strTag) = intImageCount Then
                                             intImageCount += 1
                                             If ds.Tables(0).Rows(lp)("PlayerColour") Is System.DBNull.Value Then
                                                 strColour = "Black"
                                             Else
                                                 strColour = ds.Tables(0).Rows(lp)("PlayerColour")
                                             End If
-                                            If CInt(strThumpCount) = 1 Then
-                                                CType(ctrl, PictureBox).Image = DrawText(strRowColumn, 14, strColour, 1, intColumn)
-                                            ElseIf CInt(strThumpCount) = 2 Then
-                                                CType(ctrl, PictureBox).Image = DrawText(strRowColumn, 14, strColour, 2, intColumn)
+                                            If CInt(strTag) = 1 Then
+                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 1, intColumn)
+                                            ElseIf CInt(strTag) = 2 Then
+                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 2, intColumn)
                                             Else
-                                                CType(ctrl, PictureBox).Image = DrawText(strRowColumn, 14, strColour, 3, intColumn)
+                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 3, intColumn)
                                             End If
                                             ' No need to check whether in the table or not, just update the details.
                                             If ds.Tables(0).Rows(lp)("RotationNote") Is System.DBNull.Value Then
-                                                clspRotationSetup.Update(CType(ds.Tables(0).Rows(lp)("RotationSetupID"), Guid), intQuarter, CType(ds.Tables(0).Rows(lp)("PlayerID"), Guid), CInt(strThumpCount), intColumn, "")
+                                                clspRotationSetup.Update(CType(ds.Tables(0).Rows(lp)("RotationSetupID"), Guid), intQuarter, CType(ds.Tables(0).Rows(lp)("PlayerID"), Guid), CInt(strTag), intColumn, "")
                                             Else
-                                                clspRotationSetup.Update(CType(ds.Tables(0).Rows(lp)("RotationSetupID"), Guid), intQuarter, CType(ds.Tables(0).Rows(lp)("PlayerID"), Guid), CInt(strThumpCount), intColumn, ds.Tables(0).Rows(lp)("RotationNote"))
+                                                clspRotationSetup.Update(CType(ds.Tables(0).Rows(lp)("RotationSetupID"), Guid), intQuarter, CType(ds.Tables(0).Rows(lp)("PlayerID"), Guid), CInt(strTag), intColumn, ds.Tables(0).Rows(lp)("RotationNote"))
                                             End If
                                             Exit For
                                         End If
@@ -208,7 +208,7 @@ Partial Public Class frmRotationGameDay
                         intImageCount = 1
                         ds = clspRotationSetup.GetDataSet(intQuarter, intColumn)
                         For lp = 0 To ds.Tables(0).Rows.Count - 1
-                            strRowColumn = ds.Tables(0).Rows(lp)("PlayerGuernseyNum") & " " & ds.Tables(0).Rows(lp)("PlayerAbbrName")
+                            strNameLine0 = ds.Tables(0).Rows(lp)("PlayerGuernseyNum") & " " & ds.Tables(0).Rows(lp)("PlayerAbbrName")
                             If ds.Tables(0).Rows(lp)("RotationNote") Is System.DBNull.Value Then
                                 strPlayerNote = ""
                             Else
@@ -217,26 +217,26 @@ Partial Public Class frmRotationGameDay
                             For Each ctrl As Control In Column2.Controls
                                 If TypeOf ctrl Is PictureBox Then
                                     If CType(ctrl, PictureBox).Image Is Nothing Then
-                                        strThumpCount = CType(ctrl, PictureBox).Tag
-                                        If CInt(strThumpCount) = intImageCount Then
+                                        strTag = CType(ctrl, PictureBox).Tag
+                                        If CInt(strTag) = intImageCount Then
                                             intImageCount += 1
                                             If ds.Tables(0).Rows(lp)("PlayerColour") Is System.DBNull.Value Then
                                                 strColour = "Black"
                                             Else
                                                 strColour = ds.Tables(0).Rows(lp)("PlayerColour")
                                             End If
-                                            If CInt(strThumpCount) = 1 Then
-                                                CType(ctrl, PictureBox).Image = DrawText(strRowColumn, 14, strColour, 1, intColumn)
-                                            ElseIf CInt(strThumpCount) = 2 Then
-                                                CType(ctrl, PictureBox).Image = DrawText(strRowColumn, 14, strColour, 2, intColumn)
+                                            If CInt(strTag) = 1 Then
+                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 1, intColumn)
+                                            ElseIf CInt(strTag) = 2 Then
+                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 2, intColumn)
                                             Else
-                                                CType(ctrl, PictureBox).Image = DrawText(strRowColumn, 14, strColour, 3, intColumn)
+                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 3, intColumn)
                                             End If
                                             ' No need to check whether in the table or not, just update the details.
                                             If ds.Tables(0).Rows(lp)("RotationNote") Is System.DBNull.Value Then
-                                                clspRotationSetup.Update(CType(ds.Tables(0).Rows(lp)("RotationSetupID"), Guid), intQuarter, CType(ds.Tables(0).Rows(lp)("PlayerID"), Guid), CInt(strThumpCount), intColumn, "")
+                                                clspRotationSetup.Update(CType(ds.Tables(0).Rows(lp)("RotationSetupID"), Guid), intQuarter, CType(ds.Tables(0).Rows(lp)("PlayerID"), Guid), CInt(strTag), intColumn, "")
                                             Else
-                                                clspRotationSetup.Update(CType(ds.Tables(0).Rows(lp)("RotationSetupID"), Guid), intQuarter, CType(ds.Tables(0).Rows(lp)("PlayerID"), Guid), CInt(strThumpCount), intColumn, ds.Tables(0).Rows(lp)("RotationNote"))
+                                                clspRotationSetup.Update(CType(ds.Tables(0).Rows(lp)("RotationSetupID"), Guid), intQuarter, CType(ds.Tables(0).Rows(lp)("PlayerID"), Guid), CInt(strTag), intColumn, ds.Tables(0).Rows(lp)("RotationNote"))
                                             End If
                                             Exit For
                                         End If
@@ -250,7 +250,7 @@ Partial Public Class frmRotationGameDay
                         intImageCount = 1
                         ds = clspRotationSetup.GetDataSet(intQuarter, intColumn)
                         For lp = 0 To ds.Tables(0).Rows.Count - 1
-                            strRowColumn = ds.Tables(0).Rows(lp)("PlayerGuernseyNum") & " " & ds.Tables(0).Rows(lp)("PlayerAbbrName")
+                            strNameLine0 = ds.Tables(0).Rows(lp)("PlayerGuernseyNum") & " " & ds.Tables(0).Rows(lp)("PlayerAbbrName")
                             If ds.Tables(0).Rows(lp)("RotationNote") Is System.DBNull.Value Then
                                 strPlayerNote = ""
                             Else
@@ -259,26 +259,26 @@ Partial Public Class frmRotationGameDay
                             For Each ctrl As Control In Column3.Controls
                                 If TypeOf ctrl Is PictureBox Then
                                     If CType(ctrl, PictureBox).Image Is Nothing Then
-                                        strThumpCount = CType(ctrl, PictureBox).Tag
-                                        If CInt(strThumpCount) = intImageCount Then
+                                        strTag = CType(ctrl, PictureBox).Tag
+                                        If CInt(strTag) = intImageCount Then
                                             intImageCount += 1
                                             If ds.Tables(0).Rows(lp)("PlayerColour") Is System.DBNull.Value Then
                                                 strColour = "Black"
                                             Else
                                                 strColour = ds.Tables(0).Rows(lp)("PlayerColour")
                                             End If
-                                            If CInt(strThumpCount) = 1 Then
-                                                CType(ctrl, PictureBox).Image = DrawText(strRowColumn, 14, strColour, 1, intColumn)
-                                            ElseIf CInt(strThumpCount) = 2 Then
-                                                CType(ctrl, PictureBox).Image = DrawText(strRowColumn, 14, strColour, 2, intColumn)
+                                            If CInt(strTag) = 1 Then
+                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 1, intColumn)
+                                            ElseIf CInt(strTag) = 2 Then
+                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 2, intColumn)
                                             Else
-                                                CType(ctrl, PictureBox).Image = DrawText(strRowColumn, 14, strColour, 3, intColumn)
+                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 3, intColumn)
                                             End If
                                             ' No need to check whether in the table or not, just update the details.
                                             If ds.Tables(0).Rows(lp)("RotationNote") Is System.DBNull.Value Then
-                                                clspRotationSetup.Update(CType(ds.Tables(0).Rows(lp)("RotationSetupID"), Guid), intQuarter, CType(ds.Tables(0).Rows(lp)("PlayerID"), Guid), CInt(strThumpCount), intColumn, "")
+                                                clspRotationSetup.Update(CType(ds.Tables(0).Rows(lp)("RotationSetupID"), Guid), intQuarter, CType(ds.Tables(0).Rows(lp)("PlayerID"), Guid), CInt(strTag), intColumn, "")
                                             Else
-                                                clspRotationSetup.Update(CType(ds.Tables(0).Rows(lp)("RotationSetupID"), Guid), intQuarter, CType(ds.Tables(0).Rows(lp)("PlayerID"), Guid), CInt(strThumpCount), intColumn, ds.Tables(0).Rows(lp)("RotationNote"))
+                                                clspRotationSetup.Update(CType(ds.Tables(0).Rows(lp)("RotationSetupID"), Guid), intQuarter, CType(ds.Tables(0).Rows(lp)("PlayerID"), Guid), CInt(strTag), intColumn, ds.Tables(0).Rows(lp)("RotationNote"))
                                             End If
                                             Exit For
                                         End If

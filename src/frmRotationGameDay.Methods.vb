@@ -9,25 +9,25 @@ Partial Public Class frmRotationGameDay
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Expects a non-negative total. Hours are not wrapped at 24, so 125 gives "02:05" and 1500
+    ''' Expects a non-negative total. Minutes are not wrapped at 60, so 125 gives "02:05" and 1500
     ''' gives "25:00".
     ''' </summary>
-    Private Function FormatHoursMinutes(ByVal intTotalMinutes As Integer) As String
-        Dim hours As Integer = intTotalMinutes \ 60
-        Dim minutes As Integer = intTotalMinutes Mod 60
+    Private Function FormatMinutesSeconds(ByVal intTotalSeconds As Integer) As String
+        Dim minutes As Integer = intTotalSeconds \ 60
+        Dim seconds As Integer = intTotalSeconds Mod 60
 
-        Dim strHours As String
-
-        If (hours < 10) Then
-            strHours = "0" & hours
-        Else
-            strHours = CStr(hours)
-        End If
+        Dim strMinutes As String
 
         If (minutes < 10) Then
-            Return strHours & ":0" & minutes
+            strMinutes = "0" & minutes
         Else
-            Return strHours & ":" & minutes
+            strMinutes = CStr(minutes)
+        End If
+
+        If (seconds < 10) Then
+            Return strMinutes & ":0" & seconds
+        Else
+            Return strMinutes & ":" & seconds
         End If
     End Function
 
@@ -82,7 +82,7 @@ Partial Public Class frmRotationGameDay
         End If
     End Sub
 
-    Private Function NewPlayChangeWait(ByVal strRFiDData As String, ByVal Worker As BackgroundWorker, ByVal e As DoWorkEventArgs) As String
+    Private Function NewPlayChangeWait(ByVal strArgument As String, ByVal Worker As BackgroundWorker, ByVal e As DoWorkEventArgs) As String
         Dim strVariables As String = ""
 
         ' Only one run exists at a time, because a new one starts only from RunWorkerCompleted.
@@ -220,7 +220,7 @@ Partial Public Class frmRotationGameDay
 
     Private Sub PopulateLabel()
 
-        Dim dtbl As DataSet
+        Dim dsLabels As DataSet
 
         Try
 
@@ -228,18 +228,18 @@ Partial Public Class frmRotationGameDay
 
             params(0) = New SqlParameter("@pConfigurationDescription", "Rotation Label")
 
-            dtbl = clspConfigurations.GetDataSet(params)
+            dsLabels = clspConfigurations.GetDataSet(params)
             ' At least eight rows are needed, taken in the order returned. A missing row or a null
             ' value throws into the empty catch. Labels filled before the failure keep their new
             ' text, and the rest keep their old text.
-            lbl1.Text = CStr(dtbl.Tables(0).Rows(0)("pConfigurtionValue"))
-            lbl2.Text = CStr(dtbl.Tables(0).Rows(1)("pConfigurtionValue"))
-            lbl3.Text = CStr(dtbl.Tables(0).Rows(2)("pConfigurtionValue"))
-            lbl4.Text = CStr(dtbl.Tables(0).Rows(3)("pConfigurtionValue"))
-            lbl5.Text = CStr(dtbl.Tables(0).Rows(4)("pConfigurtionValue"))
-            lbl6.Text = CStr(dtbl.Tables(0).Rows(5)("pConfigurtionValue"))
-            lbl7.Text = CStr(dtbl.Tables(0).Rows(6)("pConfigurtionValue"))
-            lbl8.Text = CStr(dtbl.Tables(0).Rows(7)("pConfigurtionValue"))
+            lbl1.Text = CStr(dsLabels.Tables(0).Rows(0)("pConfigurtionValue"))
+            lbl2.Text = CStr(dsLabels.Tables(0).Rows(1)("pConfigurtionValue"))
+            lbl3.Text = CStr(dsLabels.Tables(0).Rows(2)("pConfigurtionValue"))
+            lbl4.Text = CStr(dsLabels.Tables(0).Rows(3)("pConfigurtionValue"))
+            lbl5.Text = CStr(dsLabels.Tables(0).Rows(4)("pConfigurtionValue"))
+            lbl6.Text = CStr(dsLabels.Tables(0).Rows(5)("pConfigurtionValue"))
+            lbl7.Text = CStr(dsLabels.Tables(0).Rows(6)("pConfigurtionValue"))
+            lbl8.Text = CStr(dsLabels.Tables(0).Rows(7)("pConfigurtionValue"))
 
         Catch ex As Exception
 
@@ -247,7 +247,7 @@ Partial Public Class frmRotationGameDay
 
     End Sub
 
-    Private Function DrawText(ByVal strText As String, intFontSize_1 As Integer, ByVal strColor As String, ByVal intBackgroundColour As Integer, ByVal intColumn As Integer) As Bitmap
+    Private Function DrawText(ByVal strText As String, intFontSize As Integer, ByVal strColor As String, ByVal intBackgroundColour As Integer, ByVal intColumn As Integer) As Bitmap
 
         Dim objGraphics As Graphics
         Dim b As Bitmap
@@ -308,17 +308,17 @@ Partial Public Class frmRotationGameDay
         Dim objFontSize As Integer = 22
         Dim objFont As Font = New Font("Arial", objFontSize, FontStyle.Bold)
 
-        Dim m_strText As String = strText
+        Dim strTileText As String = strText
 
         ' strPlayerNote is read from the field, so the caller must set it for this player before
         ' the call. A non-empty note adds the " * " marker to the tile text.
         If Not String.IsNullOrEmpty(strPlayerNote) Then
-            m_strText = m_strText & " * "
+            strTileText = strTileText & " * "
         End If
 
         objGraphics = Graphics.FromImage(b)
         Try
-            objGraphics.DrawString(m_strText, objFont, objbrush, 10, 20)
+            objGraphics.DrawString(strTileText, objFont, objbrush, 10, 20)
         Finally
             If Not (objGraphics Is Nothing) Then
                 CType(objGraphics, IDisposable).Dispose()

@@ -82,7 +82,7 @@ Partial Public Class frmRotationGameDay
     Private intTo As Integer
     Private intQuarter As Integer
     Private StartTime As Date
-    Private tmrTotalTimePlayed As Date
+    Private TotalTimePlayedStart As Date
     Private FormParent As System.Windows.Forms.Form
     Private strOppoTeam As String
     Private strPlayerNote As String

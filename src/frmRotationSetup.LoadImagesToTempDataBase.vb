@@ -18,8 +18,8 @@ Partial Public Class frmRotationSetup
         Dim dsData As DataSet
         Dim intLoop As Integer
         Dim strNameLine0 As String
-        Dim strNameLine1 As String
-        Dim strPlayer As String
+        Dim strColour As String
+        Dim strTag As String
         Dim ctl As Control
         Dim bolRowTwo As Boolean = False
 
@@ -48,9 +48,9 @@ Partial Public Class frmRotationSetup
                             'If found player then...
                             If DirectCast(ctl, PictureBox).Image Is Nothing Then
                                 'Set the picture name
-                                strPlayer = DirectCast(ctl, PictureBox).Tag
+                                strTag = DirectCast(ctl, PictureBox).Tag
                                 'Now loop through looking for a guernsey no match
-                                If CInt(strPlayer) = intRow Then
+                                If CInt(strTag) = intRow Then
                                     ' If no empty tile carries the tag intRow, it is never
                                     ' advanced, and this player and every later one are left
                                     ' undrawn and unsaved.
@@ -58,18 +58,18 @@ Partial Public Class frmRotationSetup
 
                                     ' A player with no stored colour is drawn in Black.
                                     If dsData.Tables(0).Rows(intLoop).Item("PlayerColour") Is DBNull.Value Then
-                                        strNameLine1 = "Black"
+                                        strColour = "Black"
                                     Else
-                                        strNameLine1 = dsData.Tables(0).Rows(intLoop).Item("PlayerColour")
+                                        strColour = dsData.Tables(0).Rows(intLoop).Item("PlayerColour")
                                     End If
 
                                     ' Bench tiles always use style 3 and pass False, unlike the
                                     ' position columns, which pass True.
-                                    DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strNameLine1, 3, False, intColumn)
+                                    DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 3, False, intColumn)
 
                                     ' The new bench row takes the tile's tag as its position and
                                     ' starts with an empty note.
-                                    Call clspRotationSetup.Insert(intQuarter, dsData.Tables(0).Rows(intLoop).Item("PlayerID"), CInt(strPlayer), 99, "")
+                                    Call clspRotationSetup.Insert(intQuarter, dsData.Tables(0).Rows(intLoop).Item("PlayerID"), CInt(strTag), 99, "")
 
                                     ' Stop after the first matching tile so one player fills
                                     ' exactly one slot.
@@ -107,29 +107,29 @@ Partial Public Class frmRotationSetup
                                     'If found player then...
                                     If DirectCast(ctl, PictureBox).Image Is Nothing Then
                                         'Set the picture name
-                                        strPlayer = DirectCast(ctl, PictureBox).Tag
+                                        strTag = DirectCast(ctl, PictureBox).Tag
                                         'Now loop through looking for a guernsey no match
-                                        If CInt(strPlayer) = intRow Then
+                                        If CInt(strTag) = intRow Then
                                             ' Bench slots are numbered 1, 2, 3 in a row with no
                                             ' skipped slot.
                                             intRow = intRow + 1
 
                                             If dsData.Tables(0).Rows(intLoop).Item("PlayerColour") Is DBNull.Value Then
-                                                strNameLine1 = "Black"
+                                                strColour = "Black"
                                             Else
-                                                strNameLine1 = dsData.Tables(0).Rows(intLoop).Item("PlayerColour")
+                                                strColour = dsData.Tables(0).Rows(intLoop).Item("PlayerColour")
                                             End If
 
                                             ' The tile is drawn before the insert check, so
                                             ' players already on the bench are still shown.
-                                            DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strNameLine1, 3, False, intColumn)
+                                            DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 3, False, intColumn)
 
                                             ' Only players not yet on the bench for this quarter
                                             ' are inserted, so reloading the bench adds newly
                                             ' listed home team players without duplicating
                                             ' existing ones.
                                             If clspRotationSetup.CheckPlayerOnTeam(intQuarter, 99, dsData.Tables(0).Rows(intLoop).Item("PlayerID")) = False Then
-                                                Call clspRotationSetup.Insert(intQuarter, dsData.Tables(0).Rows(intLoop).Item("PlayerID"), CInt(strPlayer), 99, "")
+                                                Call clspRotationSetup.Insert(intQuarter, dsData.Tables(0).Rows(intLoop).Item("PlayerID"), CInt(strTag), 99, "")
                                             End If
 
                                             Exit For
@@ -175,9 +175,9 @@ Partial Public Class frmRotationSetup
                                     'If found player then...
                                     If DirectCast(ctl, PictureBox).Image Is Nothing Then
                                         'Set the picture name
-                                        strPlayer = DirectCast(ctl, PictureBox).Tag
+                                        strTag = DirectCast(ctl, PictureBox).Tag
                                         'Now loop through looking for a guernsey no match
-                                        If CInt(strPlayer) = intRow Then
+                                        If CInt(strTag) = intRow Then
 
                                             ' bolRowTwo is read once per load, so every player in
                                             ' the column uses the same numbering.
@@ -199,19 +199,19 @@ Partial Public Class frmRotationSetup
 
                                             ' A player with no stored colour is drawn in Black.
                                             If dsData.Tables(0).Rows(intLoop).Item("PlayerColour") Is DBNull.Value Then
-                                                strNameLine1 = "Black"
+                                                strColour = "Black"
                                             Else
-                                                strNameLine1 = dsData.Tables(0).Rows(intLoop).Item("PlayerColour")
+                                                strColour = dsData.Tables(0).Rows(intLoop).Item("PlayerColour")
                                             End If
 
                                             ' Tags 1 and 2 get their own tile styles (1 and 2);
                                             ' every lower slot uses style 3.
-                                            If CInt(strPlayer) = 1 Then
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strNameLine1, 1, True, intColumn)
-                                            ElseIf CInt(strPlayer) = 2 Then
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strNameLine1, 2, True, intColumn)
+                                            If CInt(strTag) = 1 Then
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 1, True, intColumn)
+                                            ElseIf CInt(strTag) = 2 Then
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 2, True, intColumn)
                                             Else
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strNameLine1, 3, True, intColumn)
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 3, True, intColumn)
                                             End If
 
                                             ' The stored row is rewritten with the tag it was
@@ -219,11 +219,11 @@ Partial Public Class frmRotationSetup
                                             ' position follows the screen. A null note is saved as
                                             ' an empty string.
                                             If dsData.Tables(0).Rows(intLoop).Item("RotationNote") Is DBNull.Value Then
-                                                Call clspRotationSetup.Update(dsData.Tables(0).Rows(intLoop).Item("RotationSetupID"), intQuarter, dsData.Tables(0).Rows(intLoop).Item("PlayerID"), CInt(strPlayer), intColumn, "")
+                                                Call clspRotationSetup.Update(dsData.Tables(0).Rows(intLoop).Item("RotationSetupID"), intQuarter, dsData.Tables(0).Rows(intLoop).Item("PlayerID"), CInt(strTag), intColumn, "")
                                             Else
                                                 ' An existing note is written back unchanged; only
                                                 ' the position and column are refreshed.
-                                                Call clspRotationSetup.Update(dsData.Tables(0).Rows(intLoop).Item("RotationSetupID"), intQuarter, dsData.Tables(0).Rows(intLoop).Item("PlayerID"), CInt(strPlayer), intColumn, dsData.Tables(0).Rows(intLoop).Item("RotationNote"))
+                                                Call clspRotationSetup.Update(dsData.Tables(0).Rows(intLoop).Item("RotationSetupID"), intQuarter, dsData.Tables(0).Rows(intLoop).Item("PlayerID"), CInt(strTag), intColumn, dsData.Tables(0).Rows(intLoop).Item("RotationNote"))
                                             End If
 
                                             Exit For
@@ -258,9 +258,9 @@ Partial Public Class frmRotationSetup
                                     'If found player then...
                                     If DirectCast(ctl, PictureBox).Image Is Nothing Then
                                         'Set the picture name
-                                        strPlayer = DirectCast(ctl, PictureBox).Tag
+                                        strTag = DirectCast(ctl, PictureBox).Tag
                                         'Now loop through looking for a guernsey no match
-                                        If CInt(strPlayer) = intRow Then
+                                        If CInt(strTag) = intRow Then
 
                                             If bolRowTwo = True Then
 
@@ -277,23 +277,23 @@ Partial Public Class frmRotationSetup
                                             End If
 
                                             If dsData.Tables(0).Rows(intLoop).Item("PlayerColour") Is DBNull.Value Then
-                                                strNameLine1 = "Black"
+                                                strColour = "Black"
                                             Else
-                                                strNameLine1 = dsData.Tables(0).Rows(intLoop).Item("PlayerColour")
+                                                strColour = dsData.Tables(0).Rows(intLoop).Item("PlayerColour")
                                             End If
 
-                                            If CInt(strPlayer) = 1 Then
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strNameLine1, 1, True, intColumn)
-                                            ElseIf CInt(strPlayer) = 2 Then
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strNameLine1, 2, True, intColumn)
+                                            If CInt(strTag) = 1 Then
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 1, True, intColumn)
+                                            ElseIf CInt(strTag) = 2 Then
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 2, True, intColumn)
                                             Else
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strNameLine1, 3, True, intColumn)
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 3, True, intColumn)
                                             End If
 
                                             If dsData.Tables(0).Rows(intLoop).Item("RotationNote") Is DBNull.Value Then
-                                                Call clspRotationSetup.Update(dsData.Tables(0).Rows(intLoop).Item("RotationSetupID"), intQuarter, dsData.Tables(0).Rows(intLoop).Item("PlayerID"), CInt(strPlayer), intColumn, "")
+                                                Call clspRotationSetup.Update(dsData.Tables(0).Rows(intLoop).Item("RotationSetupID"), intQuarter, dsData.Tables(0).Rows(intLoop).Item("PlayerID"), CInt(strTag), intColumn, "")
                                             Else
-                                                Call clspRotationSetup.Update(dsData.Tables(0).Rows(intLoop).Item("RotationSetupID"), intQuarter, dsData.Tables(0).Rows(intLoop).Item("PlayerID"), CInt(strPlayer), intColumn, dsData.Tables(0).Rows(intLoop).Item("RotationNote"))
+                                                Call clspRotationSetup.Update(dsData.Tables(0).Rows(intLoop).Item("RotationSetupID"), intQuarter, dsData.Tables(0).Rows(intLoop).Item("PlayerID"), CInt(strTag), intColumn, dsData.Tables(0).Rows(intLoop).Item("RotationNote"))
                                             End If
 
                                             Exit For
@@ -328,9 +328,9 @@ Partial Public Class frmRotationSetup
                                     'If found player then...
                                     If DirectCast(ctl, PictureBox).Image Is Nothing Then
                                         'Set the picture name
-                                        strPlayer = DirectCast(ctl, PictureBox).Tag
+                                        strTag = DirectCast(ctl, PictureBox).Tag
                                         'Now loop through looking for a guernsey no match
-                                        If CInt(strPlayer) = intRow Then
+                                        If CInt(strTag) = intRow Then
 
                                             If bolRowTwo = True Then
 
@@ -347,23 +347,23 @@ Partial Public Class frmRotationSetup
                                             End If
 
                                             If dsData.Tables(0).Rows(intLoop).Item("PlayerColour") Is DBNull.Value Then
-                                                strNameLine1 = "Black"
+                                                strColour = "Black"
                                             Else
-                                                strNameLine1 = dsData.Tables(0).Rows(intLoop).Item("PlayerColour")
+                                                strColour = dsData.Tables(0).Rows(intLoop).Item("PlayerColour")
                                             End If
 
-                                            If CInt(strPlayer) = 1 Then
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strNameLine1, 1, True, intColumn)
-                                            ElseIf CInt(strPlayer) = 2 Then
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strNameLine1, 2, True, intColumn)
+                                            If CInt(strTag) = 1 Then
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 1, True, intColumn)
+                                            ElseIf CInt(strTag) = 2 Then
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 2, True, intColumn)
                                             Else
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strNameLine1, 3, True, intColumn)
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 3, True, intColumn)
                                             End If
 
                                             If dsData.Tables(0).Rows(intLoop).Item("RotationNote") Is DBNull.Value Then
-                                                Call clspRotationSetup.Update(dsData.Tables(0).Rows(intLoop).Item("RotationSetupID"), intQuarter, dsData.Tables(0).Rows(intLoop).Item("PlayerID"), CInt(strPlayer), intColumn, "")
+                                                Call clspRotationSetup.Update(dsData.Tables(0).Rows(intLoop).Item("RotationSetupID"), intQuarter, dsData.Tables(0).Rows(intLoop).Item("PlayerID"), CInt(strTag), intColumn, "")
                                             Else
-                                                Call clspRotationSetup.Update(dsData.Tables(0).Rows(intLoop).Item("RotationSetupID"), intQuarter, dsData.Tables(0).Rows(intLoop).Item("PlayerID"), CInt(strPlayer), intColumn, dsData.Tables(0).Rows(intLoop).Item("RotationNote"))
+                                                Call clspRotationSetup.Update(dsData.Tables(0).Rows(intLoop).Item("RotationSetupID"), intQuarter, dsData.Tables(0).Rows(intLoop).Item("PlayerID"), CInt(strTag), intColumn, dsData.Tables(0).Rows(intLoop).Item("RotationNote"))
                                             End If
 
                                             Exit For
@@ -398,9 +398,9 @@ Partial Public Class frmRotationSetup
                                     'If found player then...
                                     If DirectCast(ctl, PictureBox).Image Is Nothing Then
                                         'Set the picture name
-                                        strPlayer = DirectCast(ctl, PictureBox).Tag
+                                        strTag = DirectCast(ctl, PictureBox).Tag
                                         'Now loop through looking for a guernsey no match
-                                        If CInt(strPlayer) = intRow Then
+                                        If CInt(strTag) = intRow Then
 
                                             If bolRowTwo = True Then
 
@@ -417,23 +417,23 @@ Partial Public Class frmRotationSetup
                                             End If
 
                                             If dsData.Tables(0).Rows(intLoop).Item("PlayerColour") Is DBNull.Value Then
-                                                strNameLine1 = "Black"
+                                                strColour = "Black"
                                             Else
-                                                strNameLine1 = dsData.Tables(0).Rows(intLoop).Item("PlayerColour")
+                                                strColour = dsData.Tables(0).Rows(intLoop).Item("PlayerColour")
                                             End If
 
-                                            If CInt(strPlayer) = 1 Then
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strNameLine1, 1, True, intColumn)
-                                            ElseIf CInt(strPlayer) = 2 Then
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strNameLine1, 2, True, intColumn)
+                                            If CInt(strTag) = 1 Then
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 1, True, intColumn)
+                                            ElseIf CInt(strTag) = 2 Then
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 2, True, intColumn)
                                             Else
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strNameLine1, 3, True, intColumn)
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 3, True, intColumn)
                                             End If
 
                                             If dsData.Tables(0).Rows(intLoop).Item("RotationNote") Is DBNull.Value Then
-                                                Call clspRotationSetup.Update(dsData.Tables(0).Rows(intLoop).Item("RotationSetupID"), intQuarter, dsData.Tables(0).Rows(intLoop).Item("PlayerID"), CInt(strPlayer), intColumn, "")
+                                                Call clspRotationSetup.Update(dsData.Tables(0).Rows(intLoop).Item("RotationSetupID"), intQuarter, dsData.Tables(0).Rows(intLoop).Item("PlayerID"), CInt(strTag), intColumn, "")
                                             Else
-                                                Call clspRotationSetup.Update(dsData.Tables(0).Rows(intLoop).Item("RotationSetupID"), intQuarter, dsData.Tables(0).Rows(intLoop).Item("PlayerID"), CInt(strPlayer), intColumn, dsData.Tables(0).Rows(intLoop).Item("RotationNote"))
+                                                Call clspRotationSetup.Update(dsData.Tables(0).Rows(intLoop).Item("RotationSetupID"), intQuarter, dsData.Tables(0).Rows(intLoop).Item("PlayerID"), CInt(strTag), intColumn, dsData.Tables(0).Rows(intLoop).Item("RotationNote"))
                                             End If
 
                                             Exit For
@@ -468,9 +468,9 @@ Partial Public Class frmRotationSetup
                                     'If found player then...
                                     If DirectCast(ctl, PictureBox).Image Is Nothing Then
                                         'Set the picture name
-                                        strPlayer = DirectCast(ctl, PictureBox).Tag
+                                        strTag = DirectCast(ctl, PictureBox).Tag
                                         'Now loop through looking for a guernsey no match
-                                        If CInt(strPlayer) = intRow Then
+                                        If CInt(strTag) = intRow Then
 
                                             If bolRowTwo = True Then
 
@@ -487,23 +487,23 @@ Partial Public Class frmRotationSetup
                                             End If
 
                                             If dsData.Tables(0).Rows(intLoop).Item("PlayerColour") Is DBNull.Value Then
-                                                strNameLine1 = "Black"
+                                                strColour = "Black"
                                             Else
-                                                strNameLine1 = dsData.Tables(0).Rows(intLoop).Item("PlayerColour")
+                                                strColour = dsData.Tables(0).Rows(intLoop).Item("PlayerColour")
                                             End If
 
-                                            If CInt(strPlayer) = 1 Then
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strNameLine1, 1, True, intColumn)
-                                            ElseIf CInt(strPlayer) = 2 Then
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strNameLine1, 2, True, intColumn)
+                                            If CInt(strTag) = 1 Then
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 1, True, intColumn)
+                                            ElseIf CInt(strTag) = 2 Then
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 2, True, intColumn)
                                             Else
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strNameLine1, 3, True, intColumn)
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 3, True, intColumn)
                                             End If
 
                                             If dsData.Tables(0).Rows(intLoop).Item("RotationNote") Is DBNull.Value Then
-                                                Call clspRotationSetup.Update(dsData.Tables(0).Rows(intLoop).Item("RotationSetupID"), intQuarter, dsData.Tables(0).Rows(intLoop).Item("PlayerID"), CInt(strPlayer), intColumn, "")
+                                                Call clspRotationSetup.Update(dsData.Tables(0).Rows(intLoop).Item("RotationSetupID"), intQuarter, dsData.Tables(0).Rows(intLoop).Item("PlayerID"), CInt(strTag), intColumn, "")
                                             Else
-                                                Call clspRotationSetup.Update(dsData.Tables(0).Rows(intLoop).Item("RotationSetupID"), intQuarter, dsData.Tables(0).Rows(intLoop).Item("PlayerID"), CInt(strPlayer), intColumn, dsData.Tables(0).Rows(intLoop).Item("RotationNote"))
+                                                Call clspRotationSetup.Update(dsData.Tables(0).Rows(intLoop).Item("RotationSetupID"), intQuarter, dsData.Tables(0).Rows(intLoop).Item("PlayerID"), CInt(strTag), intColumn, dsData.Tables(0).Rows(intLoop).Item("RotationNote"))
                                             End If
 
                                             Exit For

@@ -46,7 +46,7 @@ Partial Public Class frmRotationSetup
     ''' </summary>
     Private Sub PopulateLabel()
 
-        Dim dtbl As DataSet
+        Dim dsLabels As DataSet
 
         Try
 
@@ -54,23 +54,23 @@ Partial Public Class frmRotationSetup
 
             params(0) = New SqlParameter("@pConfigurationDescription", "Rotation Label")
 
-            dtbl = clspConfigurations.GetDataSet(params)
+            dsLabels = clspConfigurations.GetDataSet(params)
             ' Fourteen rows are needed, taken in the order returned. A missing row or a null value
             ' throws into the empty catch, and the labels not yet filled keep their designer text.
-            lbl1.Text = CStr(dtbl.Tables(0).Rows(0)("pConfigurtionValue"))
-            lbl2.Text = CStr(dtbl.Tables(0).Rows(1)("pConfigurtionValue"))
-            lbl3.Text = CStr(dtbl.Tables(0).Rows(2)("pConfigurtionValue"))
-            lbl4.Text = CStr(dtbl.Tables(0).Rows(3)("pConfigurtionValue"))
-            lbl5.Text = CStr(dtbl.Tables(0).Rows(4)("pConfigurtionValue"))
-            lbl6.Text = CStr(dtbl.Tables(0).Rows(5)("pConfigurtionValue"))
-            lbl7.Text = CStr(dtbl.Tables(0).Rows(6)("pConfigurtionValue"))
-            lbl8.Text = CStr(dtbl.Tables(0).Rows(7)("pConfigurtionValue"))
-            lbl9.Text = CStr(dtbl.Tables(0).Rows(8)("pConfigurtionValue"))
-            lbl10.Text = CStr(dtbl.Tables(0).Rows(9)("pConfigurtionValue"))
-            lbl11.Text = CStr(dtbl.Tables(0).Rows(10)("pConfigurtionValue"))
-            lbl12.Text = CStr(dtbl.Tables(0).Rows(11)("pConfigurtionValue"))
-            lbl13.Text = CStr(dtbl.Tables(0).Rows(12)("pConfigurtionValue"))
-            lbl14.Text = CStr(dtbl.Tables(0).Rows(13)("pConfigurtionValue"))
+            lbl1.Text = CStr(dsLabels.Tables(0).Rows(0)("pConfigurtionValue"))
+            lbl2.Text = CStr(dsLabels.Tables(0).Rows(1)("pConfigurtionValue"))
+            lbl3.Text = CStr(dsLabels.Tables(0).Rows(2)("pConfigurtionValue"))
+            lbl4.Text = CStr(dsLabels.Tables(0).Rows(3)("pConfigurtionValue"))
+            lbl5.Text = CStr(dsLabels.Tables(0).Rows(4)("pConfigurtionValue"))
+            lbl6.Text = CStr(dsLabels.Tables(0).Rows(5)("pConfigurtionValue"))
+            lbl7.Text = CStr(dsLabels.Tables(0).Rows(6)("pConfigurtionValue"))
+            lbl8.Text = CStr(dsLabels.Tables(0).Rows(7)("pConfigurtionValue"))
+            lbl9.Text = CStr(dsLabels.Tables(0).Rows(8)("pConfigurtionValue"))
+            lbl10.Text = CStr(dsLabels.Tables(0).Rows(9)("pConfigurtionValue"))
+            lbl11.Text = CStr(dsLabels.Tables(0).Rows(10)("pConfigurtionValue"))
+            lbl12.Text = CStr(dsLabels.Tables(0).Rows(11)("pConfigurtionValue"))
+            lbl13.Text = CStr(dsLabels.Tables(0).Rows(12)("pConfigurtionValue"))
+            lbl14.Text = CStr(dsLabels.Tables(0).Rows(13)("pConfigurtionValue"))
 
         Catch ex As Exception
 

@@ -138,10 +138,9 @@ Partial Public Class frmRotationSetup
     ''' </summary>
     Private StartTime As DateTime
     ''' <summary>
-    ''' Despite the prefix, this holds a DateTime value, not a Timer. It raises no Tick events, and
-    ''' like StartTime it reads as DateTime.MinValue until it is assigned.
+    ''' Like StartTime, it reads as DateTime.MinValue until it is assigned.
     ''' </summary>
-    Private tmrTotalTimePlayed As DateTime
+    Private TotalTimePlayedStart As DateTime
 
     ''' <summary>
     ''' This is Nothing until code assigns it, so any access to the parent form has to wait until it

@@ -9,20 +9,20 @@ Module modGraphics
 	''' example, (200,100,10) with +80 gives (255,180,90), and with -20 gives (180,80,0).
 	''' </summary>
 	Friend Function AdjustColorBrightness(ByVal cColor As Color, ByVal intBrightnessModifier As Integer) As Color
-		Dim cColorARGB As Int32 = cColor.ToArgb()
-		Dim bytBlue, bytGreen, bytRed, bytAlpha As Int32
-		bytBlue = cColorARGB And 255
-		bytGreen = (cColorARGB >> 8) And 255
-		bytRed = (cColorARGB >> 16) And 255
-		bytAlpha = (cColorARGB >> 24) And 255
+		Dim intArgb As Int32 = cColor.ToArgb()
+		Dim intBlue, intGreen, intRed, intAlpha As Int32
+		intBlue = intArgb And 255
+		intGreen = (intArgb >> 8) And 255
+		intRed = (intArgb >> 16) And 255
+		intAlpha = (intArgb >> 24) And 255
 
-		bytBlue = Math.Max(Math.Min(bytBlue + intBrightnessModifier, 255), 0)
-		bytGreen = Math.Max(Math.Min(bytGreen + intBrightnessModifier, 255), 0)
-		bytRed = Math.Max(Math.Min(bytRed + intBrightnessModifier, 255), 0)
+		intBlue = Math.Max(Math.Min(intBlue + intBrightnessModifier, 255), 0)
+		intGreen = Math.Max(Math.Min(intGreen + intBrightnessModifier, 255), 0)
+		intRed = Math.Max(Math.Min(intRed + intBrightnessModifier, 255), 0)
 		' Shift binds tighter than Or, so each channel lands in its own byte. An alpha of 128 or
 		' more makes the Int32 negative, which FromArgb accepts as the same bit pattern.
-		cColorARGB = bytBlue Or bytGreen << 8 Or bytRed << 16 Or bytAlpha << 24
-		Return Color.FromArgb(cColorARGB)
+		intArgb = intBlue Or intGreen << 8 Or intRed << 16 Or intAlpha << 24
+		Return Color.FromArgb(intArgb)
 	End Function
 
 	''' <summary>

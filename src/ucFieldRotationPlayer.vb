@@ -123,14 +123,13 @@ Public Class ucFieldRotationPlayer
         End If
     End Sub
 
-    Private Function TotalTimePlayedWait(ByVal strRFiDData As String, ByVal Worker As System.ComponentModel.BackgroundWorker, ByVal e As System.ComponentModel.DoWorkEventArgs) As String
+    Private Function TotalTimePlayedWait(ByVal strArgument As String, ByVal Worker As System.ComponentModel.BackgroundWorker, ByVal e As System.ComponentModel.DoWorkEventArgs) As String
 
         System.Threading.Thread.Sleep(250)
 
-        ' The difference is in seconds, so FormatHoursMinutes yields minutes and seconds here; 125
-        ' seconds displays as "02:05".
-        Dim lngTotalMinutes As Long = DateDiff(DateInterval.Second, tmStart, Now)
-        Dim strTime As String = FormatHoursMinutes(lngTotalMinutes)
+        ' 125 seconds displays as "02:05".
+        Dim lngElapsedSeconds As Long = DateDiff(DateInterval.Second, tmStart, Now)
+        Dim strTime As String = FormatMinutesSeconds(lngElapsedSeconds)
 
         Return strTime
 
@@ -140,29 +139,29 @@ Public Class ucFieldRotationPlayer
     ''' Splits a count into units of 60 and a remainder, padding each to two digits: 75 gives
     ''' "01:15", 605 gives "10:05". The first part is not capped, so 6000 gives "100:00".
     ''' </summary>
-    Private Function FormatHoursMinutes(ByVal intTotalMinutes As Integer) As String
+    Private Function FormatMinutesSeconds(ByVal intTotalSeconds As Integer) As String
 
-        Dim intHours As Integer
         Dim intMinutes As Integer
-        Dim strHours As String
+        Dim intSeconds As Integer
         Dim strMinutes As String
+        Dim strResult As String
 
-        intHours = intTotalMinutes \ 60
-        intMinutes = intTotalMinutes Mod 60
-
-        If intHours < 10 Then
-            strHours = "0" & intHours
-        Else
-            strHours = intHours
-        End If
+        intMinutes = intTotalSeconds \ 60
+        intSeconds = intTotalSeconds Mod 60
 
         If intMinutes < 10 Then
-            strMinutes = strHours & ":0" & intMinutes
+            strMinutes = "0" & intMinutes
         Else
-            strMinutes = strHours & ":" & intMinutes
+            strMinutes = intMinutes
         End If
 
-        Return strMinutes
+        If intSeconds < 10 Then
+            strResult = strMinutes & ":0" & intSeconds
+        Else
+            strResult = strMinutes & ":" & intSeconds
+        End If
+
+        Return strResult
 
     End Function
 

@@ -61,7 +61,7 @@ Partial Public Class frmRotationGameDay
                                     Else
                                         strColour = ds.Tables(0).Rows(lp)("PlayerColour")
                                     End If
-                                    CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 3, intColumn)
+                                    CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, enumcolour.Substitution, intColumn)
                                     ' No need to check whether in the table or not, just insert the details.
                                     clspRotationSetup.Insert(intQuarter, ds.Tables(0).Rows(lp)("PlayerID"), CInt(strTag), 99, "")
                                     ' Stops after one box, so each player fills exactly one slot.
@@ -94,7 +94,7 @@ Partial Public Class frmRotationGameDay
                                             Else
                                                 strColour = ds.Tables(0).Rows(lp)("PlayerColour")
                                             End If
-                                            CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 3, intColumn)
+                                            CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, enumcolour.Substitution, intColumn)
                                             ' Only the insert is guarded. Reloading the bench
                                             ' redraws every player but adds a column 99 row only
                                             ' for players not already there, so repeated loads do
@@ -142,11 +142,11 @@ Partial Public Class frmRotationGameDay
                                             ' slot 2 and 3 for every later slot. Bench tiles
                                             ' always use 3.
                                             If CInt(strTag) = 1 Then
-                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 1, intColumn)
+                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, enumcolour.Grey, intColumn)
                                             ElseIf CInt(strTag) = 2 Then
-                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 2, intColumn)
+                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, enumcolour.Colour, intColumn)
                                             Else
-                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 3, intColumn)
+                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, enumcolour.Substitution, intColumn)
                                             End If
                                             ' No need to check whether in the table or not, just update the details.
                                             If ds.Tables(0).Rows(lp)("RotationNote") Is System.DBNull.Value Then
@@ -184,11 +184,11 @@ Partial Public Class frmRotationGameDay
                                                 strColour = ds.Tables(0).Rows(lp)("PlayerColour")
                                             End If
                                             If CInt(strTag) = 1 Then
-                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 1, intColumn)
+                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, enumcolour.Grey, intColumn)
                                             ElseIf CInt(strTag) = 2 Then
-                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 2, intColumn)
+                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, enumcolour.Colour, intColumn)
                                             Else
-                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 3, intColumn)
+                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, enumcolour.Substitution, intColumn)
                                             End If
                                             ' No need to check whether in the table or not, just update the details.
                                             If ds.Tables(0).Rows(lp)("RotationNote") Is System.DBNull.Value Then
@@ -226,11 +226,11 @@ Partial Public Class frmRotationGameDay
                                                 strColour = ds.Tables(0).Rows(lp)("PlayerColour")
                                             End If
                                             If CInt(strTag) = 1 Then
-                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 1, intColumn)
+                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, enumcolour.Grey, intColumn)
                                             ElseIf CInt(strTag) = 2 Then
-                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 2, intColumn)
+                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, enumcolour.Colour, intColumn)
                                             Else
-                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 3, intColumn)
+                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, enumcolour.Substitution, intColumn)
                                             End If
                                             ' No need to check whether in the table or not, just update the details.
                                             If ds.Tables(0).Rows(lp)("RotationNote") Is System.DBNull.Value Then
@@ -268,11 +268,11 @@ Partial Public Class frmRotationGameDay
                                                 strColour = ds.Tables(0).Rows(lp)("PlayerColour")
                                             End If
                                             If CInt(strTag) = 1 Then
-                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 1, intColumn)
+                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, enumcolour.Grey, intColumn)
                                             ElseIf CInt(strTag) = 2 Then
-                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 2, intColumn)
+                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, enumcolour.Colour, intColumn)
                                             Else
-                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, 3, intColumn)
+                                                CType(ctrl, PictureBox).Image = DrawText(strNameLine0, 14, strColour, enumcolour.Substitution, intColumn)
                                             End If
                                             ' No need to check whether in the table or not, just update the details.
                                             If ds.Tables(0).Rows(lp)("RotationNote") Is System.DBNull.Value Then

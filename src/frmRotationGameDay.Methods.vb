@@ -253,9 +253,9 @@ Partial Public Class frmRotationGameDay
         Dim b As Bitmap
 
         Select Case intBackgroundColour
-            Case 1
-            Case 2
-                ' Only background 2 touches the column note labels. Columns other than 0 to 3 get
+            Case enumcolour.Grey
+            Case enumcolour.Colour
+                ' Only enumcolour.Colour touches the column note labels. Columns other than 0 to 3 get
                 ' no note.
                 If Not String.IsNullOrEmpty(strPlayerNote) Then
 
@@ -285,7 +285,7 @@ Partial Public Class frmRotationGameDay
 
                 End If
 
-            Case 3
+            Case enumcolour.Substitution
             Case Else
                 b = New Bitmap(150, 150)
         End Select

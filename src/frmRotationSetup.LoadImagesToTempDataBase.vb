@@ -65,7 +65,7 @@ Partial Public Class frmRotationSetup
 
                                     ' Bench tiles always use style 3 and pass False, unlike the
                                     ' position columns, which pass True.
-                                    DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 3, False, intColumn)
+                                    DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, enumcolour.Substitution, False, intColumn)
 
                                     ' The new bench row takes the tile's tag as its position and
                                     ' starts with an empty note.
@@ -122,7 +122,7 @@ Partial Public Class frmRotationSetup
 
                                             ' The tile is drawn before the insert check, so
                                             ' players already on the bench are still shown.
-                                            DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 3, False, intColumn)
+                                            DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, enumcolour.Substitution, False, intColumn)
 
                                             ' Only players not yet on the bench for this quarter
                                             ' are inserted, so reloading the bench adds newly
@@ -207,11 +207,11 @@ Partial Public Class frmRotationSetup
                                             ' Tags 1 and 2 get their own tile styles (1 and 2);
                                             ' every lower slot uses style 3.
                                             If CInt(strTag) = 1 Then
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 1, True, intColumn)
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, enumcolour.Grey, True, intColumn)
                                             ElseIf CInt(strTag) = 2 Then
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 2, True, intColumn)
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, enumcolour.Colour, True, intColumn)
                                             Else
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 3, True, intColumn)
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, enumcolour.Substitution, True, intColumn)
                                             End If
 
                                             ' The stored row is rewritten with the tag it was
@@ -283,11 +283,11 @@ Partial Public Class frmRotationSetup
                                             End If
 
                                             If CInt(strTag) = 1 Then
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 1, True, intColumn)
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, enumcolour.Grey, True, intColumn)
                                             ElseIf CInt(strTag) = 2 Then
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 2, True, intColumn)
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, enumcolour.Colour, True, intColumn)
                                             Else
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 3, True, intColumn)
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, enumcolour.Substitution, True, intColumn)
                                             End If
 
                                             If dsData.Tables(0).Rows(intLoop).Item("RotationNote") Is DBNull.Value Then
@@ -353,11 +353,11 @@ Partial Public Class frmRotationSetup
                                             End If
 
                                             If CInt(strTag) = 1 Then
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 1, True, intColumn)
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, enumcolour.Grey, True, intColumn)
                                             ElseIf CInt(strTag) = 2 Then
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 2, True, intColumn)
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, enumcolour.Colour, True, intColumn)
                                             Else
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 3, True, intColumn)
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, enumcolour.Substitution, True, intColumn)
                                             End If
 
                                             If dsData.Tables(0).Rows(intLoop).Item("RotationNote") Is DBNull.Value Then
@@ -423,11 +423,11 @@ Partial Public Class frmRotationSetup
                                             End If
 
                                             If CInt(strTag) = 1 Then
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 1, True, intColumn)
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, enumcolour.Grey, True, intColumn)
                                             ElseIf CInt(strTag) = 2 Then
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 2, True, intColumn)
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, enumcolour.Colour, True, intColumn)
                                             Else
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 3, True, intColumn)
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, enumcolour.Substitution, True, intColumn)
                                             End If
 
                                             If dsData.Tables(0).Rows(intLoop).Item("RotationNote") Is DBNull.Value Then
@@ -493,11 +493,11 @@ Partial Public Class frmRotationSetup
                                             End If
 
                                             If CInt(strTag) = 1 Then
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 1, True, intColumn)
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, enumcolour.Grey, True, intColumn)
                                             ElseIf CInt(strTag) = 2 Then
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 2, True, intColumn)
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, enumcolour.Colour, True, intColumn)
                                             Else
-                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, 3, True, intColumn)
+                                                DirectCast(ctl, PictureBox).Image = DrawText(strNameLine0, 12, strColour, enumcolour.Substitution, True, intColumn)
                                             End If
 
                                             If dsData.Tables(0).Rows(intLoop).Item("RotationNote") Is DBNull.Value Then

@@ -59,7 +59,7 @@ Public Class clsHelpers
     ''' </summary>
     Public Shared Function ResizeBitmap(ByVal bmpInput As Bitmap, ByVal intNewWidth As Integer, ByVal intNewHeight As Integer) As Bitmap
 
-        Dim Multiplier As Single = Math.Min(CType(intNewWidth, Double) / bmpInput.Width, CType(intNewHeight, Double) / bmpInput.Height)
+        Dim Multiplier As Single = Math.Min(intNewWidth / bmpInput.Width, intNewHeight / bmpInput.Height)
         Dim ResizeOffsetX As Integer = (intNewWidth - bmpInput.Width * Multiplier) / 2
         Dim ResizeOffsetY As Integer = (intNewHeight - bmpInput.Height * Multiplier) / 2
 

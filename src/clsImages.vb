@@ -59,16 +59,14 @@ Public Class clsImages
 	Public Shared Function ReadImageToByteArray(ByVal strFileName As String, Optional ByRef intSize As Integer = 0) As Byte()
 		Dim myFileStream As System.IO.FileStream = Nothing
 		Dim bytData() As Byte
-		Dim fInfo As FileInfo
 		Dim lngFileSize As Long
 
 		Try
 			myFileStream = New System.IO.FileStream(strFileName, FileMode.Open, FileAccess.Read)
-			fInfo = New FileInfo(strFileName)
-			lngFileSize = fInfo.Length
+			lngFileSize = New FileInfo(strFileName).Length
 			' Files of 2 GB or more overflow the Integer here and take the error path.
 			intSize = lngFileSize
-			Dim nBytes As Long = Convert.ToInt32(lngFileSize)
+			Dim nBytes As Long = lngFileSize
 			ReDim bytData(nBytes - 1)
 			myFileStream.Read(bytData, 0, nBytes)
 		Catch ex As Exception

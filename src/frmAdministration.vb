@@ -44,10 +44,7 @@ Public Class frmAdministration
         ' keeps its previous data source.
         Try
             'Get the latest data
-            Dim labelDataSet As DataSet = clspPlayCall.GetDataSet()
-
-            'Set the data source of the grid
-            dg.DataSource = labelDataSet
+            dg.DataSource = clspPlayCall.GetDataSet()
 
             'This line ensures that the focus is not set to the first row in the grid
             dg.ActiveRow = Nothing
@@ -150,10 +147,7 @@ Public Class frmAdministration
 
             'Pass the label nature to the procedure to get all labels of the nature.
             'In our case the nature is rotational labels.
-            Dim labelDataSet As DataSet = clspConfigurations.GetDataSet(New SqlParameter("@pConfigurationDescription", "Rotation Label"))
-
-            'Set the data source of the grid
-            dgLabels.DataSource = labelDataSet
+            dgLabels.DataSource = clspConfigurations.GetDataSet(New SqlParameter("@pConfigurationDescription", "Rotation Label"))
 
             'This line ensures that the focus is not set to the first row in the grid
             dgLabels.ActiveRow = Nothing

@@ -114,8 +114,7 @@ Public Class frmGameDaySetup
             ' Image
             If dsData.Tables(0).Rows(0).Item("ClubLogo") IsNot System.DBNull.Value Then
                 Using msTemp = New MemoryStream(CType(dsData.Tables(0).Rows(0).Item("ClubLogo"), Byte()))
-                    Dim imgLogo As Image = New Bitmap(Image.FromStream(msTemp))
-                    Me.picHomeLogo.Image = imgLogo
+                    Me.picHomeLogo.Image = New Bitmap(Image.FromStream(msTemp))
                     Me.picHomeLogo.SizeMode = PictureBoxSizeMode.StretchImage
                 End Using
             End If
@@ -136,9 +135,7 @@ Public Class frmGameDaySetup
             ' Image
             If dsData.Tables(0).Rows(0).Item("ClubLogo") IsNot System.DBNull.Value Then
                 Using msTemp = New MemoryStream(CType(dsData.Tables(0).Rows(0).Item("ClubLogo"), Byte()))
-                    Dim imgLogo As Image = New Bitmap(Image.FromStream(msTemp))
-
-                    Me.picOppLogo.Image = imgLogo
+                    Me.picOppLogo.Image = New Bitmap(Image.FromStream(msTemp))
                     Me.picOppLogo.SizeMode = PictureBoxSizeMode.StretchImage
                 End Using
             End If

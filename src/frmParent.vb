@@ -322,7 +322,7 @@ Public Class frmParent
         Dim frm2 As Form
         ' Opens a separate window that is not counted in m_ChildFormNumber, so menu clicks do not
         ' close it.
-        frm2 = New frmRotationGameDay(CType(Me, Form), gintQuarter)
+        frm2 = New frmRotationGameDay(Me, gintQuarter)
         frm2.Show()
     End Sub
 

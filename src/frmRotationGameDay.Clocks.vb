@@ -110,7 +110,6 @@ Partial Public Class frmRotationGameDay
     Private Function GameTimeRemainingWait(ByVal strArgument As String, ByVal Worker As BackgroundWorker, ByVal e As System.ComponentModel.DoWorkEventArgs) As String
 
         Dim lngSecondPassed As Long
-        Dim strTime As String
         Dim lngGameTime As Long
 
         ' The pause is taken here, on the worker's thread, so the screen stays responsive.
@@ -124,9 +123,7 @@ Partial Public Class frmRotationGameDay
 
         lngSecondPassed = Math.Max(lngGameTime - lngSecondPassed, 0)
 
-        strTime = FormatMinutesSeconds(lngSecondPassed)
-
-        Return strTime
+        Return FormatMinutesSeconds(lngSecondPassed)
 
 
     End Function
@@ -189,7 +186,6 @@ Partial Public Class frmRotationGameDay
     Private Function TotalTimePlayedWait(ByVal strArgument As String, ByVal Worker As BackgroundWorker, ByVal e As System.ComponentModel.DoWorkEventArgs) As String
 
         Dim lngSecondPassed As Long
-        Dim strTime As String
 
         System.Threading.Thread.Sleep(333)
 
@@ -197,9 +193,7 @@ Partial Public Class frmRotationGameDay
         ' clock.
         lngSecondPassed = DateDiff(DateInterval.Second, TotalTimePlayedStart, Now)
 
-        strTime = FormatMinutesSeconds(lngSecondPassed)
-
-        Return strTime
+        Return FormatMinutesSeconds(lngSecondPassed)
 
     End Function
 

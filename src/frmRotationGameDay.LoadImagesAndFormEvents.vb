@@ -50,7 +50,7 @@ Partial Public Class frmRotationGameDay
                     For Each ctrl As Control In Column99.Controls
                         If TypeOf ctrl Is PictureBox Then
                             If CType(ctrl, PictureBox).Image Is Nothing Then
-                                strTag = CType(ctrl, PictureBox).Tag
+                                strTag = ctrl.Tag
                                 ' Tag must hold a whole number; any other value makes CInt throw,
                                 ' and the Catch below ends the whole load.
                                 If CInt(strTag) = intImageCount Then
@@ -86,7 +86,7 @@ Partial Public Class frmRotationGameDay
                             For Each ctrl As Control In Column99.Controls
                                 If TypeOf ctrl Is PictureBox Then
                                     If CType(ctrl, PictureBox).Image Is Nothing Then
-                                        strTag = CType(ctrl, PictureBox).Tag
+                                        strTag = ctrl.Tag
                                         If CInt(strTag) = intImageCount Then
                                             intImageCount += 1
                                             If ds.Tables(0).Rows(lp)("PlayerColour") Is System.DBNull.Value Then
@@ -130,7 +130,7 @@ Partial Public Class frmRotationGameDay
                             For Each ctrl As Control In Column0.Controls
                                 If TypeOf ctrl Is PictureBox Then
                                     If CType(ctrl, PictureBox).Image Is Nothing Then
-                                        strTag = CType(ctrl, PictureBox).Tag
+                                        strTag = ctrl.Tag
                                         If CInt(strTag) = intImageCount Then
                                             intImageCount += 1
                                             If ds.Tables(0).Rows(lp)("PlayerColour") Is System.DBNull.Value Then
@@ -175,7 +175,7 @@ Partial Public Class frmRotationGameDay
                             For Each ctrl As Control In Column1.Controls
                                 If TypeOf ctrl Is PictureBox Then
                                     If CType(ctrl, PictureBox).Image Is Nothing Then
-                                        strTag = CType(ctrl, PictureBox).Tag
+                                        strTag = ctrl.Tag
                                         If CInt(strTag) = intImageCount Then
                                             intImageCount += 1
                                             If ds.Tables(0).Rows(lp)("PlayerColour") Is System.DBNull.Value Then
@@ -217,7 +217,7 @@ Partial Public Class frmRotationGameDay
                             For Each ctrl As Control In Column2.Controls
                                 If TypeOf ctrl Is PictureBox Then
                                     If CType(ctrl, PictureBox).Image Is Nothing Then
-                                        strTag = CType(ctrl, PictureBox).Tag
+                                        strTag = ctrl.Tag
                                         If CInt(strTag) = intImageCount Then
                                             intImageCount += 1
                                             If ds.Tables(0).Rows(lp)("PlayerColour") Is System.DBNull.Value Then
@@ -259,7 +259,7 @@ Partial Public Class frmRotationGameDay
                             For Each ctrl As Control In Column3.Controls
                                 If TypeOf ctrl Is PictureBox Then
                                     If CType(ctrl, PictureBox).Image Is Nothing Then
-                                        strTag = CType(ctrl, PictureBox).Tag
+                                        strTag = ctrl.Tag
                                         If CInt(strTag) = intImageCount Then
                                             intImageCount += 1
                                             If ds.Tables(0).Rows(lp)("PlayerColour") Is System.DBNull.Value Then
@@ -363,7 +363,6 @@ Partial Public Class frmRotationGameDay
     Private Sub frmRotationGameDay_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim strStartUpPath As String = Application.StartupPath
-        Dim guidClub As New System.Guid
 
         ' Image paths are built from the folder the program started in, so the Images folder must
         ' sit beside the executable.
@@ -436,8 +435,7 @@ Partial Public Class frmRotationGameDay
         End If
 
         ' Load the opposition name.
-        guidClub = clspGameDay.GetOppositionID(mdlVariables.gguidHomeTeamID)
-        strOppoTeam = clspClubs.GetClubName(guidClub)
+        strOppoTeam = clspClubs.GetClubName(clspGameDay.GetOppositionID(mdlVariables.gguidHomeTeamID))
 
         Cursor.Current = Cursors.WaitCursor
 

@@ -83,8 +83,6 @@ Partial Public Class frmRotationGameDay
     End Sub
 
     Private Function NewPlayChangeWait(ByVal strArgument As String, ByVal Worker As BackgroundWorker, ByVal e As DoWorkEventArgs) As String
-        Dim strVariables As String = ""
-
         ' Only one run exists at a time, because a new one starts only from RunWorkerCompleted.
         ' That keeps this increment from overlapping with the UI thread's reset.
         intFlashCount += 1
@@ -92,7 +90,7 @@ Partial Public Class frmRotationGameDay
         ' This sleep sets the flash rate, one toggle per second.
         Thread.Sleep(1000)
 
-        Return strVariables
+        Return ""
     End Function
 
 #End Region
@@ -321,7 +319,7 @@ Partial Public Class frmRotationGameDay
             objGraphics.DrawString(strTileText, objFont, objbrush, 10, 20)
         Finally
             If Not (objGraphics Is Nothing) Then
-                CType(objGraphics, IDisposable).Dispose()
+                objGraphics.Dispose()
             End If
             objFont.Dispose()
             objbrush.Dispose()
@@ -341,31 +339,31 @@ Partial Public Class frmRotationGameDay
         ' in Column99.
         For Each picControl In Column99.Controls
             If TypeOf picControl Is PictureBox Then
-                CType(picControl, PictureBox).AllowDrop = True
+                picControl.AllowDrop = True
             End If
         Next
 
         For Each picControl In Column0.Controls
             If TypeOf picControl Is PictureBox Then
-                CType(picControl, PictureBox).AllowDrop = True
+                picControl.AllowDrop = True
             End If
         Next
 
         For Each picControl In Column1.Controls
             If TypeOf picControl Is PictureBox Then
-                CType(picControl, PictureBox).AllowDrop = True
+                picControl.AllowDrop = True
             End If
         Next
 
         For Each picControl In Column2.Controls
             If TypeOf picControl Is PictureBox Then
-                CType(picControl, PictureBox).AllowDrop = True
+                picControl.AllowDrop = True
             End If
         Next
 
         For Each picControl In Column3.Controls
             If TypeOf picControl Is PictureBox Then
-                CType(picControl, PictureBox).AllowDrop = True
+                picControl.AllowDrop = True
             End If
         Next
 

@@ -16,20 +16,16 @@ Partial Public Class frmRotationSetup
         System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
 
         Dim guidSetupID As Guid
-        Dim guidTempSetupID As Guid
         Dim sqlParameters(1) As SqlClient.SqlParameter
 
         ' The ID has to be looked up by the source cell before Update moves the record. After the
         ' update, that row and column no longer point to it.
         guidSetupID = clspRotationSetup.GetIDFromLocation(intQuarter, intFromRow, intFromColumn)
-        ' Guid is a structure, so Update receives its own copy. guidSetupID keeps the ID read from
-        ' the source cell for SortOrder, even if Update takes its argument ByRef and changes it.
-        guidTempSetupID = guidSetupID
         sqlParameters(0) = New SqlClient.SqlParameter("RotationSetupRow", intToRow)
         sqlParameters(1) = New SqlClient.SqlParameter("RotationSetupColumn", intToColumn)
         ' The new row and column are written in one call. The array bound of 1 gives exactly two
         ' parameters.
-        clspRotationSetup.Update(guidTempSetupID, sqlParameters)
+        clspRotationSetup.Update(guidSetupID, sqlParameters)
 
         ' This runs after Update, so the moved record already sits at the target cell when the
         ' order in column intToColumn is worked out from the old and new row.

@@ -25,9 +25,7 @@ Partial Public Class frmRotationSetup
 
             arParams(0) = New SqlParameter("@PlayCallIsActive", True)
 
-            Dim dt As DataSet = clspPlayCall.GetDataSet(arParams)
-
-            Me.cmbPlayCall.DataSource = dt
+            Me.cmbPlayCall.DataSource = clspPlayCall.GetDataSet(arParams)
             Me.cmbPlayCall.ValueMember = "PlayCallID"
             Me.cmbPlayCall.DisplayMember = "PlayCallDescription"
             Me.cmbPlayCall.DataBind()
@@ -347,14 +345,12 @@ Partial Public Class frmRotationSetup
 
         Dim ImageFont As New Font("Arial", 16, FontStyle.Regular)
 
-        Dim theString As String = strText
-
         ' Add Text to Image
         Using Graph As Graphics = Graphics.FromImage(bmpSource)
 
             ' The text is drawn in white, 16pt Arial, with its top-left corner at (4, 10) on the
             ' bitmap.
-            Graph.DrawString(theString, ImageFont, BrushWhite, 4, 10)
+            Graph.DrawString(strText, ImageFont, BrushWhite, 4, 10)
 
         End Using
         ImageFont.Dispose()
@@ -372,49 +368,37 @@ Partial Public Class frmRotationSetup
     Private Sub InitialisePictureImages()
         For Each ctl As Control In Column99.Controls
             If TypeOf ctl Is PictureBox Then
-                Dim pb As PictureBox
-                pb = ctl
-                pb.AllowDrop = True
+                ctl.AllowDrop = True
             End If
         Next ctl
 
         For Each ctl As Control In Column0.Controls
             If TypeOf ctl Is PictureBox Then
-                Dim pb As PictureBox
-                pb = ctl
-                pb.AllowDrop = True
+                ctl.AllowDrop = True
             End If
         Next ctl
 
         For Each ctl As Control In Column1.Controls
             If TypeOf ctl Is PictureBox Then
-                Dim pb As PictureBox
-                pb = ctl
-                pb.AllowDrop = True
+                ctl.AllowDrop = True
             End If
         Next ctl
 
         For Each ctl As Control In Column2.Controls
             If TypeOf ctl Is PictureBox Then
-                Dim pb As PictureBox
-                pb = ctl
-                pb.AllowDrop = True
+                ctl.AllowDrop = True
             End If
         Next ctl
 
         For Each ctl As Control In Column3.Controls
             If TypeOf ctl Is PictureBox Then
-                Dim pb As PictureBox
-                pb = ctl
-                pb.AllowDrop = True
+                ctl.AllowDrop = True
             End If
         Next ctl
 
         For Each ctl As Control In Column4.Controls
             If TypeOf ctl Is PictureBox Then
-                Dim pb As PictureBox
-                pb = ctl
-                pb.AllowDrop = True
+                ctl.AllowDrop = True
             End If
         Next ctl
 

@@ -129,9 +129,7 @@ Public Class ucFieldRotationPlayer
 
         ' 125 seconds displays as "02:05".
         Dim lngElapsedSeconds As Long = DateDiff(DateInterval.Second, tmStart, Now)
-        Dim strTime As String = FormatMinutesSeconds(lngElapsedSeconds)
-
-        Return strTime
+        Return FormatMinutesSeconds(lngElapsedSeconds)
 
     End Function
 

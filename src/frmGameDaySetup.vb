@@ -226,7 +226,7 @@ Public Class frmGameDaySetup
                 End With
 
                 Dim dadData As New SqlClient.SqlDataAdapter(scdComm)
-                dadData.Fill(dsData, "pAccountTransaction")
+                dadData.Fill(dsData, "pPlayers")
             End Using
 
             ' Add Boolean Column
@@ -351,7 +351,7 @@ Public Class frmGameDaySetup
                 End With
 
                 Dim dadData As New SqlClient.SqlDataAdapter(scdComm)
-                dadData.Fill(dsData, "pAccountTransaction")
+                dadData.Fill(dsData, "pGameDay")
             End Using
 
             ' Add Boolean Column
@@ -469,7 +469,7 @@ Public Class frmGameDaySetup
                 End With
 
                 Dim dadData As New SqlClient.SqlDataAdapter(scdComm)
-                dadData.Fill(dsData, "pAccountTransaction")
+                dadData.Fill(dsData, "pPlayers")
             End Using
 
             ' Add Boolean Column
@@ -576,7 +576,7 @@ Public Class frmGameDaySetup
                 End With
 
                 Dim dadData As New SqlClient.SqlDataAdapter(scdComm)
-                dadData.Fill(dsData, "pAccountTransaction")
+                dadData.Fill(dsData, "pGameDay")
             End Using
 
             ' Add Boolean Column

@@ -118,8 +118,8 @@ Partial Public Class frmRotationSetup
     Friend WithEvents UltraLabel5 As Infragistics.Win.Misc.UltraLabel
 
     ''' <summary>
-    ''' This starts False and m_MouseCount starts at 0 until code sets them, so they have no meaning
-    ''' before the first mouse event on the form.
+    ''' This starts False until code sets it, so it has no meaning before the first mouse event on
+    ''' the form. m_MouseCount, in frmRotationSetup.Methods.vb, starts at 1.
     ''' </summary>
     Private m_MouseIsDown As Boolean
 

@@ -1,5 +1,3 @@
-Imports System.IO
-
 ''' <summary>
 ''' Main MDI window. Every screen opened from the side menu is parented into SplitContainer1.Panel2,
 ''' so only one menu-driven screen is tracked at a time.
@@ -113,16 +111,7 @@ Public Class frmParent
                     ' A null logo or one that fails to decode still gets a menu item, just without
                     ' an image.
                     If Not (dv(j)("ClubLogo") Is DBNull.Value) Then
-                        Try
-                            'Get resized image
-                            Using ms As New MemoryStream(CType(dv(j)("ClubLogo"), Byte()))
-                                imgLogo = New Bitmap(Image.FromStream(ms))
-                                ms.Dispose()
-                            End Using
-
-                        Catch ex As Exception
-                            imgLogo = Nothing
-                        End Try
+                        imgLogo = clsHelpers.ByteArrayToBitmap(CType(dv(j)("ClubLogo"), Byte()))
                     Else
                         imgLogo = Nothing
                     End If
